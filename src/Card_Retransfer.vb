@@ -1,5 +1,5 @@
 ''' <summary>
-''' Each cell's index is temp * MAX_RESPEED + reversed speed. The front and back grids always share
+''' Each cell's index is temp * MAX_RTSPEED + reversed speed. The front and back grids always share
 ''' one temperature row.
 ''' </summary>
 Module Card_Retransfer
@@ -13,13 +13,13 @@ Public Sub Tab2_Init_Draw()
 
   ' Every cell starts grey and unmarked. Tab2_Set_RetransferGuideline paints the guideline colours
   ' later.
-  For i = 0 To MAX_RETEMP * MAX_RESPEED - 1
+  For i = 0 To MAX_RTTEMP * MAX_RTSPEED - 1
     MainForm.Tab2_Lbl3Array(i).BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
     MainForm.Tab2_Lbl3Array(i).BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0C0)
     MainForm.Tab2_Lbl3Array(i).Text = ( "" )
   Next i
 
-  For i = 0 To MAX_RETEMP * MAX_RESPEED - 1
+  For i = 0 To MAX_RTTEMP * MAX_RTSPEED - 1
     MainForm.Tab2_Lbl4Array(i).BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
     MainForm.Tab2_Lbl4Array(i).BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0C0)
     MainForm.Tab2_Lbl4Array(i).Text = ( "" )
@@ -43,13 +43,13 @@ Public Sub Tab2_Draw()
   If giPrtMax = 0 Then
     Dim i As Integer
 
-    For i = 0 To MAX_RETEMP * MAX_RESPEED - 1
+    For i = 0 To MAX_RTTEMP * MAX_RTSPEED - 1
       MainForm.Tab2_Lbl3Array(i).BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
       MainForm.Tab2_Lbl3Array(i).BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0C0)
       MainForm.Tab2_Lbl3Array(i).Text = ( "" )
     Next i
 
-    For i = 0 To MAX_RETEMP * MAX_RESPEED - 1
+    For i = 0 To MAX_RTTEMP * MAX_RTSPEED - 1
       MainForm.Tab2_Lbl4Array(i).BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
       MainForm.Tab2_Lbl4Array(i).BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0C0)
       MainForm.Tab2_Lbl4Array(i).Text = ( "" )
@@ -71,13 +71,13 @@ Public Sub Tab2_Draw()
 
   ' Values at or above the limit are replaced (temperature 4, speeds 0) so the index calculation
   ' below stays inside the label arrays.
-  If gtInfo.iRTTemp >= MAX_RETEMP Then ' 2000/9/15
+  If gtInfo.iRTTemp >= MAX_RTTEMP Then ' 2000/9/15
     gtInfo.iRTTemp = 4
   End If
-  If gtInfo.iRTSpeedF >= MAX_RESPEED Then
+  If gtInfo.iRTSpeedF >= MAX_RTSPEED Then
     gtInfo.iRTSpeedF = 0
   End If
-  If gtInfo.iRTSpeedB >= MAX_RESPEED Then
+  If gtInfo.iRTSpeedB >= MAX_RTSPEED Then
     gtInfo.iRTSpeedB = 0
   End If
 
@@ -86,12 +86,12 @@ Public Sub Tab2_Draw()
   Call Tab2_Set_RetransferGuideline()
 
 
-  ' Speed runs backward within a row. With MAX_RESPEED 5, temperature 2 and speed 0 give 2*5 + 4 =
-  ' 14.
-  iIdx = gtInfo.iRTTemp * MAX_RESPEED + (MAX_RESPEED - 1 - gtInfo.iRTSpeedF)
+  ' Speed runs backward within a row. With MAX_RTSPEED 6, temperature 2 and speed 0 give 2*6 + 5 =
+  ' 17.
+  iIdx = gtInfo.iRTTemp * MAX_RTSPEED + (MAX_RTSPEED - 1 - gtInfo.iRTSpeedF)
   Call Tab2_Label2_3_Click(iIdx)
 
-  iIdx = gtInfo.iRTTemp * MAX_RESPEED + (MAX_RESPEED - 1 - gtInfo.iRTSpeedB)
+  iIdx = gtInfo.iRTTemp * MAX_RTSPEED + (MAX_RTSPEED - 1 - gtInfo.iRTSpeedB)
   Call Tab2_Label2_4_Click(iIdx)
 
   Select Case gtInfo.iCardMatl
@@ -180,9 +180,9 @@ Public Sub Tab2_Label2_3_Click(Index As Integer)
   MainForm.Tab2_Lbl3Array(gtInfo.iRTIdxF).Text = ( "*" )
 
   Dim temp As Integer
-  ' With MAX_RESPEED 5, front 12 (row 2) and back 7 (column 2) move the back mark to 2*5 + 2 = 12.
-  temp = (gtInfo.iRTIdxF \ MAX_RESPEED)
-  gtInfo.iRTIdxB = temp * MAX_RESPEED + (gtInfo.iRTIdxB Mod MAX_RESPEED)
+  ' With MAX_RTSPEED 6, front 14 (row 2) and back 8 (column 2) move the back mark to 2*6 + 2 = 14.
+  temp = (gtInfo.iRTIdxF \ MAX_RTSPEED)
+  gtInfo.iRTIdxB = temp * MAX_RTSPEED + (gtInfo.iRTIdxB Mod MAX_RTSPEED)
 
   lBackColor = System.Drawing.ColorTranslator.ToOle(MainForm.Tab2_Lbl4Array(gtInfo.iRTIdxB).BackColor)
   MainForm.Tab2_Lbl4Array(gtInfo.iRTIdxB).BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
@@ -227,8 +227,8 @@ Public Sub Tab2_Label2_4_Click(Index As Integer)
   MainForm.Tab2_Lbl4Array(gtInfo.iRTIdxB).Text = ( "*" )
 
   Dim temp As Integer
-  temp = (gtInfo.iRTIdxB \ MAX_RESPEED)
-  gtInfo.iRTIdxF = temp * MAX_RESPEED + (gtInfo.iRTIdxF Mod MAX_RESPEED)
+  temp = (gtInfo.iRTIdxB \ MAX_RTSPEED)
+  gtInfo.iRTIdxF = temp * MAX_RTSPEED + (gtInfo.iRTIdxF Mod MAX_RTSPEED)
 
   lBackColor = System.Drawing.ColorTranslator.ToOle(MainForm.Tab2_Lbl3Array(gtInfo.iRTIdxF).BackColor)
   MainForm.Tab2_Lbl3Array(gtInfo.iRTIdxF).BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
@@ -266,9 +266,9 @@ Public Sub Tab2_Cmd2_Click()
 
   ' The temperature is taken from the front index only, which works because both indices are kept
   ' in one row. The speeds undo the reversal used in Tab2_Draw.
-  gtInfo.iRTTemp = (gtInfo.iRTIdxF \ MAX_RESPEED)
-  gtInfo.iRTSpeedF = (MAX_RESPEED - 1 - (gtInfo.iRTIdxF Mod MAX_RESPEED))
-  gtInfo.iRTSpeedB = (MAX_RESPEED - 1 - (gtInfo.iRTIdxB Mod MAX_RESPEED))
+  gtInfo.iRTTemp = (gtInfo.iRTIdxF \ MAX_RTSPEED)
+  gtInfo.iRTSpeedF = (MAX_RTSPEED - 1 - (gtInfo.iRTIdxF Mod MAX_RTSPEED))
+  gtInfo.iRTSpeedB = (MAX_RTSPEED - 1 - (gtInfo.iRTIdxB Mod MAX_RTSPEED))
 
   If gtInfo.iRTSpeedUVF <> 255 Then
     gtInfo.iRTSpeedUVF = MainForm.Tab2_HScrollArray(0).Value
