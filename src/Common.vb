@@ -643,8 +643,9 @@ Module Common
 
     ''' <summary>
     ''' Fills gtGuide with the guideline colour of every Retransfer cell (front and back) and Card
-    ''' Fix cell for the printer's card material: each cell is asked with its own temperature and
-    ''' speed and the printer's present values for the rest. A cell without guidance stays grey.
+    ''' Fix cell for the printer's card material, each cell asked with its own temperature and
+    ''' speed (the other grid's pair is 0: it does not change the colour). A cell without
+    ''' guidance stays grey.
     ''' </summary>
     Public Sub SetGuidelineB()
         Dim iCell, iFront, iBack, iFix As Integer
@@ -653,10 +654,8 @@ Module Common
                 iCell = iTemp * MAX_RTSPEED + (MAX_RTSPEED - 1 - iSpeed)
                 gtGuide.iRTGuideF(iCell) = COLOR_INIT
                 gtGuide.iRTGuideB(iCell) = COLOR_INIT
-                If GetGuidanceColorCode(GetColorGuidanceID(gtInfo.iCardMatl, iTemp, iSpeed, gtInfo.iRTSpeedB, gtInfo.iCFTemp, gtInfo.iCFSpeed), iFront, iBack, iFix) = 0 Then
+                If GetGuidanceColorCode(GetColorGuidanceID(gtInfo.iCardMatl, iTemp, iSpeed, iSpeed, 0, 0), iFront, iBack, iFix) = 0 Then
                     gtGuide.iRTGuideF(iCell) = iFront
-                End If
-                If GetGuidanceColorCode(GetColorGuidanceID(gtInfo.iCardMatl, iTemp, gtInfo.iRTSpeedF, iSpeed, gtInfo.iCFTemp, gtInfo.iCFSpeed), iFront, iBack, iFix) = 0 Then
                     gtGuide.iRTGuideB(iCell) = iBack
                 End If
             Next
@@ -665,7 +664,7 @@ Module Common
             For iSpeed As Integer = 0 To MAX_CFSPEED - 1
                 iCell = iTemp * MAX_CFSPEED + iSpeed
                 gtGuide.iCFGuide(iCell) = COLOR_INIT
-                If GetGuidanceColorCode(GetColorGuidanceID(gtInfo.iCardMatl, gtInfo.iRTTemp, gtInfo.iRTSpeedF, gtInfo.iRTSpeedB, iTemp, iSpeed), iFront, iBack, iFix) = 0 Then
+                If GetGuidanceColorCode(GetColorGuidanceID(gtInfo.iCardMatl, 0, 0, 0, iTemp, iSpeed), iFront, iBack, iFix) = 0 Then
                     gtGuide.iCFGuide(iCell) = iFix
                 End If
             Next
