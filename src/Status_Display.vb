@@ -162,7 +162,7 @@ Module Status_Display
 
         ' sFname is reused for the laminator and logo images below, so the printer image must be
         ' loaded before it is overwritten.
-        MainForm.MainForm_PictureBoxListTab0(4).Image = System.Drawing.Bitmap.FromFile(sFname)
+        MainForm.MainForm_PictureBoxListTab0(4).Image = System.Drawing.Bitmap.FromFile(sFname.Replace("\", IO.Path.DirectorySeparatorChar))
 
         '-------- Laminator -------------------------------------------------------------------------------
         If giPrtMax = 0 Or gtInq.iLaminator = 0 Then
@@ -235,7 +235,7 @@ Module Status_Display
         ' Loading the laminator image here must happen before sFname is reused for the logo.
         If il <> 3 Then
             MainForm.MainForm_PictureBoxListTab0(5).Visible = True
-            MainForm.MainForm_PictureBoxListTab0(5).Image = System.Drawing.Bitmap.FromFile(sFname)
+            MainForm.MainForm_PictureBoxListTab0(5).Image = System.Drawing.Bitmap.FromFile(sFname.Replace("\", IO.Path.DirectorySeparatorChar))
         Else
             MainForm.MainForm_PictureBoxListTab0(5).Visible = False
         End If
@@ -278,8 +278,8 @@ Module Status_Display
         End If
 
         ' The colour is written only when the combined state changes, or when the page was just
-        ' replaced above.
-        If [is] <> jiBeforeError Then
+        ' replaced above, and only where a browser engine gave the page a document.
+        If [is] <> jiBeforeError And MainForm.WebBrowser1.Document IsNot Nothing Then
             jiBeforeError = [is]
             Select Case [is]
 
@@ -303,29 +303,29 @@ Module Status_Display
         'Ink Type
         If giPrtMax = 0 Then
             MainForm.MainForm_PictureBoxListTab0(3).Visible = True
-            MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile(gsAppPath & "\INK_NONE.gif")
+            MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile((gsAppPath & "\INK_NONE.gif").Replace("\", IO.Path.DirectorySeparatorChar))
         Else
             MainForm.MainForm_PictureBoxListTab0(3).Visible = True
             Select Case gtInfo.iInkCode
                 Case 0
-                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile(gsAppPath & "\YMCK.gif")
+                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile((gsAppPath & "\YMCK.gif").Replace("\", IO.Path.DirectorySeparatorChar))
                 Case 2
-                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile(gsAppPath & "\YMCKPO.gif")
+                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile((gsAppPath & "\YMCKPO.gif").Replace("\", IO.Path.DirectorySeparatorChar))
                 Case 3
-                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile(gsAppPath & "\K.gif")
+                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile((gsAppPath & "\K.gif").Replace("\", IO.Path.DirectorySeparatorChar))
                 Case 4
-                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile(gsAppPath & "\YMCKK.gif")
+                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile((gsAppPath & "\YMCKK.gif").Replace("\", IO.Path.DirectorySeparatorChar))
                 Case 5
-                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile(gsAppPath & "\YMCKUV.gif")
+                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile((gsAppPath & "\YMCKUV.gif").Replace("\", IO.Path.DirectorySeparatorChar))
                 Case 6
-                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile(gsAppPath & "\KUVK.gif")
+                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile((gsAppPath & "\KUVK.gif").Replace("\", IO.Path.DirectorySeparatorChar))
                 Case Else
-                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile(gsAppPath & "\INKUNK.gif")
+                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile((gsAppPath & "\INKUNK.gif").Replace("\", IO.Path.DirectorySeparatorChar))
             End Select
         End If
 
         MainForm.MainForm_PictureBoxListTab0(0).Visible = True
-        MainForm.MainForm_PictureBoxListTab0(0).Image = System.Drawing.Bitmap.FromFile(gsAppPath & "\600DPI.gif")
+        MainForm.MainForm_PictureBoxListTab0(0).Image = System.Drawing.Bitmap.FromFile((gsAppPath & "\600DPI.gif").Replace("\", IO.Path.DirectorySeparatorChar))
 
         Call Tab0_Variable_Draw()
 
