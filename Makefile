@@ -18,7 +18,7 @@ build:
 test: build
 	dotnet build tests/StatusMonitor.Tests.vbproj -nologo -v q
 	cp $(addprefix $(OUT)/,$(DLLS)) $(TESTOUT)/
-	cd $(TESTOUT) && MONO_IOMAP=all xvfb-run -a -s "-screen 0 1024x768x24" mono $(XUNIT) StatusMonitor.Tests.dll -parallel none
+	cd $(TESTOUT) && MONO_IOMAP=all xvfb-run -a -s "-screen 0 1024x768x24" mono $(XUNIT) StatusMonitor.Tests.dll -parallel none -noshadow
 
 run: build
 	cd $(OUT) && MONO_IOMAP=all mono StatusMonitor.exe $(ARGS)

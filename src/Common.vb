@@ -208,10 +208,11 @@ Module Common
 
 #Region "Items"
     ''' <summary>
-    ''' Reads item records into the fields of tTarget, a boxed typINFORMATION or typINQUIRY.
+    ''' Reads item records into the fields of tTarget, a boxed typINFORMATION or typINQUIRY. It is
+    ''' typed ValueType: Visual Basic copies a boxed structure passed as Object.
     ''' Unknown IDs are skipped.
     ''' </summary>
-    Private Sub ParseItems(ByVal cBuf() As Byte, ByVal sItems() As String, ByVal tTarget As Object)
+    Private Sub ParseItems(ByVal cBuf() As Byte, ByVal sItems() As String, ByVal tTarget As ValueType)
         Dim i As Integer = 0
         Do While i + 1 < cBuf.Length AndAlso cBuf(i) <> &HFF
             Dim iLen As Integer = cBuf(i + 1)
@@ -231,7 +232,7 @@ Module Common
     End Sub
 
     Private Sub ParseInfo(ByVal cBuf() As Byte)
-        Dim tInfo As Object = gtInfo
+        Dim tInfo As ValueType = gtInfo
         ParseItems(cBuf, jsInfoItem, tInfo)
         gtInfo = tInfo
         tInfo = gtInfoBK
@@ -280,7 +281,7 @@ Module Common
             iRet = NetRequest(5, cSetting)
         End If
         If iRet = RET_NOERR Then
-            Dim tInfo As Object = gtInfoBK
+            Dim tInfo As ValueType = gtInfoBK
             ParseItems(cBuf, jsInfoItem, tInfo)
             gtInfoBK = tInfo
         End If
@@ -364,7 +365,7 @@ Module Common
                 bLibrary = True
                 Do While iRet = RET_NOERR And giPrtMax <= MAX_DEVUSB
                     Dim cBuf(ITEM_BUFSIZE - 1) As Byte
-                    Dim tInq As Object = New typINQUIRY
+                    Dim tInq As ValueType = New typINQUIRY
                     CXCMD_StandardInquiry(iSlot, iScsi, cBuf(0))
                     ParseItems(cBuf, jsInqItem, tInq)
                     gtScanPrinter(giPrtMax).iType = LIST_USB
@@ -477,7 +478,7 @@ Module Common
         If giPrinterSelectIF = SEL_USB Then iRet = CXCMD_StandardInquiry(giSlot, giScsi, cBuf(0))
         If giPrinterSelectIF = SEL_NET Then iRet = NetRequest(2, cBuf)
         If iRet = RET_NOERR Then
-            Dim tInq As Object = gtInq
+            Dim tInq As ValueType = gtInq
             ParseItems(cBuf, jsInqItem, tInq)
             gtInq = tInq
         End If
