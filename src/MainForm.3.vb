@@ -56,7 +56,7 @@ Partial Friend Class MainForm
 		Main.MainForm_Initialize_Sub()
 	End Sub
 	
-	Private Sub MainForm_Load(ByVal Sender As System.Object, ByVal Events As System.EventArgs)
+	Private Sub MainForm_Load(ByVal Sender As System.Object, ByVal Events As System.EventArgs) Handles MyBase.Load
 		
 		' ReDim takes the upper bound, not the count: ReDim X(1) makes two slots (0 and 1), and
 		' ReDim X(6) makes seven. Each bound must match the assignments below, or the AddHandler
@@ -192,11 +192,11 @@ Partial Friend Class MainForm
 		bInitializing = False
 	End Sub
 	
-	Private Sub MainForm_Activated(ByVal Sender As System.Object, ByVal Events As System.EventArgs)
+	Private Sub MainForm_Activated(ByVal Sender As System.Object, ByVal Events As System.EventArgs) Handles MyBase.Activated
 		Main.MainForm_Activate_Sub()
 	End Sub
 	
-	Private Sub MainForm_FormClosing(ByVal Sender As Object, ByVal Events As System.Windows.Forms.FormClosingEventArgs)
+	Private Sub MainForm_FormClosing(ByVal Sender As Object, ByVal Events As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 		Dim Cancel As Boolean
 		Dim UnloadMode As Boolean
 		
@@ -212,15 +212,15 @@ Partial Friend Class MainForm
 		Events.Cancel = Cancel
 	End Sub
 	
-	Private Sub MainForm_FormClosed(ByVal Sender As Object, ByVal Events As System.Windows.Forms.FormClosedEventArgs)
+	Private Sub MainForm_FormClosed(ByVal Sender As Object, ByVal Events As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
 		Main.MainForm_Closed_Sub()
 	End Sub
 	
-	Private Sub Timer1_Tick(ByVal Sender As System.Object, ByVal Events As System.EventArgs)
+	Private Sub Timer1_Tick(ByVal Sender As System.Object, ByVal Events As System.EventArgs) Handles Timer1.Tick
 		Main.MainTimer1()
 	End Sub
 	
-	Private Sub Timer2_Tick(ByVal Sender As System.Object, ByVal Events As System.EventArgs)
+	Private Sub Timer2_Tick(ByVal Sender As System.Object, ByVal Events As System.EventArgs) Handles Timer2.Tick
 		Main.MainTimer2()
 	End Sub
 	
@@ -233,7 +233,7 @@ Partial Friend Class MainForm
 		Timer1.Enabled = True
 	End Sub
 	
-	Private Sub CmdMin_Click(ByVal Sender As System.Object, ByVal Events As System.EventArgs)
+	Private Sub CmdMin_Click(ByVal Sender As System.Object, ByVal Events As System.EventArgs) Handles CmdMin.Click
 		Main.MainMini_Click()
 	End Sub
 	
@@ -277,7 +277,7 @@ Partial Friend Class MainForm
 		
 	End Sub
 	
-	Private Sub Cmd0_1_Click(ByVal Sender As System.Object, ByVal Events As System.EventArgs)
+	Private Sub Cmd0_1_Click(ByVal Sender As System.Object, ByVal Events As System.EventArgs) Handles Cmd0_1.Click
 		' A giPrtMax of 0 means no printer was found. The user is warned, and the tab 0 action is
 		' skipped.
 		If giPrtMax = 0 Then
@@ -287,7 +287,7 @@ Partial Friend Class MainForm
 		Status_Display.Tab0_Cmd0_1_Click()
 	End Sub
 	
-	Private Sub Cmd0_2_Click(ByVal Sender As System.Object, ByVal Events As System.EventArgs)
+	Private Sub Cmd0_2_Click(ByVal Sender As System.Object, ByVal Events As System.EventArgs) Handles Cmd0_2.Click
 		' Timer1 is stopped so a tick cannot run MainTimer1 during the call. Afterwards it is
 		' always re-enabled, even if it was off before. If MainCmd0_2_Click throws, it stays off.
 		Timer1.Enabled = False
@@ -295,24 +295,24 @@ Partial Friend Class MainForm
 		Timer1.Enabled = True
 	End Sub
 	
-	Private Sub Combo0_SelectedIndexChanged(ByVal Sender As System.Object, ByVal Events As System.EventArgs)
+	Private Sub Combo0_SelectedIndexChanged(ByVal Sender As System.Object, ByVal Events As System.EventArgs) Handles Combo0.SelectedIndexChanged
 		If bInitializing Then Exit Sub
 		
 		Main.MainCombo0_Click()
 	End Sub
 
-	Private Sub _Pic0_1_Paint(ByVal Sender As Object, ByVal Events As System.Windows.Forms.PaintEventArgs)
+	Private Sub _Pic0_1_Paint(ByVal Sender As Object, ByVal Events As System.Windows.Forms.PaintEventArgs) Handles _Pic0_1.Paint
         ' The second argument tells Tab0_Pic0_Paint which picture box is painting: 1 here, 2 for
         ' _Pic0_2.
         Status_Display.Tab0_Pic0_Paint(Events, 1)
     End Sub
 
-    Private Sub _Pic0_2_Paint(ByVal Sender As Object, ByVal Events As System.Windows.Forms.PaintEventArgs)
+    Private Sub _Pic0_2_Paint(ByVal Sender As Object, ByVal Events As System.Windows.Forms.PaintEventArgs) Handles _Pic0_2.Paint
         Status_Display.Tab0_Pic0_Paint(Events, 2)
 
     End Sub
 
-    Private Sub WebBrowser1_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs)
+    Private Sub WebBrowser1_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
         Status_Display.Tab0_WebBrowser1_ReDraw()
     End Sub
 End Class

@@ -219,7 +219,7 @@ Partial Friend Class MainForm
     End Sub
 
     Private Sub Opt3_1_CheckedChanged(ByVal Sender As System.Object, _
-                                      ByVal Events As System.EventArgs)
+                                      ByVal Events As System.EventArgs) Handles Opt3_1.CheckedChanged
         ' Only the checked state runs the label handler, so unchecking does nothing.
         If (Sender.Checked) Then
             Call Tab3_Label3_1_Click(30)
@@ -371,7 +371,7 @@ Partial Friend Class MainForm
     End Sub
 
     Private Sub _Cmd6_0_Click(ByVal Sender As System.Object, _
-                              ByVal Events As System.EventArgs)
+                              ByVal Events As System.EventArgs) Handles _Cmd6_0.Click
         Dim iRtn As Integer = 0
 
         If (giPrtMax = 0) Then
@@ -398,7 +398,7 @@ Partial Friend Class MainForm
     End Sub
 
     Private Sub _Cmd6_2_Click(ByVal Sender As System.Object, _
-                              ByVal Events As System.EventArgs)
+                              ByVal Events As System.EventArgs) Handles _Cmd6_2.Click
         Dim iRtn As Integer = 0
 
         If (giPrtMax = 0) Then
@@ -480,7 +480,7 @@ Partial Friend Class MainForm
     End Sub
 
     Private Sub Combo7_1_SelectedIndexChanged(ByVal Sender As System.Object, _
-                                              ByVal Events As System.EventArgs)
+                                              ByVal Events As System.EventArgs) Handles Combo7_1.SelectedIndexChanged
         ' Changes raised while the form is initializing are ignored, so filling the combo does not
         ' switch the current printer.
         If (bInitializing = True) Then Exit Sub
@@ -492,14 +492,14 @@ Partial Friend Class MainForm
     End Sub
 
     Private Sub Combo7_1_Enter(ByVal Sender As System.Object, _
-                               ByVal Events As System.EventArgs)
+                               ByVal Events As System.EventArgs) Handles Combo7_1.Enter
         ' Polling stops while the printer combo has focus so a timer tick cannot act while the
         ' user is choosing. Cmd7_Click or Command7_1_Click turn it back on.
         Timer1.Enabled = False
     End Sub
 
     Private Sub Command7_1_Click(ByVal Sender As System.Object, _
-                                 ByVal Events As System.EventArgs)
+                                 ByVal Events As System.EventArgs) Handles Command7_1.Click
 
         ' The timer is stopped for the scan so a tick cannot run printer calls at the same time.
         ' It restarts only after the scan returns.
@@ -552,7 +552,7 @@ Partial Friend Class MainForm
     End Sub
 
     Private Sub Command7_2_Click(ByVal Sender As System.Object, _
-                                 ByVal Events As System.EventArgs)
+                                 ByVal Events As System.EventArgs) Handles Command7_2.Click
 
         ' The IPSec dialog opens only when giPrinterSelectIF is 0. For any other value the button
         ' does nothing and shows no message.
@@ -574,13 +574,13 @@ Partial Friend Class MainForm
     End Sub
 
     Private Sub Command7_3_Click(ByVal Sender As System.Object, _
-                                 ByVal Events As System.EventArgs)
+                                 ByVal Events As System.EventArgs) Handles Command7_3.Click
         Call PrinterSelect_SyncTime_Click()
     End Sub
 
 
     Private Sub Command7_4_Click(ByVal Sender As System.Object, _
-                                 ByVal Events As System.EventArgs)
+                                 ByVal Events As System.EventArgs) Handles Command7_4.Click
         Dim Dlg As IPv6SetForm = Nothing
         Dim Dlg2 As IPv6GetForm = Nothing
 
