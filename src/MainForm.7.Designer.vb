@@ -230,8 +230,8 @@ Partial Class MainForm
         Me.Image1.TabIndex = 4
         Me.Image1.TabStop = False
         Me.Image1.Visible = False
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(11.0!, 23.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.BackColor = System.Drawing.SystemColors.Control
         Me.ClientSize = New System.Drawing.Size(552, 604)
         Me.Controls.Add(Me.CmdMin)
