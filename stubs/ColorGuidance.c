@@ -6,21 +6,25 @@
  *
  * Rule of this stand-in (its own, not the real DLL's):
  *   Inputs: card 0 PVC, 1 PET-G, 2 HR-PET-G; retransfer temperature 0..4 and front/back speed
- *   0..5; card fix temperature 0..5 and speed 0..4. A higher index is a hotter temperature or a
- *   faster speed.
+ *   0..5; card fix temperature 0..5 and speed 0..4. As the grids lay them out, a higher
+ *   temperature index is hotter, a higher retransfer speed index slower and a higher card fix
+ *   speed index faster.
  *   The guidance ID packs the six inputs:
  *     ID = ((((card*5 + rfTemp)*6 + rfFront)*6 + rfBack)*6 + cfTemp)*5 + cfSpeed, 0..16199.
  *   Each colour depends only on the card and its own temperature/speed pair, through a heat
  *   figure that grows with temperature and falls with speed:
- *     retransfer (front with rfFront, back with rfBack):  h = 5*temp - 4*speed  (-20..20)
- *     card fix:                                           h = 4*temp - 5*speed  (-20..20)
+ *     retransfer (front with rfFront, back with rfBack):  h = 5*temp + 4*speed - 20  (-20..20)
+ *     card fix:                                           h = 4*temp - 5*speed       (-20..20)
  *   Each card material wants its own heat c:
  *                  retransfer c   card fix c
  *     PVC               -4            -8
  *     PET-G              4             2
  *     HR-PET-G          12            12
- *   |h - c| <= 4 is suitable (light green 0xC0FFC0), <= 9 marginal (light yellow 0xC0FFFF),
- *   otherwise unsuitable (light red 0xC0C0FF). Colours are OLE colours, 0x00BBGGRR.
+ *   With d = h - c: |d| <= 1 is recommended (cyan), |d| <= 4 standard (lime), |d| > 9
+ *   prohibited (red); in between, too much heat bends the card (yellow), and too little heat
+ *   gives retransfer defects (light blue) on the Retransfer grid and leaves the card bent
+ *   (yellow) on the Card Fix grid: the legend of the Retransfer tab. Colours are OLE colours,
+ *   0x00BBGGRR.
  */
 
 #define N_CARD    3
@@ -30,9 +34,11 @@
 #define N_CFSPEED 5
 #define N_ID (N_CARD * N_RFTEMP * N_RFSPEED * N_RFSPEED * N_CFTEMP * N_CFSPEED)
 
-#define COLOR_SUITABLE   0x00C0FFC0
-#define COLOR_MARGINAL   0x00C0FFFF
-#define COLOR_UNSUITABLE 0x00C0C0FF
+#define COLOR_RECOMMENDED 0x00FFFF00
+#define COLOR_STANDARD    0x0000FF00
+#define COLOR_BENDS       0x0000FFFF
+#define COLOR_DEFECTS     0x00FF8080
+#define COLOR_PROHIBITED  0x000000FF
 
 static const int rfCenter[N_CARD] = { -4, 4, 12 };
 static const int cfCenter[N_CARD] = { -8, 2, 12 };
@@ -42,15 +48,17 @@ static int in_range(int v, int n)
     return v >= 0 && v < n;
 }
 
-static int heat_color(int h, int c)
+static int heat_color(int h, int c, int cold)
 {
-    int d = h > c ? h - c : c - h;
+    int d = h - c;
 
-    if (d <= 4)
-        return COLOR_SUITABLE;
-    if (d <= 9)
-        return COLOR_MARGINAL;
-    return COLOR_UNSUITABLE;
+    if (d >= -1 && d <= 1)
+        return COLOR_RECOMMENDED;
+    if (d >= -4 && d <= 4)
+        return COLOR_STANDARD;
+    if (d < -9 || d > 9)
+        return COLOR_PROHIBITED;
+    return d < 0 ? cold : COLOR_BENDS;
 }
 
 int GetColorGuidanceID(int iCard, int iRfTemp, int iRfFrontVelocity, int iRfBackVelocity,
@@ -79,8 +87,8 @@ int GetGuidanceColorCode(int iGid, int *iFrontColor, int *iBackColor, int *iCard
     rfTemp  = iGid % N_RFTEMP;   iGid /= N_RFTEMP;
     card    = iGid;
 
-    *iFrontColor   = heat_color(5 * rfTemp - 4 * rfFront, rfCenter[card]);
-    *iBackColor    = heat_color(5 * rfTemp - 4 * rfBack, rfCenter[card]);
-    *iCardFixColor = heat_color(4 * cfTemp - 5 * cfSpeed, cfCenter[card]);
+    *iFrontColor   = heat_color(5 * rfTemp + 4 * rfFront - 20, rfCenter[card], COLOR_DEFECTS);
+    *iBackColor    = heat_color(5 * rfTemp + 4 * rfBack - 20, rfCenter[card], COLOR_DEFECTS);
+    *iCardFixColor = heat_color(4 * cfTemp - 5 * cfSpeed, cfCenter[card], COLOR_BENDS);
     return 0;
 }
