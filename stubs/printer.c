@@ -126,7 +126,7 @@ static const ITEMDEF inq_items[INQ_COUNT] = {
 /* Plain int keys of a printer in the state file */
 static const char *int_keys[] = {
     "error", "status", "lamierror", "lamistatus", "present", "online", "broadcast",
-    "download", "position", "locked", "auth"
+    "download", "position", "locked"
 };
 #define INT_KEY_COUNT ((int)(sizeof int_keys / sizeof int_keys[0]))
 
@@ -134,7 +134,7 @@ static int *int_key(PRINTER *p, int i)
 {
     int *ptrs[INT_KEY_COUNT] = {
         &p->error, &p->status, &p->lamierror, &p->lamistatus, &p->present, &p->online,
-        &p->broadcast, &p->download, &p->position, &p->locked, &p->auth
+        &p->broadcast, &p->download, &p->position, &p->locked
     };
     return ptrs[i];
 }
@@ -478,7 +478,7 @@ CORE int prt_write_items(PRINTER *p, const unsigned char *buf)
 
     if (prt_printing(p))
         return RC_BUSY;
-    if (p->locked && !p->auth)
+    if (p->locked)
         return RC_NO_AUTH;
     memcpy(v, p->info, sizeof v);
     for (pos = 0; pos + 2 <= BUF_MAX && buf[pos] != 0xFF; pos += 2 + len) {
@@ -561,45 +561,33 @@ CORE void prt_jobs(const PRINTER *p, unsigned char *out)
     out[1] = 0;
 }
 
-/* Security lock commands &H20 set key, &H21 password, &H22 lock, &H23 unlock */
+/*
+ * Security lock commands, as the Security Lock tab names them: &H23 lock (no password),
+ * &H22 unlock, &H20 new password, &H21 delete the password (both with the password).
+ */
 CORE int prt_security(PRINTER *p, int cmd, const unsigned char *pwd, int len)
 {
     int n = len < 0 ? 0 : len > 8 ? 8 : len;
     int same = p->keylen == n && memcmp(p->key, pwd, n) == 0;
 
-    switch (cmd) {
-    case 0x20:
-        if (p->locked)
+    if (cmd == 0x20) {
+        if (p->keylen != 0)
             return RC_KEY_SET;
         if (n == 0)
             return RC_CMD_INCORRECT;
         memcpy(p->key, pwd, n);
         p->keylen = n;
         return RC_OK;
-    case 0x22:
-        if (p->keylen == 0)
-            return RC_KEY_NONE;
-        if (!same)
-            return RC_KEY_MISMATCH;
-        p->locked = 1;
-        p->auth = 0;
-        put_le32(p->info[I_SECURITYLOCK].data, 1);
-        return RC_OK;
-    case 0x21:
-        if (p->keylen == 0)
-            return RC_KEY_NONE;
-        if (!same)
-            return RC_KEY_MISMATCH;
-        p->auth = 1;
-        return RC_OK;
-    case 0x23:
-        if (!p->locked)
-            return RC_KEY_NONE;
-        if (!p->auth)
-            return RC_NO_AUTH;
-        p->locked = 0;
-        put_le32(p->info[I_SECURITYLOCK].data, 0);
-        return RC_OK;
     }
-    return RC_CMD_INCORRECT;
+    if (cmd < 0x21 || cmd > 0x23)
+        return RC_CMD_INCORRECT;
+    if (p->keylen == 0)
+        return RC_KEY_NONE;
+    if (cmd != 0x23 && !same)
+        return RC_KEY_MISMATCH;
+    if (cmd == 0x21)
+        p->keylen = 0;
+    p->locked = cmd == 0x23;
+    put_le32(p->info[I_SECURITYLOCK].data, p->locked);
+    return RC_OK;
 }

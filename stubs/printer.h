@@ -75,7 +75,7 @@ typedef struct {
     char jobs[JOBS_TEXT];
     unsigned char key[8];
     int keylen;
-    int locked, auth;
+    int locked;
     unsigned char ipsec[IPSEC_COUNT][IPSEC_MAX];
     int ipseclen[IPSEC_COUNT];
 } PRINTER;
