@@ -88,8 +88,8 @@ Module IPv6_SetGet
         Dim sDataStr As String
 
 
-        ' &HFFFFC0 is an OLE color in BGR order, which gives R=C0, G=FF, B=FF. &H80000005 has the
-        ' high bit set, so it means system color 5, the window background.
+        ' &HFFFFC0 is an OLE color in BGR order, which gives R=C0, G=FF, B=FF. Enabled boxes take
+        ' the window background.
         If gtInfo.iIPv6Config = 0 Then
             'IPv6 Addressの表示
             '   入力不可、背景色を水色にする
@@ -108,13 +108,13 @@ Module IPv6_SetGet
         Else
             'IPv6 Addressの表示
             '   入力可能、背景色を白色にする
-            IPv6Set_TxtLists(0).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            IPv6Set_TxtLists(0).BackColor = System.Drawing.SystemColors.Window
             'Default Gatewayの表示
             '   入力可能、背景色を白色にする
-            IPv6Set_TxtLists(1).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            IPv6Set_TxtLists(1).BackColor = System.Drawing.SystemColors.Window
             'Subnet Prefix Lengthの表示
             '   入力可能、背景色を白色にする
-            IPv6Set_TxtLists(2).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            IPv6Set_TxtLists(2).BackColor = System.Drawing.SystemColors.Window
             'テキストボックスへ表示
             '   入力可能にする
             IPv6Set_TxtLists(0).Enabled = True

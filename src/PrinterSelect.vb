@@ -106,7 +106,7 @@ Module PrinterSelect
             MainForm.Tab7_Lbl3Array(0).Enabled = False
             MainForm.Tab7_Lbl3Array(1).Enabled = False
             MainForm.Tab7_Lbl3Array(2).Enabled = False
-            MainForm.MainForm_TextBoxListTab7(0).BackColor = ColorTranslator.FromOle(&H80000005)
+            MainForm.MainForm_TextBoxListTab7(0).BackColor = SystemColors.Window
             ' The address boxes are locked regardless of the stored DHCP setting.
             PrinterSelect_DHCPv4_Click(0)
             MainForm.Tab7_Lbl3Array(5).Enabled = True
@@ -134,13 +134,13 @@ Module PrinterSelect
             MainForm.Tab7_Lbl3Array(0).Enabled = True
             MainForm.Tab7_Lbl3Array(1).Enabled = True
             MainForm.Tab7_Lbl3Array(2).Enabled = True
-            MainForm.MainForm_TextBoxListTab7(0).BackColor = ColorTranslator.FromOle(&H80000005)
+            MainForm.MainForm_TextBoxListTab7(0).BackColor = SystemColors.Window
             ' The address boxes follow the stored DHCP setting.
             PrinterSelect_DHCPv4_Click(gtInfo.iDHCP)
             MainForm.Tab7_Lbl3Array(5).Enabled = False
             MainForm.Tab7_Lbl3Array(6).Enabled = False
             MainForm.Combo7_2.Enabled = True
-            MainForm.Combo7_2.BackColor = ColorTranslator.FromOle(&H80000005)
+            MainForm.Combo7_2.BackColor = SystemColors.Window
             MainForm.MainForm_RadioButtonListTab7_3(0).Enabled = True '               IPSec - Off
             MainForm.MainForm_RadioButtonListTab7_3(1).Enabled = True '               IPSec - On
             MainForm.MainForm_RadioButtonListTab7_4(0).Enabled = True '               IPSec type - AH
@@ -767,7 +767,7 @@ Module PrinterSelect
     Sub PrinterSelect_DHCPv4_Click(ByVal Index As Integer) '       DHCP Option
 
         ' Any nonzero Index enables the boxes. RGB(192, 255, 255) shades disabled boxes, and
-        ' &H80000005 is the system window background color.
+        ' enabled ones take the system window background color.
         If Index = 0 Then                                          'off
             MainForm.MainForm_TextBoxListTab7(1).Enabled = False
             MainForm.MainForm_TextBoxListTab7(2).Enabled = False
@@ -781,9 +781,9 @@ Module PrinterSelect
             MainForm.MainForm_TextBoxListTab7(2).Enabled = True
             MainForm.MainForm_TextBoxListTab7(3).Enabled = True
 
-            MainForm.MainForm_TextBoxListTab7(1).BackColor = ColorTranslator.FromOle(&H80000005)
-            MainForm.MainForm_TextBoxListTab7(2).BackColor = ColorTranslator.FromOle(&H80000005)
-            MainForm.MainForm_TextBoxListTab7(3).BackColor = ColorTranslator.FromOle(&H80000005)
+            MainForm.MainForm_TextBoxListTab7(1).BackColor = SystemColors.Window
+            MainForm.MainForm_TextBoxListTab7(2).BackColor = SystemColors.Window
+            MainForm.MainForm_TextBoxListTab7(3).BackColor = SystemColors.Window
         End If
 
     End Sub

@@ -27,8 +27,8 @@ Module SecurityLock_Set
 			MainForm.MainForm_RadioButtonListTab9(1).Checked = False
 			MainForm.MainForm_RadioButtonListTab9(2).Checked = False
 			MainForm.MainForm_RadioButtonListTab9(3).Checked = False
-			' &HFFFF80 marks a disabled password box; enabled boxes use the OLE system colour
-			' &H80000005.
+			' &HFFFF80 marks a disabled password box; enabled boxes use the system window
+			' colour.
 			MainForm.MainForm_TextBoxListTab9_2(0).BackColor = System.Drawing.ColorTranslator.FromOle(&HFFFF80)
 			MainForm.MainForm_TextBoxListTab9_2(0).Enabled = False
 			MainForm.MainForm_TextBoxListTab9_2(0).Text = ""
@@ -78,7 +78,7 @@ Module SecurityLock_Set
 				MainForm.MainForm_RadioButtonListTab9(1).Checked = True
 				MainForm.MainForm_RadioButtonListTab9(2).Checked = False
 				MainForm.MainForm_RadioButtonListTab9(3).Checked = False
-				MainForm.MainForm_TextBoxListTab9_2(0).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+				MainForm.MainForm_TextBoxListTab9_2(0).BackColor = System.Drawing.SystemColors.Window
 				MainForm.MainForm_TextBoxListTab9_2(0).Enabled = True
 				MainForm.MainForm_TextBoxListTab9_2(0).Text = ""
 				MainForm.MainForm_TextBoxListTab9_2(1).BackColor = System.Drawing.ColorTranslator.FromOle(&HFFFF80)
@@ -172,14 +172,14 @@ Module SecurityLock_Set
 			MainForm.MainForm_TextBoxListTab9_2(1).Text = ""
 
 		ElseIf MainForm.MainForm_RadioButtonListTab9(2).Checked Then 			'Change
-			MainForm.MainForm_TextBoxListTab9_2(0).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+			MainForm.MainForm_TextBoxListTab9_2(0).BackColor = System.Drawing.SystemColors.Window
 			MainForm.MainForm_TextBoxListTab9_2(0).Enabled = True
 			MainForm.MainForm_TextBoxListTab9_2(0).Text = ""
-			MainForm.MainForm_TextBoxListTab9_2(1).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+			MainForm.MainForm_TextBoxListTab9_2(1).BackColor = System.Drawing.SystemColors.Window
 			MainForm.MainForm_TextBoxListTab9_2(1).Enabled = True
 			MainForm.MainForm_TextBoxListTab9_2(1).Text = ""
 		Else																	'Enter/Lock
-			MainForm.MainForm_TextBoxListTab9_2(0).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+			MainForm.MainForm_TextBoxListTab9_2(0).BackColor = System.Drawing.SystemColors.Window
 			MainForm.MainForm_TextBoxListTab9_2(0).Enabled = True
 			MainForm.MainForm_TextBoxListTab9_2(0).Text = ""
 			MainForm.MainForm_TextBoxListTab9_2(1).BackColor = System.Drawing.ColorTranslator.FromOle(&HFFFF80)
