@@ -12,6 +12,7 @@ Friend Module Harness
     ''' The answers, in order, for the next message boxes; a box with no answer left gets OK.
     ''' </summary>
     Public Sub Answer(ParamArray tAnswers() As DialogResult)
+        ' The timer stays on, so that a box asked without answers given still gets OK.
         Messages.Clear()
         jAnswers.Clear()
         For Each tAnswer In tAnswers
@@ -64,5 +65,50 @@ Friend Module Printers
         Else
             Common.StringToIPv4(Define.gcIPAddr, sWhere, 255)
         End If
+    End Sub
+End Module
+
+''' <summary>
+''' The program, started once for all tests as its start does it: the default MainForm instance
+''' shown, so that its Load runs Main.MainForm_Load_Sub. Timer1 is stopped: the tests poll.
+''' </summary>
+Friend Module Program
+    Public Function Form() As MainForm
+        If Not StatusMonitor.My.MyProject.Forms.MainForm.Visible Then
+            Harness.Answer()
+            StatusMonitor.My.MyProject.Forms.MainForm.Show()
+        End If
+        StatusMonitor.My.MyProject.Forms.MainForm.Timer1.Enabled = False
+        Return StatusMonitor.My.MyProject.Forms.MainForm
+    End Function
+
+    ''' <summary>
+    ''' Main.MainTimer1 polls the printer on every tenth tick: ten ticks make one poll.
+    ''' </summary>
+    Public Sub Poll()
+        For i As Integer = 1 To 10
+            Main.MainTimer1()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The printers set up anew, then scanned and read as the Refresh button does.
+    ''' </summary>
+    Public Function Restart(ParamArray sLines() As String) As MainForm
+        Printers.SetUp(sLines)
+        Dim tForm As MainForm = Form()
+        Main.Printer_Scan()
+        Define.giSnsRetry = 1
+        Common.GetPrinterInquiry()
+        Common.GetPrinterStatus(Define.giResult, Define.giStatus)
+        Common.GetPrinterInfomation()
+        Return tForm
+    End Function
+
+    ''' <summary>
+    ''' A click on a control that has no PerformClick (a label).
+    ''' </summary>
+    Public Sub Click(ByVal tControl As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tControl, {EventArgs.Empty})
     End Sub
 End Module
