@@ -2,6 +2,19 @@
 ''' Module Common's profile and IP address text (jobs 1, 6, 13, 15 and 17 rest on them).
 ''' </summary>
 Public Class ProfileAndAddressTests
+    Implements IDisposable
+
+    Private ReadOnly jsIniFileName As String = Define.gsIniFileName
+
+    ''' <summary>
+    ''' The program's own profile, IP type and tables come back for the other tests.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Define.gsIniFileName = jsIniFileName
+        Define.giScanIPv6 = 0
+        Array.Clear(Define.giUserTab, 0, Define.giUserTab.Length)
+        Array.Clear(Define.gcDirectIP, 0, Define.gcDirectIP.Length)
+    End Sub
 
     <Fact>
     Public Sub ProfileWrittenByTheProgramIsReadBack()
