@@ -340,6 +340,7 @@ Module Common
     Public Function GetScanPrinter() As Integer
         Dim iSlot, iScsi, iRet, iErr, iLen As Integer
         Dim bLibrary As Boolean = False
+        Dim bNetLibrary As Boolean = False
         Dim bFound(MAX_DIRECT_IP) As Boolean
         giScanRunning = 1
         giPrtMax = 0
@@ -354,7 +355,7 @@ Module Common
                 U_GetPrinterListSize(gpPrinterList, iLen)
                 U_GetPrinterListData(gpPrinterList, gtPrinterList, iLen)
                 U_FreePrinterList(gpPrinterList)
-                bLibrary = True
+                bNetLibrary = True
             Catch ex As Exception
                 gtPrinterList.iInfoCount = 0
             End Try
@@ -380,14 +381,14 @@ Module Common
             Catch ex As Exception
             End Try
         End If
-        If Not bLibrary Then
+        If Not bLibrary And Not bNetLibrary Then
             giScanRunning = 0
             Return -1
         End If
         For i As Integer = 0 To gtPrinterList.iInfoCount - 1
             AddNetPrinter(gtPrinterList.tInfo(i), LIST_NET)
         Next
-        If gbNETdll Then
+        If bNetLibrary Then
             Dim cAddr(COMM_IPV6 - 1) As Byte
             For i As Integer = 0 To MAX_DIRECT_IP
                 If gcDirectIP(i, COMM_IPV6) = iAddrLen Then
@@ -413,7 +414,7 @@ Module Common
             iDev = 1
         End If
         ' Then the stored direct-IP addresses of this address family, and the delete entry.
-        If gbNETdll Then
+        If bNetLibrary Then
             MainForm.Combo7_1.Items.Add(STR_SEL_BAR)
             giDeviceList(iDev) = LIST_BAR1
             iDev = iDev + 1
