@@ -20,5 +20,10 @@ test: build
 	cp $(addprefix $(OUT)/,$(DLLS)) $(TESTOUT)/
 	cd $(TESTOUT) && MONO_IOMAP=all xvfb-run -a -s "-screen 0 1024x768x24" mono $(XUNIT) StatusMonitor.Tests.dll -parallel none -noshadow
 
-run: build
-	cd $(OUT) && MONO_IOMAP=all mono StatusMonitor.exe $(ARGS)
+# The runtime is copied beside the exe as StatusMonitor: Mono names other processes after their
+# binary, so Main.vb's already-running check finds another copy only under that name.
+$(OUT)/StatusMonitor:
+	cp $(realpath $(shell command -v mono)) $@
+
+run: build $(OUT)/StatusMonitor
+	cd $(OUT) && MONO_IOMAP=all ./StatusMonitor StatusMonitor.exe $(ARGS)
