@@ -623,9 +623,15 @@ Module Common
         Return CXCMD_WriteBuffer(giSlot, giScsi, 0, iId, cData, 0, iLength)
     End Function
 
+    ''' <summary>
+    ''' Switches IPSec on with the key that iMode names (1 preshared key, 2 printer certificate) as
+    ''' iIPSecType, or off (0): iIPSecMode is 1 or 0, as the Printer Select tab writes it.
+    ''' </summary>
     Public Function SetIPSecMode(ByVal iMode As Integer) As Integer
         Dim cBuf(ITEM_BUFSIZE - 1) As Byte
-        AddItem(cBuf, 0, Array.IndexOf(jsInfoItem, "iIPSecMode"), BitConverter.GetBytes(iMode))
+        Dim iPos As Integer = 0
+        AddItem(cBuf, iPos, Array.IndexOf(jsInfoItem, "iIPSecMode"), BitConverter.GetBytes(Math.Sign(iMode)))
+        AddItem(cBuf, iPos, Array.IndexOf(jsInfoItem, "iIPSecType"), BitConverter.GetBytes(iMode))
         Return SendItems(cBuf)
     End Function
 

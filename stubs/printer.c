@@ -99,7 +99,7 @@ static const ITEMDEF info_items[INFO_COUNT] = {
     {"iLCDFont", K_INT, C_RW, 0, 255, -1, -1, "0"},
     {"iCleanIcon", K_INT, C_RO, 0, 0, -1, -1, "5"},
     {"cMACAddr", K_MAC, C_RO, 0, 0, -1, -1, NULL},
-    {"iIPSecMode", K_INT, C_RW, 0, 2, -1, -1, "0"},
+    {"iIPSecMode", K_INT, C_RW, 0, 1, -1, -1, "0"},
     {"iIPSecType", K_INT, C_RW, 0, 2, -1, -1, "0"},
     {"cClock", K_CLOCK, C_RW, 0, 0, -1, -1, NULL},
 };
@@ -460,14 +460,19 @@ static int int_allowed(const ITEMDEF *d, int n)
     return (n >= d->lo && n <= d->hi) || n == d->alt1 || n == d->alt2;
 }
 
-/* IPSec mode 1 needs the preshared key (128), mode 2 the public/private key and password */
-static int ipsec_ready(const PRINTER *p, int mode)
+/* IPSec on (mode 1) needs its type's key: type 1 the preshared key (128), type 2 the
+   public/private key and password */
+static int ipsec_ready(const PRINTER *p, const VALUE *v)
 {
-    if (mode == 1)
+    int type = get_le32(v[I_IPSECTYPE].data);
+
+    if (!get_le32(v[I_IPSECMODE].data))
+        return 1;
+    if (type == 1)
         return p->ipseclen[0] > 0;
-    if (mode == 2)
+    if (type == 2)
         return p->ipseclen[1] > 0 && p->ipseclen[2] > 0 && p->ipseclen[3] > 0;
-    return 1;
+    return 0;
 }
 
 /* Write an INFO TLV (ModeSelect, setting value): all or nothing */
@@ -496,12 +501,12 @@ CORE int prt_write_items(PRINTER *p, const unsigned char *buf)
             n = get_le32(buf + pos + 2);
             if (!int_allowed(&info_items[id], n))
                 return RC_CMD_INCORRECT;
-            if (id == I_IPSECMODE && !ipsec_ready(p, n))
-                return RC_CMD_INCORRECT;
         }
         memcpy(v[id].data, buf + pos + 2, len);
         v[id].len = len;
     }
+    if (!ipsec_ready(p, v))
+        return RC_CMD_INCORRECT;
     memcpy(p->info, v, sizeof v);
     return RC_OK;
 }

@@ -108,6 +108,7 @@ Public Class NetworkTabTests
     <Fact>
     Public Sub IPSecDialogSendsKeyCertificatesAndPassword()
         Dim tForm As MainForm = Program.Restart()
+        tForm.SSTab1.SelectedIndex = 7
         Dim tDialog As New IPSecForm
         tDialog.Show()
         tDialog.Combo1.SelectedIndex = 0
@@ -116,6 +117,7 @@ Public Class NetworkTabTests
         tDialog.Command2.PerformClick()
         Assert.Equal("The IPSec settings have been successfully configured.", Harness.Messages(0))
         Assert.Equal("1", Printers.Value("usb0.iIPSecMode"))
+        Assert.Equal("1", Printers.Value("usb0.iIPSecType"))
         Assert.Equal(1, Define.gtInfo.iIPSecMode)
 
         tDialog.Combo1.SelectedIndex = 1
@@ -130,7 +132,8 @@ Public Class NetworkTabTests
         Harness.Answer()
         tDialog.Command2.PerformClick()
         Assert.Equal("The IPSec settings have been successfully configured.", Harness.Messages(0))
-        Assert.Equal("2", Printers.Value("usb0.iIPSecMode"))
+        Assert.Equal("1", Printers.Value("usb0.iIPSecMode"))
+        Assert.Equal("2", Printers.Value("usb0.iIPSecType"))
         Assert.NotNull(Printers.Value("usb0.ipsec130"))
         Assert.Equal("736563726574", Left(Printers.Value("usb0.ipsec131"), 12))
 
@@ -147,6 +150,19 @@ Public Class NetworkTabTests
         Assert.Equal("File is not found.", Harness.Messages(0))
         tDialog.Command3.PerformClick()
         Assert.True(tForm.MainForm_RadioButtonListTab7_3(1).Checked)
+        Assert.True(tForm.MainForm_RadioButtonListTab7_4(1).Checked)
+
+        ' An Update of the tab keeps IPSec on with the certificate.
+        Harness.Answer(DialogResult.OK)
+        tForm._Cmd7_0.PerformClick()
+        Assert.Equal("1", Printers.Value("usb0.iIPSecMode"))
+        Assert.Equal("2", Printers.Value("usb0.iIPSecType"))
+
+        tForm.MainForm_RadioButtonListTab7_3(0).Checked = True
+        Harness.Answer(DialogResult.OK)
+        tForm._Cmd7_0.PerformClick()
+        Assert.Equal("0", Printers.Value("usb0.iIPSecMode"))
+        Assert.Equal("0", Printers.Value("usb0.iIPSecType"))
     End Sub
 
     <Fact>
