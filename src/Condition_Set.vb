@@ -232,7 +232,8 @@ Module Condition_Set
 	
 	''' <summary>
 	''' Copies every control into gtInfo and sends it with PutPrinterStatus. Numeric values come
-	''' from the label text, not the scroll bars, so each label must track its bar.
+	''' from the label text, not the scroll bars, so each label must track its bar. The retry
+	''' count and antenna offset are copied only where the printer has that option.
 	''' </summary>
 	Public Sub Tab1_Cmd1_Click()
 		Dim sErr As String
@@ -267,7 +268,7 @@ Module Condition_Set
 				gtInfo.iBackCooling = 0
 			End If
 		End If
-		gtInfo.iMGRetry = Val(MainForm.Tab1_Lbl3Array(4).Text)
+		If gtInq.iOptMG <> 0 Then gtInfo.iMGRetry = Val(MainForm.Tab1_Lbl3Array(4).Text)
 		If MainForm.MainForm_RadioButtonListTab1_2(0).Checked = True Then
 			gtInfo.iISOMode = 0
 		Else
@@ -296,7 +297,7 @@ Module Condition_Set
 		End If
 		
 		gtInfo.iLEjectSpeed = Val(MainForm._Label1_3_6.Text) + 8
-		gtInfo.iOftAntenna = 50 - Val(MainForm._Label1_3_5.Text)
+		If gtInq.iOptICAntena <> 0 Then gtInfo.iOftAntenna = 50 - Val(MainForm._Label1_3_5.Text)
 		
 		' A nonzero return is an error code. GetErrorMsg turns it into the text that is shown to
 		' the user.

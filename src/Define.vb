@@ -338,8 +338,9 @@ Module Define
 
         End Sub
 
-        Public Sub Copy(ByVal tDst As typINFORMATION, ByVal tSrc As typINFORMATION)
+        Public Sub Copy(ByRef tDst As typINFORMATION, ByVal tSrc As typINFORMATION)
             tDst = tSrc
+            tDst.Initialize()
             Dim ii As Integer
 
             For ii = 0 To 3

@@ -67,10 +67,12 @@ Friend Class IPSecForm
 	
 	
 	Private Sub Command3_Click(ByVal Sender As System.Object, ByVal Events As System.EventArgs) Handles Command3.Click
-        ' IPsec_Finish runs before the form closes.
-        IPsec_Finish()
-
         Me.Close()
+    End Sub
+
+	Private Sub IPsecForm_FormClosed(ByVal Sender As Object, ByVal Events As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        ' IPsec_Finish runs however the form closes, by the third button or the title bar.
+        IPsec_Finish()
     End Sub
 	
 End Class

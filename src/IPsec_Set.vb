@@ -78,6 +78,7 @@ Module IPsec_Set
             Case 2
                 ofdlg.Filter = "CA Certificate|*.cer"
             Case Else
+                ofdlg.Dispose()
                 Return False
         End Select
         ofdlg.FilterIndex = 0
@@ -89,6 +90,7 @@ Module IPsec_Set
             sFilename = ""
             ret = False
         End If
+        ofdlg.Dispose()
         Return ret
 
     End Function

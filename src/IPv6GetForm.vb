@@ -55,9 +55,8 @@ Friend Class IPv6GetForm
     '   buttom event
     '===============================================================
     Private Sub Cmd1_Click(ByVal Sender As System.Object, ByVal Events As System.EventArgs)
-        ' This check runs before the button is identified, so with no printer found even Close
-        ' only shows the warning.
-        If giPrtMax = 0 Then
+        ' With no printer found, every button but Close only shows the warning.
+        If giPrtMax = 0 And Sender IsNot _Cmd1_2 Then
             MsgBox("Printer is not found.", MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
             Exit Sub
         End If

@@ -56,9 +56,8 @@ Friend Class IPv6SetForm
         Dim btnCnt As Integer
         Dim Resp As Integer
 
-        ' This check precedes the button lookup, so with giPrtMax at 0 even Close only shows the
-        ' message.
-        If giPrtMax = 0 Then
+        ' With giPrtMax at 0, every button but Close only shows the message.
+        If giPrtMax = 0 And Sender IsNot _Cmd1_2 Then
             MsgBox("Printer is not found.", vbExclamation, "XID8600i Status Monitor")
             Exit Sub
         End If

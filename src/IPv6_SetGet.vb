@@ -194,6 +194,7 @@ Module IPv6_SetGet
         Dim ret As Integer                  '結果値
         Dim stRetMsg As String             '返信メッセージ
         Dim sDataStr As String
+        Dim dPrefixLen As Double
 
         stRetMsg = ""
 
@@ -217,16 +218,16 @@ Module IPv6_SetGet
         End If
 
         'Subnet Prefix Length
-        ret = Val(IPv6Set_TxtLists(2).Text)
-        ' Val stops at the first character that is not numeric, and the result is converted to
-        ' Integer. "64" gives 64, "64abc" gives 64, and both "" and "abc" give 0, which is in
-        ' range and accepted. "200" is rejected.
-        If ret < 0 Or 128 < ret Then
+        dPrefixLen = Val(IPv6Set_TxtLists(2).Text)
+        ' Val stops at the first character that is not numeric, and the result is checked before
+        ' it is converted to Integer. "64" gives 64, "64abc" gives 64, and both "" and "abc" give
+        ' 0, which is in range and accepted. "200" is rejected.
+        If dPrefixLen < 0 Or 128 < dPrefixLen Then
             MsgBox("Invalid input paramter. Please confirm input paramter." & Chr(13) & "Details:<Subnet Prefix Length>", MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "XID8600i Status Monitor")
             Exit Sub
         End If
         ' The prefix is stored only after the range check passes.
-        gtInfo.iIPv6PrefixLen = ret
+        gtInfo.iIPv6PrefixLen = dPrefixLen
 
         ' PutPrinterStatus returns nonzero on failure. GetErrorMsg turns that code into the
         ' message shown.

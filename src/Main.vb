@@ -513,8 +513,11 @@ Module Main
         Dim iScan As Integer
         iScan = GetScanPrinter()
         If (iScan = -1) Then
-            MsgBox("CX Port Manager is not found. Status Monitor ends.", vbOKOnly + vbExclamation, "XID8600i Status Monitor")
+            ' No poll may ask again while the box is open, and the stop flag is set before it, so
+            ' the form's activation when the box closes ends the program.
+            MainForm.Timer1.Enabled = False
             jbEmgStop = True
+            MsgBox("CX Port Manager is not found. Status Monitor ends.", vbOKOnly + vbExclamation, "XID8600i Status Monitor")
             ' Timer2 clears gbCmdWait and then turns itself off. Starting it here clears the flag
             ' about 10 ms later.
             MainForm.Timer2.Interval = 10

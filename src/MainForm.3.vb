@@ -269,9 +269,9 @@ Partial Friend Class MainForm
 		nIndex = MainForm_CombListTab0(i).SelectedIndex
 		
 		If i = 1 Then
-			MainForm_CombListTab0(1).SelectedIndex = nIndex
-		Else
 			MainForm_CombListTab0(0).SelectedIndex = nIndex
+		Else
+			MainForm_CombListTab0(1).SelectedIndex = nIndex
 		End If
 		
 		

@@ -588,6 +588,7 @@ Partial Friend Class MainForm
             MsgBox("Printer is not found.", _
                     vbOKOnly Or vbExclamation, _
                     "XID8600i Status Monitor")
+            Exit Sub
         End If
 
         ' giPrinterSelectIF 0 opens the settings form (IPv6SetForm). Any other value opens

@@ -105,6 +105,7 @@ Module Media_Detail
             ' When iFirmID1 is 1, the film type comes from the film tag shown below, so the film
             ' combo is read-only.
             If gtInq.iFirmID1 = 1 Then
+                MainForm._Frame4_9.Enabled = True
                 MainForm.Tab4_CmbArray(1).Enabled = False
             Else
                 MainForm._Frame4_9.Enabled = False
@@ -129,6 +130,8 @@ Module Media_Detail
                 Select Case gtInfo.iTagFilmCode
                     Case 0
                         MainForm._Label4_1_0.Text = "Standard(1000)"
+                    Case 2
+                        MainForm._Label4_1_0.Text = "Standard(750)"
 
                     Case 252
                         MainForm._Label4_1_0.Text = "(252:Invalid TAG Data)"

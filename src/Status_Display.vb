@@ -515,11 +515,13 @@ Module Status_Display
             Dim cRectColor As Color = System.Drawing.ColorTranslator.FromOle(jiRectColor(Index))
             Dim objRectBrush As New System.Drawing.SolidBrush(cRectColor)
             Events.Graphics.FillRectangle(objRectBrush, 0, 0, jiRectPos(Index), jiRectHeight(Index))
+            objRectBrush.Dispose()
         Else
             ' With no bar, the rectangle starts at x = -1 and spans the full width, so the whole
             ' box is covered in the window colour.
             Events.Graphics.FillRectangle(objBackBrush, jiRectPos(Index), 0, jiRectWidth(Index), jiRectHeight(Index))
         End If
+        objBackBrush.Dispose()
 
     End Sub
 

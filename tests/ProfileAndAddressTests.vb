@@ -110,6 +110,18 @@ Public Class ProfileAndAddressTests
     End Sub
 
     <Fact>
+    Public Sub InformationCopyHasItsOwnArrays()
+        Dim tSrc, tDst As Define.typINFORMATION
+        tSrc.Initialize()
+        tSrc.iMGRetry = 2
+        tSrc.cIPv4Addr(0) = 192
+        tSrc.Copy(tDst, tSrc)
+        tSrc.cIPv4Addr(0) = 10
+        Assert.Equal(2, tDst.iMGRetry)
+        Assert.Equal(CByte(192), tDst.cIPv4Addr(0))
+    End Sub
+
+    <Fact>
     Public Sub AddressTextRoundTrips()
         Dim cAddr() As Byte = {192, 168, 0, 10}
         Dim sText As String = ""

@@ -6,7 +6,7 @@ Public Class SettingTabTests
 
     <Fact>
     Public Sub SettingTabShowsAndApplies()
-        Dim tForm As MainForm = Program.Restart()
+        Dim tForm As MainForm = Program.Restart("usb0.iOptMG=0", "usb0.iMGRetry=2", "usb0.iOftAntenna=48")
         tForm.SSTab1.SelectedIndex = 1
         Assert.Equal("15min", tForm.Combo1_1.Text)
         Assert.True(tForm._Opt1_10_0.Checked)
@@ -16,6 +16,9 @@ Public Class SettingTabTests
         tForm._Cmd1_0.PerformClick()
         Assert.Equal("1", Printers.Value("usb0.iPrtQuality"))
         Assert.Equal("8", Printers.Value("usb0.iPowerSaveMode"))
+        ' Options the printer lacks keep their values.
+        Assert.Equal("2", Printers.Value("usb0.iMGRetry"))
+        Assert.Equal("48", Printers.Value("usb0.iOftAntenna"))
         tForm.SSTab1.SelectedIndex = 0
     End Sub
 

@@ -34,6 +34,17 @@ Public Class StatusTabTests
         Assert.Equal("Printer is not found", tForm.Label0_1.Text)
         Assert.Equal(0, Define.giPrtMax)
 
+        ' The port manager gone: one box, and no poll after it.
+        Define.gbUSBdll = False
+        Define.gbNETdll = False
+        tForm.Timer1.Enabled = True
+        Harness.Answer()
+        Program.Poll()
+        Assert.Equal({"CX Port Manager is not found. Status Monitor ends."}, Harness.Messages)
+        Assert.False(tForm.Timer1.Enabled)
+        Define.gbUSBdll = True
+        Define.gbNETdll = True
+
         Printers.SetUp()
         Program.Poll()
         Assert.Equal("Ready", tForm.Label0_1.Text)

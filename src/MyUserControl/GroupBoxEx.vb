@@ -44,9 +44,13 @@ Namespace MyUserControl
             textRect.Width = fontSize.Width
             textRect.Height = fontSize.Height
             'Fill the background behind the text
-            e.Graphics.FillRectangle(New SolidBrush(Me.BackColor), textRect)
+            Using backBrush As New SolidBrush(Me.BackColor)
+                e.Graphics.FillRectangle(backBrush, textRect)
+            End Using
             'Draw the text
-            e.Graphics.DrawString(Me.Text, Me.Font, New SolidBrush(Me.ForeColor), textRect)
+            Using textBrush As New SolidBrush(Me.ForeColor)
+                e.Graphics.DrawString(Me.Text, Me.Font, textBrush, textRect)
+            End Using
         End Sub
     End Class
 End Namespace
