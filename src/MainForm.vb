@@ -1,964 +1,318 @@
 Option Strict Off
 Option Explicit On
+
 Imports VB = Microsoft.VisualBasic
-Partial Class MainForm
+Imports System.ComponentModel
+Partial Friend Class MainForm
 	Inherits System.Windows.Forms.Form
+
 #Region "Windows Form Designer generated code "
-	<System.Diagnostics.DebuggerStepThrough()> _
-	Private Sub InitializeComponentPart2()
-		Me._Frame0_5.Controls.Add(_Pic0_3)
-		Me._Frame0_5.Controls.Add(_Label0_5_1)
-		Me._Frame0_5.Controls.Add(_Label0_5_0)
-		Me._Frame0_5.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame0_5.Location = New System.Drawing.Point(238, 231)
-		Me._Frame0_5.Name = "_Frame0_5"
-		Me._Frame0_5.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Frame0_5.Size = New System.Drawing.Size(295, 61)
-		Me._Frame0_5.TabIndex = 2
-		Me._Frame0_5.TabStop = False
-		Me._Frame0_5.Text = "Ink"
-		Me.Tab0_GrpArray(5) = _Frame0_5
-		Me._Pic0_3.BackColor = System.Drawing.SystemColors.Control
-		Me._Pic0_3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-		Me._Pic0_3.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Pic0_3.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-		Me._Pic0_3.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Pic0_3.Location = New System.Drawing.Point(8, 26)
-		Me._Pic0_3.Name = "_Pic0_3"
-		Me._Pic0_3.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Pic0_3.Size = New System.Drawing.Size(158, 20)
-		Me._Pic0_3.TabIndex = 37
-		Me._Pic0_3.TabStop = False
-		Me.MainForm_PictureBoxListTab0(3) = _Pic0_3
-		Me._Label0_5_1.BackColor = System.Drawing.Color.FromARGB(192, 255, 255)
-		Me._Label0_5_1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-		Me._Label0_5_1.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label0_5_1.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me._Label0_5_1.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label0_5_1.Location = New System.Drawing.Point(216, 33)
-		Me._Label0_5_1.Name = "_Label0_5_1"
-		Me._Label0_5_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label0_5_1.Size = New System.Drawing.Size(54, 18)
-		Me._Label0_5_1.TabIndex = 1
-		Me._Label0_5_1.Text = "12345"
-		Me._Label0_5_1.TextAlign = System.Drawing.ContentAlignment.TopRight
-		Me.Tab0_Lbl5Array(1) = _Label0_5_1
-		Me._Label0_5_0.BackColor = System.Drawing.SystemColors.Control
-		Me._Label0_5_0.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label0_5_0.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label0_5_0.Location = New System.Drawing.Point(173, 12)
-		Me._Label0_5_0.Name = "_Label0_5_0"
-		Me._Label0_5_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label0_5_0.Size = New System.Drawing.Size(113, 24)
-		Me._Label0_5_0.TabIndex = 0
-		Me._Label0_5_0.Text = "Number of Ink Sets"
-		Me.Tab0_Lbl5Array(0) = _Label0_5_0
-		Me._Frame0_1.BackColor = System.Drawing.SystemColors.Control
-		Me._Frame0_1.Controls.Add(_Frame0_2)
-		Me._Frame0_1.Controls.Add(_Frame0_3)
-		Me._Frame0_1.Controls.Add(_Frame0_4)
-		Me._Frame0_1.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame0_1.Location = New System.Drawing.Point(8, 231)
-		Me._Frame0_1.Name = "_Frame0_1"
-		Me._Frame0_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Frame0_1.Size = New System.Drawing.Size(223, 192)
-		Me._Frame0_1.TabIndex = 1
-		Me._Frame0_1.TabStop = False
-		Me._Frame0_1.Text = "Media Status"
-		Me.Tab0_GrpArray(1) = _Frame0_1
-		Me._Frame0_2.BackColor = System.Drawing.SystemColors.Control
-		Me._Frame0_2.Controls.Add(Label0_2)
-		Me._Frame0_2.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame0_2.Location = New System.Drawing.Point(8, 18)
-		Me._Frame0_2.Name = "_Frame0_2"
-		Me._Frame0_2.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Frame0_2.Size = New System.Drawing.Size(207, 43)
-		Me._Frame0_2.TabIndex = 0
-		Me._Frame0_2.TabStop = False
-		Me._Frame0_2.Text = "Card Quantity"
-		Me.Tab0_GrpArray(2) = _Frame0_2
-		Me.Label0_2.BackColor = System.Drawing.Color.FromARGB(192, 255, 255)
-		Me.Label0_2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-		Me.Label0_2.Cursor = System.Windows.Forms.Cursors.Default
-		Me.Label0_2.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.Label0_2.ForeColor = System.Drawing.SystemColors.ControlText
-		Me.Label0_2.Location = New System.Drawing.Point(17, 18)
-		Me.Label0_2.Name = "Label0_2"
-		Me.Label0_2.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.Label0_2.Size = New System.Drawing.Size(177, 17)
-		Me.Label0_2.TabIndex = 0
-		Me.Label0_2.Text = "100"
-		Me.Label0_2.TextAlign = System.Drawing.ContentAlignment.TopCenter
-		Me._Frame0_3.BackColor = System.Drawing.SystemColors.Control
-		Me._Frame0_3.Controls.Add(_Pic0_1)
-		Me._Frame0_3.Controls.Add(_Label0_3_0)
-		Me._Frame0_3.Controls.Add(_Label0_3_2)
-		Me._Frame0_3.Controls.Add(_Label0_3_1)
-		Me._Frame0_3.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame0_3.Location = New System.Drawing.Point(8, 66)
-		Me._Frame0_3.Name = "_Frame0_3"
-		Me._Frame0_3.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Frame0_3.Size = New System.Drawing.Size(207, 56)
-		Me._Frame0_3.TabIndex = 1
-		Me._Frame0_3.TabStop = False
-		Me._Frame0_3.Text = "Ink Quantity"
-		Me.Tab0_GrpArray(3) = _Frame0_3
-		Me._Pic0_1.BackColor = System.Drawing.Color.White
-		Me._Pic0_1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-		Me._Pic0_1.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Pic0_1.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-		Me._Pic0_1.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Pic0_1.Location = New System.Drawing.Point(10, 30)
-		Me._Pic0_1.Name = "_Pic0_1"
-		Me._Pic0_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Pic0_1.Size = New System.Drawing.Size(131, 16)
-		Me._Pic0_1.TabIndex = 33
-		Me._Pic0_1.TabStop = False
-		Me.MainForm_PictureBoxListTab0(1) = _Pic0_1
-		Me._Label0_3_0.BackColor = System.Drawing.Color.FromARGB(192, 255, 255)
-		Me._Label0_3_0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-		Me._Label0_3_0.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label0_3_0.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me._Label0_3_0.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label0_3_0.Location = New System.Drawing.Point(152, 30)
-		Me._Label0_3_0.Name = "_Label0_3_0"
-		Me._Label0_3_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label0_3_0.Size = New System.Drawing.Size(32, 17)
-		Me._Label0_3_0.TabIndex = 1
-		Me._Label0_3_0.Text = "100"
-		Me._Label0_3_0.TextAlign = System.Drawing.ContentAlignment.TopRight
-		Me.Tab0_Lbl3Array(0) = _Label0_3_0
-		Me._Label0_3_2.BackColor = System.Drawing.SystemColors.Control
-		Me._Label0_3_2.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label0_3_2.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me._Label0_3_2.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label0_3_2.Location = New System.Drawing.Point(8, 14)
-		Me._Label0_3_2.Name = "_Label0_3_2"
-		Me._Label0_3_2.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label0_3_2.Size = New System.Drawing.Size(155, 21)
-		Me._Label0_3_2.TabIndex = 0
-		Me._Label0_3_2.Text = "0                 50              100"
-		Me.Tab0_Lbl3Array(2) = _Label0_3_2
-		Me._Label0_3_1.BackColor = System.Drawing.SystemColors.Control
-		Me._Label0_3_1.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label0_3_1.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-		Me._Label0_3_1.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label0_3_1.Location = New System.Drawing.Point(190, 30)
-		Me._Label0_3_1.Name = "_Label0_3_1"
-		Me._Label0_3_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label0_3_1.Size = New System.Drawing.Size(12, 21)
-		Me._Label0_3_1.TabIndex = 2
-		Me._Label0_3_1.Text = "%"
-		Me.Tab0_Lbl3Array(1) = _Label0_3_1
-		Me._Frame0_4.BackColor = System.Drawing.SystemColors.Control
-		Me._Frame0_4.Controls.Add(_Pic0_2)
-		Me._Frame0_4.Controls.Add(_Label0_4_0)
-		Me._Frame0_4.Controls.Add(_Label0_4_2)
-		Me._Frame0_4.Controls.Add(_Label0_4_1)
-		Me._Frame0_4.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame0_4.Location = New System.Drawing.Point(8, 127)
-		Me._Frame0_4.Name = "_Frame0_4"
-		Me._Frame0_4.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Frame0_4.Size = New System.Drawing.Size(207, 56)
-		Me._Frame0_4.TabIndex = 2
-		Me._Frame0_4.TabStop = False
-		Me._Frame0_4.Text = "Film Quantity"
-		Me.Tab0_GrpArray(4) = _Frame0_4
-		Me._Pic0_2.BackColor = System.Drawing.Color.White
-		Me._Pic0_2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-		Me._Pic0_2.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Pic0_2.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-		Me._Pic0_2.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Pic0_2.Location = New System.Drawing.Point(10, 30)
-		Me._Pic0_2.Name = "_Pic0_2"
-		Me._Pic0_2.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Pic0_2.Size = New System.Drawing.Size(131, 16)
-		Me._Pic0_2.TabIndex = 61
-		Me._Pic0_2.TabStop = False
-		Me.MainForm_PictureBoxListTab0(2) = _Pic0_2
-		Me._Label0_4_0.BackColor = System.Drawing.Color.FromARGB(192, 255, 255)
-		Me._Label0_4_0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-		Me._Label0_4_0.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label0_4_0.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me._Label0_4_0.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label0_4_0.Location = New System.Drawing.Point(152, 30)
-		Me._Label0_4_0.Name = "_Label0_4_0"
-		Me._Label0_4_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label0_4_0.Size = New System.Drawing.Size(32, 17)
-		Me._Label0_4_0.TabIndex = 1
-		Me._Label0_4_0.Text = "100"
-		Me._Label0_4_0.TextAlign = System.Drawing.ContentAlignment.TopRight
-		Me.Tab0_Lbl4Array(0) = _Label0_4_0
-		Me._Label0_4_2.BackColor = System.Drawing.SystemColors.Control
-		Me._Label0_4_2.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label0_4_2.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me._Label0_4_2.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label0_4_2.Location = New System.Drawing.Point(8, 14)
-		Me._Label0_4_2.Name = "_Label0_4_2"
-		Me._Label0_4_2.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label0_4_2.Size = New System.Drawing.Size(155, 21)
-		Me._Label0_4_2.TabIndex = 0
-		Me._Label0_4_2.Text = "0                 50              100"
-		Me.Tab0_Lbl4Array(2) = _Label0_4_2
-		Me._Label0_4_1.BackColor = System.Drawing.SystemColors.Control
-		Me._Label0_4_1.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label0_4_1.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-		Me._Label0_4_1.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label0_4_1.Location = New System.Drawing.Point(190, 30)
-		Me._Label0_4_1.Name = "_Label0_4_1"
-		Me._Label0_4_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label0_4_1.Size = New System.Drawing.Size(12, 21)
-		Me._Label0_4_1.TabIndex = 62
-		Me._Label0_4_1.Text = "%"
-		Me.Tab0_Lbl4Array(1) = _Label0_4_1
-		Me._SSTab1_TabPage1.Controls.Add(_Frame1_23)
-		Me._SSTab1_TabPage1.Controls.Add(_Frame1_17)
-		Me._SSTab1_TabPage1.Controls.Add(_Frame1_6)
-		Me._SSTab1_TabPage1.Controls.Add(_Frame1_0)
-		Me._SSTab1_TabPage1.Controls.Add(_Frame1_12)
-		Me._SSTab1_TabPage1.Location = New System.Drawing.Point(4, 40)
-		Me._SSTab1_TabPage1.Name = "_SSTab1_TabPage1"
-		Me._SSTab1_TabPage1.Size = New System.Drawing.Size(543, 518)
-		Me._SSTab1_TabPage1.TabIndex = 1
-		Me._SSTab1_TabPage1.Text = "Printer Setting"
-		Me._Frame1_23.BackColor = System.Drawing.SystemColors.Control
-		Me._Frame1_23.Controls.Add(_Frame1_25)
-		Me._Frame1_23.Controls.Add(_Frame1_24)
-		Me._Frame1_23.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame1_23.Location = New System.Drawing.Point(8, 264)
-		Me._Frame1_23.Name = "_Frame1_23"
-		Me._Frame1_23.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Frame1_23.Size = New System.Drawing.Size(259, 112)
-		Me._Frame1_23.TabIndex = 2
-		Me._Frame1_23.TabStop = False
-		Me._Frame1_23.Text = "Option"
-		Me._Frame1_25.BackColor = System.Drawing.SystemColors.Control
-		Me._Frame1_25.Controls.Add(_HScroll1_5)
-		Me._Frame1_25.Controls.Add(_Label1_3_5)
-		Me._Frame1_25.Controls.Add(_Label1_1_5)
-		Me._Frame1_25.Controls.Add(_Label1_2_5)
-		Me._Frame1_25.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame1_25.Location = New System.Drawing.Point(8, 62)
-		Me._Frame1_25.Name = "_Frame1_25"
-		Me._Frame1_25.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Frame1_25.Size = New System.Drawing.Size(243, 41)
-		Me._Frame1_25.TabIndex = 1
-		Me._Frame1_25.TabStop = False
-		Me._Frame1_25.Text = "Contactless IC Card Position"
-		Me._HScroll1_5.Cursor = System.Windows.Forms.Cursors.Default
-		Me._HScroll1_5.LargeChange = 1
-		Me._HScroll1_5.Location = New System.Drawing.Point(47, 18)
-		Me._HScroll1_5.Maximum = 2
-		Me._HScroll1_5.Minimum = -2
-		Me._HScroll1_5.Name = "_HScroll1_5"
-		Me._HScroll1_5.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._HScroll1_5.Size = New System.Drawing.Size(116, 15)
-		Me._HScroll1_5.TabIndex = 1
-		Me._HScroll1_5.TabStop = True
-		Me.Tab1_HScrollArray(5) = _HScroll1_5
-		Me._Label1_3_5.BackColor = System.Drawing.Color.FromARGB(192, 255, 255)
-		Me._Label1_3_5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-		Me._Label1_3_5.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label1_3_5.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me._Label1_3_5.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label1_3_5.Location = New System.Drawing.Point(201, 17)
-		Me._Label1_3_5.Name = "_Label1_3_5"
-		Me._Label1_3_5.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label1_3_5.Size = New System.Drawing.Size(32, 17)
-		Me._Label1_3_5.TabIndex = 3
-		Me._Label1_3_5.Text = "0"
-		Me._Label1_3_5.TextAlign = System.Drawing.ContentAlignment.TopRight
-		Me.Tab1_Lbl3Array(5) = _Label1_3_5
-		Me._Label1_1_5.BackColor = System.Drawing.SystemColors.Control
-		Me._Label1_1_5.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label1_1_5.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label1_1_5.Location = New System.Drawing.Point(13, 18)
-		Me._Label1_1_5.Name = "_Label1_1_5"
-		Me._Label1_1_5.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label1_1_5.Size = New System.Drawing.Size(30, 18)
-		Me._Label1_1_5.TabIndex = 0
-		Me._Label1_1_5.Text = "-2"
-		Me._Label1_1_5.TextAlign = System.Drawing.ContentAlignment.TopRight
-		Me._Label1_2_5.BackColor = System.Drawing.SystemColors.Control
-		Me._Label1_2_5.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label1_2_5.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label1_2_5.Location = New System.Drawing.Point(167, 18)
-		Me._Label1_2_5.Name = "_Label1_2_5"
-		Me._Label1_2_5.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label1_2_5.Size = New System.Drawing.Size(30, 18)
-		Me._Label1_2_5.TabIndex = 2
-		Me._Label1_2_5.Text = "+2"
-		Me._Frame1_24.BackColor = System.Drawing.SystemColors.Control
-		Me._Frame1_24.Controls.Add(_HScroll1_6)
-		Me._Frame1_24.Controls.Add(_Label1_3_6)
-		Me._Frame1_24.Controls.Add(_Label1_2_6)
-		Me._Frame1_24.Controls.Add(_Label1_1_6)
-		Me._Frame1_24.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame1_24.Location = New System.Drawing.Point(8, 18)
-		Me._Frame1_24.Name = "_Frame1_24"
-		Me._Frame1_24.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Frame1_24.Size = New System.Drawing.Size(243, 41)
-		Me._Frame1_24.TabIndex = 0
-		Me._Frame1_24.TabStop = False
-		Me._Frame1_24.Text = "Left side Eject Speed"
-		Me._HScroll1_6.Cursor = System.Windows.Forms.Cursors.Default
-		Me._HScroll1_6.LargeChange = 1
-		Me._HScroll1_6.Location = New System.Drawing.Point(48, 18)
-		Me._HScroll1_6.Maximum = 1
-		Me._HScroll1_6.Minimum = -1
-		Me._HScroll1_6.Name = "_HScroll1_6"
-		Me._HScroll1_6.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._HScroll1_6.Size = New System.Drawing.Size(116, 15)
-		Me._HScroll1_6.TabIndex = 1
-		Me._HScroll1_6.TabStop = True
-		Me._Label1_3_6.BackColor = System.Drawing.Color.FromARGB(192, 255, 255)
-		Me._Label1_3_6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-		Me._Label1_3_6.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label1_3_6.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me._Label1_3_6.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label1_3_6.Location = New System.Drawing.Point(202, 17)
-		Me._Label1_3_6.Name = "_Label1_3_6"
-		Me._Label1_3_6.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label1_3_6.Size = New System.Drawing.Size(32, 17)
-		Me._Label1_3_6.TabIndex = 3
-		Me._Label1_3_6.Text = "0"
-		Me._Label1_3_6.TextAlign = System.Drawing.ContentAlignment.TopRight
-		Me._Label1_2_6.BackColor = System.Drawing.SystemColors.Control
-		Me._Label1_2_6.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label1_2_6.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label1_2_6.Location = New System.Drawing.Point(168, 18)
-		Me._Label1_2_6.Name = "_Label1_2_6"
-		Me._Label1_2_6.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label1_2_6.Size = New System.Drawing.Size(46, 16)
-		Me._Label1_2_6.TabIndex = 2
-		Me._Label1_2_6.Text = "Fast"
-		Me._Label1_1_6.BackColor = System.Drawing.SystemColors.Control
-		Me._Label1_1_6.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label1_1_6.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label1_1_6.Location = New System.Drawing.Point(14, 18)
-		Me._Label1_1_6.Name = "_Label1_1_6"
-		Me._Label1_1_6.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label1_1_6.Size = New System.Drawing.Size(47, 16)
-		Me._Label1_1_6.TabIndex = 0
-		Me._Label1_1_6.Text = "Slow"
-		Me._Frame1_17.BackColor = System.Drawing.SystemColors.Control
-		Me._Frame1_17.Controls.Add(_Frame1_11)
-		Me._Frame1_17.Controls.Add(_Frame1_14)
-		Me._Frame1_17.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame1_17.Location = New System.Drawing.Point(8, 382)
-		Me._Frame1_17.Name = "_Frame1_17"
-		Me._Frame1_17.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Frame1_17.Size = New System.Drawing.Size(259, 120)
-		Me._Frame1_17.TabIndex = 4
-		Me._Frame1_17.TabStop = False
-		Me._Frame1_17.Text = "Power Control"
-		Me.Tab1_GrpArray(17) = _Frame1_17
-		Me._Frame1_11.BackColor = System.Drawing.SystemColors.Control
-		Me._Frame1_11.Controls.Add(Combo1_1)
-		Me._Frame1_11.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame1_11.Location = New System.Drawing.Point(8, 18)
-		Me._Frame1_11.Name = "_Frame1_11"
-		Me._Frame1_11.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Frame1_11.Size = New System.Drawing.Size(243, 48)
-		Me._Frame1_11.TabIndex = 0
-		Me._Frame1_11.TabStop = False
-		Me._Frame1_11.Text = "Power Saving Interval"
-		Me.Tab1_GrpArray(11) = _Frame1_11
-		Me.Combo1_1.BackColor = System.Drawing.SystemColors.Window
-		Me.Combo1_1.Cursor = System.Windows.Forms.Cursors.Default
-		Me.Combo1_1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-		Me.Combo1_1.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.Combo1_1.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.Combo1_1.Location = New System.Drawing.Point(8, 18)
-		Me.Combo1_1.Name = "Combo1_1"
-		Me.Combo1_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.Combo1_1.Size = New System.Drawing.Size(160, 29)
-		Me.Combo1_1.TabIndex = 0
-		Me._Frame1_14.BackColor = System.Drawing.SystemColors.Control
-		Me._Frame1_14.Controls.Add(_Opt1_5_0)
-		Me._Frame1_14.Controls.Add(_Opt1_5_1)
-		Me._Frame1_14.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame1_14.Location = New System.Drawing.Point(8, 71)
-		Me._Frame1_14.Name = "_Frame1_14"
-		Me._Frame1_14.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Frame1_14.Size = New System.Drawing.Size(243, 41)
-		Me._Frame1_14.TabIndex = 1
-		Me._Frame1_14.TabStop = False
-		Me._Frame1_14.Text = "HR Control"
-		Me.Tab1_GrpArray(14) = _Frame1_14
-		Me._Opt1_5_0.BackColor = System.Drawing.SystemColors.Control
-		Me._Opt1_5_0.Checked = True
-		Me._Opt1_5_0.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Opt1_5_0.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Opt1_5_0.Location = New System.Drawing.Point(17, 17)
-		Me._Opt1_5_0.Name = "_Opt1_5_0"
-		Me._Opt1_5_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Opt1_5_0.Size = New System.Drawing.Size(80, 18)
-		Me._Opt1_5_0.TabIndex = 0
-		Me._Opt1_5_0.TabStop = True
-		Me._Opt1_5_0.Text = "Enable"
-		Me._Opt1_5_0.UseVisualStyleBackColor = False
-		Me.MainForm_RadioButtonListTab1_5(0) = _Opt1_5_0
-		Me._Opt1_5_1.BackColor = System.Drawing.SystemColors.Control
-		Me._Opt1_5_1.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Opt1_5_1.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Opt1_5_1.Location = New System.Drawing.Point(116, 17)
-		Me._Opt1_5_1.Name = "_Opt1_5_1"
-		Me._Opt1_5_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Opt1_5_1.Size = New System.Drawing.Size(83, 21)
-		Me._Opt1_5_1.TabIndex = 1
-		Me._Opt1_5_1.TabStop = True
-		Me._Opt1_5_1.Text = "Disable"
-		Me._Opt1_5_1.UseVisualStyleBackColor = False
-		Me.MainForm_RadioButtonListTab1_5(1) = _Opt1_5_1
-		Me._Frame1_6.BackColor = System.Drawing.SystemColors.Control
-		Me._Frame1_6.Controls.Add(_Frame1_7)
-		Me._Frame1_6.Controls.Add(_Frame1_8)
-		Me._Frame1_6.Controls.Add(_Frame1_13)
-		Me._Frame1_6.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame1_6.Location = New System.Drawing.Point(273, 264)
-		Me._Frame1_6.Name = "_Frame1_6"
-		Me._Frame1_6.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Frame1_6.Size = New System.Drawing.Size(259, 156)
-		Me._Frame1_6.TabIndex = 3
-		Me._Frame1_6.TabStop = False
-		Me._Frame1_6.Text = "MG Unit"
-		Me.Tab1_GrpArray(6) = _Frame1_6
-		Me._Frame1_7.BackColor = System.Drawing.SystemColors.Control
-		Me._Frame1_7.Controls.Add(_HScroll1_4)
-		Me._Frame1_7.Controls.Add(_Label1_3_4)
-		Me._Frame1_7.Controls.Add(_Label1_1_4)
-		Me._Frame1_7.Controls.Add(_Label1_2_4)
-		Me._Frame1_7.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame1_7.Location = New System.Drawing.Point(8, 18)
-		Me._Frame1_7.Name = "_Frame1_7"
-		Me._Frame1_7.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Frame1_7.Size = New System.Drawing.Size(243, 41)
-		Me._Frame1_7.TabIndex = 0
-		Me._Frame1_7.TabStop = False
-		Me._Frame1_7.Text = "Number of Retry"
-		Me.Tab1_GrpArray(7) = _Frame1_7
-		Me._HScroll1_4.Cursor = System.Windows.Forms.Cursors.Default
-		Me._HScroll1_4.LargeChange = 1
-		Me._HScroll1_4.Location = New System.Drawing.Point(46, 18)
-		Me._HScroll1_4.Maximum = 3
-		Me._HScroll1_4.Name = "_HScroll1_4"
-		Me._HScroll1_4.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._HScroll1_4.Size = New System.Drawing.Size(116, 15)
-		Me._HScroll1_4.TabIndex = 1
-		Me._HScroll1_4.TabStop = True
-		Me._HScroll1_4.Value = 1
-		Me.Tab1_HScrollArray(4) = _HScroll1_4
-		Me._Label1_3_4.BackColor = System.Drawing.Color.FromARGB(192, 255, 255)
-		Me._Label1_3_4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-		Me._Label1_3_4.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label1_3_4.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me._Label1_3_4.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label1_3_4.Location = New System.Drawing.Point(200, 17)
-		Me._Label1_3_4.Name = "_Label1_3_4"
-		Me._Label1_3_4.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label1_3_4.Size = New System.Drawing.Size(32, 17)
-		Me._Label1_3_4.TabIndex = 3
-		Me._Label1_3_4.Text = "1"
-		Me._Label1_3_4.TextAlign = System.Drawing.ContentAlignment.TopRight
-		Me.Tab1_Lbl3Array(4) = _Label1_3_4
-		Me._Label1_1_4.BackColor = System.Drawing.SystemColors.Control
-		Me._Label1_1_4.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label1_1_4.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label1_1_4.Location = New System.Drawing.Point(12, 18)
-		Me._Label1_1_4.Name = "_Label1_1_4"
-		Me._Label1_1_4.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label1_1_4.Size = New System.Drawing.Size(30, 18)
-		Me._Label1_1_4.TabIndex = 0
-		Me._Label1_1_4.Text = "0"
-		Me._Label1_1_4.TextAlign = System.Drawing.ContentAlignment.TopRight
-		Me.Tab1_Lbl1Array(4) = _Label1_1_4
-		Me._Label1_2_4.BackColor = System.Drawing.SystemColors.Control
-		Me._Label1_2_4.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label1_2_4.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label1_2_4.Location = New System.Drawing.Point(166, 18)
-		Me._Label1_2_4.Name = "_Label1_2_4"
-		Me._Label1_2_4.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label1_2_4.Size = New System.Drawing.Size(30, 18)
-		Me._Label1_2_4.TabIndex = 2
-		Me._Label1_2_4.Text = "3"
-		Me.Tab1_Lbl2Array(4) = _Label1_2_4
-		Me._Frame1_8.BackColor = System.Drawing.SystemColors.Control
-		Me._Frame1_8.Controls.Add(_Opt1_2_0)
-		Me._Frame1_8.Controls.Add(_Opt1_2_1)
-		Me._Frame1_8.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame1_8.Location = New System.Drawing.Point(8, 62)
-		Me._Frame1_8.Name = "_Frame1_8"
-		Me._Frame1_8.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Frame1_8.Size = New System.Drawing.Size(243, 41)
-		Me._Frame1_8.TabIndex = 1
-		Me._Frame1_8.TabStop = False
-		Me._Frame1_8.Text = "ISO Mode"
-		Me.Tab1_GrpArray(8) = _Frame1_8
-		Me._Opt1_2_0.BackColor = System.Drawing.SystemColors.Control
-		Me._Opt1_2_0.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Opt1_2_0.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Opt1_2_0.Location = New System.Drawing.Point(17, 17)
-		Me._Opt1_2_0.Name = "_Opt1_2_0"
-		Me._Opt1_2_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Opt1_2_0.Size = New System.Drawing.Size(94, 21)
-		Me._Opt1_2_0.TabIndex = 0
-		Me._Opt1_2_0.TabStop = True
-		Me._Opt1_2_0.Text = "Lo-Co"
-		Me._Opt1_2_0.UseVisualStyleBackColor = False
-		Me.MainForm_RadioButtonListTab1_2(0) = _Opt1_2_0
-		Me._Opt1_2_1.BackColor = System.Drawing.SystemColors.Control
-		Me._Opt1_2_1.Checked = True
-		Me._Opt1_2_1.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Opt1_2_1.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Opt1_2_1.Location = New System.Drawing.Point(116, 17)
-		Me._Opt1_2_1.Name = "_Opt1_2_1"
-		Me._Opt1_2_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Opt1_2_1.Size = New System.Drawing.Size(80, 21)
-		Me._Opt1_2_1.TabIndex = 1
-		Me._Opt1_2_1.TabStop = True
-		Me._Opt1_2_1.Text = "Hi-Co"
-		Me._Opt1_2_1.UseVisualStyleBackColor = False
-		Me.MainForm_RadioButtonListTab1_2(1) = _Opt1_2_1
-		Me._Frame1_13.BackColor = System.Drawing.SystemColors.Control
-		Me._Frame1_13.Controls.Add(_Opt1_4_0)
-		Me._Frame1_13.Controls.Add(_Opt1_4_1)
-		Me._Frame1_13.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame1_13.Location = New System.Drawing.Point(8, 107)
-		Me._Frame1_13.Name = "_Frame1_13"
-		Me._Frame1_13.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Frame1_13.Size = New System.Drawing.Size(243, 41)
-		Me._Frame1_13.TabIndex = 2
-		Me._Frame1_13.TabStop = False
-		Me._Frame1_13.Text = "JIS Mode"
-		Me.Tab1_GrpArray(13) = _Frame1_13
-		Me._Opt1_4_0.BackColor = System.Drawing.SystemColors.Control
-		Me._Opt1_4_0.Checked = True
-		Me._Opt1_4_0.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Opt1_4_0.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Opt1_4_0.Location = New System.Drawing.Point(17, 17)
-		Me._Opt1_4_0.Name = "_Opt1_4_0"
-		Me._Opt1_4_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Opt1_4_0.Size = New System.Drawing.Size(94, 18)
-		Me._Opt1_4_0.TabIndex = 0
-		Me._Opt1_4_0.TabStop = True
-		Me._Opt1_4_0.Text = "Lo-Co"
-		Me._Opt1_4_0.UseVisualStyleBackColor = False
-		Me.MainForm_RadioButtonListTab1_4(0) = _Opt1_4_0
-		Me._Opt1_4_1.BackColor = System.Drawing.SystemColors.Control
-		Me._Opt1_4_1.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Opt1_4_1.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Opt1_4_1.Location = New System.Drawing.Point(116, 17)
-		Me._Opt1_4_1.Name = "_Opt1_4_1"
-		Me._Opt1_4_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Opt1_4_1.Size = New System.Drawing.Size(80, 18)
-		Me._Opt1_4_1.TabIndex = 1
-		Me._Opt1_4_1.TabStop = True
-		Me._Opt1_4_1.Text = "Hi-Co"
-		Me._Opt1_4_1.UseVisualStyleBackColor = False
-		Me.MainForm_RadioButtonListTab1_4(1) = _Opt1_4_1
-		Me._Frame1_0.BackColor = System.Drawing.SystemColors.Control
-		Me._Frame1_0.Controls.Add(_Frame1_22)
-		Me._Frame1_0.Controls.Add(_Frame1_5)
-		Me._Frame1_0.Controls.Add(_Frame1_1)
-		Me._Frame1_0.Controls.Add(_Frame1_2)
-		Me._Frame1_0.Controls.Add(_Frame1_3)
-		Me._Frame1_0.Controls.Add(_Frame1_4)
-		Me._Frame1_0.Controls.Add(_Frame1_16)
-		Me._Frame1_0.Controls.Add(_Frame1_15)
-		Me._Frame1_0.Controls.Add(_Frame1_21)
-		Me._Frame1_0.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame1_0.Location = New System.Drawing.Point(8, 15)
-		Me._Frame1_0.Name = "_Frame1_0"
-		Me._Frame1_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Frame1_0.Size = New System.Drawing.Size(524, 245)
-		Me._Frame1_0.TabIndex = 1
-		Me._Frame1_0.TabStop = False
-		Me._Frame1_0.Text = "Printer Setting"
-		Me.Tab1_GrpArray(0) = _Frame1_0
-		Me._Frame1_22.BackColor = System.Drawing.SystemColors.Control
-		Me._Frame1_22.Controls.Add(_Opt1_10_0)
-		Me._Frame1_22.Controls.Add(_Opt1_10_1)
-		Me._Frame1_22.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame1_22.Location = New System.Drawing.Point(8, 17)
-		Me._Frame1_22.Name = "_Frame1_22"
-		Me._Frame1_22.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Frame1_22.Size = New System.Drawing.Size(243, 41)
-		Me._Frame1_22.TabIndex = 0
-		Me._Frame1_22.TabStop = False
-		Me._Frame1_22.Text = "Print Quality"
-		Me._Opt1_10_0.BackColor = System.Drawing.SystemColors.Control
-		Me._Opt1_10_0.Checked = True
-		Me._Opt1_10_0.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Opt1_10_0.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Opt1_10_0.Location = New System.Drawing.Point(17, 17)
-		Me._Opt1_10_0.Name = "_Opt1_10_0"
-		Me._Opt1_10_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Opt1_10_0.Size = New System.Drawing.Size(80, 16)
-		Me._Opt1_10_0.TabIndex = 0
-		Me._Opt1_10_0.TabStop = True
-		Me._Opt1_10_0.Text = "Fine"
-		Me._Opt1_10_0.UseVisualStyleBackColor = False
-		Me._Opt1_10_1.BackColor = System.Drawing.SystemColors.Control
-		Me._Opt1_10_1.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Opt1_10_1.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Opt1_10_1.Location = New System.Drawing.Point(116, 17)
-		Me._Opt1_10_1.Name = "_Opt1_10_1"
-		Me._Opt1_10_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Opt1_10_1.Size = New System.Drawing.Size(80, 18)
-		Me._Opt1_10_1.TabIndex = 1
-		Me._Opt1_10_1.TabStop = True
-		Me._Opt1_10_1.Text = "Fast"
-		Me._Opt1_10_1.UseVisualStyleBackColor = False
-		Me._Frame1_5.BackColor = System.Drawing.SystemColors.Control
-		Me._Frame1_5.Controls.Add(_HScroll1_3)
-		Me._Frame1_5.Controls.Add(_Label1_3_3)
-		Me._Frame1_5.Controls.Add(_Label1_1_3)
-		Me._Frame1_5.Controls.Add(_Label1_2_3)
-		Me._Frame1_5.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame1_5.Location = New System.Drawing.Point(274, 17)
-		Me._Frame1_5.Name = "_Frame1_5"
-		Me._Frame1_5.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Frame1_5.Size = New System.Drawing.Size(243, 41)
-		Me._Frame1_5.TabIndex = 5
-		Me._Frame1_5.TabStop = False
-		Me._Frame1_5.Text = "YMC Ink Print Level"
-		Me.Tab1_GrpArray(5) = _Frame1_5
-		Me._HScroll1_3.Cursor = System.Windows.Forms.Cursors.Default
-		Me._HScroll1_3.LargeChange = 1
-		Me._HScroll1_3.Location = New System.Drawing.Point(46, 18)
-		Me._HScroll1_3.Maximum = 6
-		Me._HScroll1_3.Name = "_HScroll1_3"
-		Me._HScroll1_3.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._HScroll1_3.Size = New System.Drawing.Size(116, 15)
-		Me._HScroll1_3.TabIndex = 1
-		Me._HScroll1_3.TabStop = True
-		Me._HScroll1_3.Value = 3
-		Me.Tab1_HScrollArray(3) = _HScroll1_3
-		Me._Label1_3_3.BackColor = System.Drawing.Color.FromARGB(192, 255, 255)
-		Me._Label1_3_3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-		Me._Label1_3_3.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label1_3_3.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me._Label1_3_3.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label1_3_3.Location = New System.Drawing.Point(200, 17)
-		Me._Label1_3_3.Name = "_Label1_3_3"
-		Me._Label1_3_3.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label1_3_3.Size = New System.Drawing.Size(32, 17)
-		Me._Label1_3_3.TabIndex = 3
-		Me._Label1_3_3.Text = "0"
-		Me._Label1_3_3.TextAlign = System.Drawing.ContentAlignment.TopRight
-		Me.Tab1_Lbl3Array(3) = _Label1_3_3
-		Me._Label1_1_3.BackColor = System.Drawing.SystemColors.Control
-		Me._Label1_1_3.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label1_1_3.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label1_1_3.Location = New System.Drawing.Point(12, 18)
-		Me._Label1_1_3.Name = "_Label1_1_3"
-		Me._Label1_1_3.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label1_1_3.Size = New System.Drawing.Size(47, 18)
-		Me._Label1_1_3.TabIndex = 0
-		Me._Label1_1_3.Text = "Light"
-		Me.Tab1_Lbl1Array(3) = _Label1_1_3
-		Me._Label1_2_3.BackColor = System.Drawing.SystemColors.Control
-		Me._Label1_2_3.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label1_2_3.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label1_2_3.Location = New System.Drawing.Point(166, 18)
-		Me._Label1_2_3.Name = "_Label1_2_3"
-		Me._Label1_2_3.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label1_2_3.Size = New System.Drawing.Size(46, 16)
-		Me._Label1_2_3.TabIndex = 2
-		Me._Label1_2_3.Text = "Dark"
-		Me.Tab1_Lbl2Array(3) = _Label1_2_3
-		Me._Frame1_1.BackColor = System.Drawing.SystemColors.Control
-		Me._Frame1_1.Controls.Add(_HScroll1_0)
-		Me._Frame1_1.Controls.Add(_Label1_3_0)
-		Me._Frame1_1.Controls.Add(_Label1_1_0)
-		Me._Frame1_1.Controls.Add(_Label1_2_0)
-		Me._Frame1_1.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame1_1.Location = New System.Drawing.Point(274, 62)
-		Me._Frame1_1.Name = "_Frame1_1"
-		Me._Frame1_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Frame1_1.Size = New System.Drawing.Size(243, 41)
-		Me._Frame1_1.TabIndex = 6
-		Me._Frame1_1.TabStop = False
-		Me._Frame1_1.Text = "Resin K Ink Print Level"
-		Me.Tab1_GrpArray(1) = _Frame1_1
-		Me._HScroll1_0.Cursor = System.Windows.Forms.Cursors.Default
-		Me._HScroll1_0.LargeChange = 1
-		Me._HScroll1_0.Location = New System.Drawing.Point(46, 18)
-		Me._HScroll1_0.Maximum = 6
-		Me._HScroll1_0.Name = "_HScroll1_0"
-		Me._HScroll1_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._HScroll1_0.Size = New System.Drawing.Size(116, 15)
-		Me._HScroll1_0.TabIndex = 1
-		Me._HScroll1_0.TabStop = True
-		Me._HScroll1_0.Value = 3
-		Me.Tab1_HScrollArray(0) = _HScroll1_0
-		Me._Label1_3_0.BackColor = System.Drawing.Color.FromARGB(192, 255, 255)
-		Me._Label1_3_0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-		Me._Label1_3_0.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label1_3_0.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me._Label1_3_0.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label1_3_0.Location = New System.Drawing.Point(200, 17)
-		Me._Label1_3_0.Name = "_Label1_3_0"
-		Me._Label1_3_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label1_3_0.Size = New System.Drawing.Size(32, 17)
-		Me._Label1_3_0.TabIndex = 3
-		Me._Label1_3_0.Text = "0"
-		Me._Label1_3_0.TextAlign = System.Drawing.ContentAlignment.TopRight
-		Me.Tab1_Lbl3Array(0) = _Label1_3_0
-		Me._Label1_1_0.BackColor = System.Drawing.SystemColors.Control
-		Me._Label1_1_0.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label1_1_0.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label1_1_0.Location = New System.Drawing.Point(12, 18)
-		Me._Label1_1_0.Name = "_Label1_1_0"
-		Me._Label1_1_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label1_1_0.Size = New System.Drawing.Size(47, 18)
-		Me._Label1_1_0.TabIndex = 0
-		Me._Label1_1_0.Text = "Light"
-		Me.Tab1_Lbl1Array(0) = _Label1_1_0
-		Me._Label1_2_0.BackColor = System.Drawing.SystemColors.Control
-		Me._Label1_2_0.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label1_2_0.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label1_2_0.Location = New System.Drawing.Point(166, 18)
-		Me._Label1_2_0.Name = "_Label1_2_0"
-		Me._Label1_2_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label1_2_0.Size = New System.Drawing.Size(46, 18)
-		Me._Label1_2_0.TabIndex = 2
-		Me._Label1_2_0.Text = "Dark"
-		Me.Tab1_Lbl2Array(0) = _Label1_2_0
-		Me._Frame1_2.BackColor = System.Drawing.SystemColors.Control
-		Me._Frame1_2.Controls.Add(_HScroll1_1)
-		Me._Frame1_2.Controls.Add(_Label1_3_1)
-		Me._Frame1_2.Controls.Add(_Label1_1_1)
-		Me._Frame1_2.Controls.Add(_Label1_2_1)
-		Me._Frame1_2.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame1_2.Location = New System.Drawing.Point(274, 107)
-		Me._Frame1_2.Name = "_Frame1_2"
-		Me._Frame1_2.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Frame1_2.Size = New System.Drawing.Size(243, 41)
-		Me._Frame1_2.TabIndex = 7
-		Me._Frame1_2.TabStop = False
-		Me._Frame1_2.Text = "UV Ink Print Level"
-		Me.Tab1_GrpArray(2) = _Frame1_2
-		Me._HScroll1_1.Cursor = System.Windows.Forms.Cursors.Default
-		Me._HScroll1_1.LargeChange = 1
-		Me._HScroll1_1.Location = New System.Drawing.Point(46, 18)
-		Me._HScroll1_1.Maximum = 6
-		Me._HScroll1_1.Name = "_HScroll1_1"
-		Me._HScroll1_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._HScroll1_1.Size = New System.Drawing.Size(116, 15)
-		Me._HScroll1_1.TabIndex = 1
-		Me._HScroll1_1.TabStop = True
-		Me._HScroll1_1.Value = 3
-		Me.Tab1_HScrollArray(1) = _HScroll1_1
-		Me._Label1_3_1.BackColor = System.Drawing.Color.FromARGB(192, 255, 255)
-		Me._Label1_3_1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-		Me._Label1_3_1.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label1_3_1.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me._Label1_3_1.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label1_3_1.Location = New System.Drawing.Point(200, 17)
-		Me._Label1_3_1.Name = "_Label1_3_1"
-		Me._Label1_3_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label1_3_1.Size = New System.Drawing.Size(32, 17)
-		Me._Label1_3_1.TabIndex = 3
-		Me._Label1_3_1.Text = "0"
-		Me._Label1_3_1.TextAlign = System.Drawing.ContentAlignment.TopRight
-		Me.Tab1_Lbl3Array(1) = _Label1_3_1
-		Me._Label1_1_1.BackColor = System.Drawing.SystemColors.Control
-		Me._Label1_1_1.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label1_1_1.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label1_1_1.Location = New System.Drawing.Point(12, 18)
-		Me._Label1_1_1.Name = "_Label1_1_1"
-		Me._Label1_1_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label1_1_1.Size = New System.Drawing.Size(47, 19)
-		Me._Label1_1_1.TabIndex = 0
-		Me._Label1_1_1.Text = "Light"
-		Me.Tab1_Lbl1Array(1) = _Label1_1_1
-		Me._Label1_2_1.BackColor = System.Drawing.SystemColors.Control
-		Me._Label1_2_1.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label1_2_1.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label1_2_1.Location = New System.Drawing.Point(166, 18)
-		Me._Label1_2_1.Name = "_Label1_2_1"
-		Me._Label1_2_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label1_2_1.Size = New System.Drawing.Size(46, 16)
-		Me._Label1_2_1.TabIndex = 2
-		Me._Label1_2_1.Text = "Dark"
-		Me.Tab1_Lbl2Array(1) = _Label1_2_1
-		Me._Frame1_3.BackColor = System.Drawing.SystemColors.Control
-		Me._Frame1_3.Controls.Add(_HScroll1_2)
-		Me._Frame1_3.Controls.Add(_Label1_3_2)
-		Me._Frame1_3.Controls.Add(_Label1_1_2)
-		Me._Frame1_3.Controls.Add(_Label1_2_2)
-		Me._Frame1_3.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame1_3.Location = New System.Drawing.Point(274, 152)
-		Me._Frame1_3.Name = "_Frame1_3"
-		Me._Frame1_3.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Frame1_3.Size = New System.Drawing.Size(243, 41)
-		Me._Frame1_3.TabIndex = 8
-		Me._Frame1_3.TabStop = False
-		Me._Frame1_3.Text = "PO Ink Print Level"
-		Me.Tab1_GrpArray(3) = _Frame1_3
-		Me._HScroll1_2.Cursor = System.Windows.Forms.Cursors.Default
-		Me._HScroll1_2.LargeChange = 1
-		Me._HScroll1_2.Location = New System.Drawing.Point(46, 18)
-		Me._HScroll1_2.Maximum = 6
-		Me._HScroll1_2.Name = "_HScroll1_2"
-		Me._HScroll1_2.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._HScroll1_2.Size = New System.Drawing.Size(116, 15)
-		Me._HScroll1_2.TabIndex = 1
-		Me._HScroll1_2.TabStop = True
-		Me._HScroll1_2.Value = 3
-		Me.Tab1_HScrollArray(2) = _HScroll1_2
-		Me._Label1_3_2.BackColor = System.Drawing.Color.FromARGB(192, 255, 255)
-		Me._Label1_3_2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-		Me._Label1_3_2.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label1_3_2.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me._Label1_3_2.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label1_3_2.Location = New System.Drawing.Point(200, 17)
-		Me._Label1_3_2.Name = "_Label1_3_2"
-		Me._Label1_3_2.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label1_3_2.Size = New System.Drawing.Size(32, 17)
-		Me._Label1_3_2.TabIndex = 3
-		Me._Label1_3_2.Text = "0"
-		Me._Label1_3_2.TextAlign = System.Drawing.ContentAlignment.TopRight
-		Me.Tab1_Lbl3Array(2) = _Label1_3_2
-		Me._Label1_1_2.BackColor = System.Drawing.SystemColors.Control
-		Me._Label1_1_2.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label1_1_2.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label1_1_2.Location = New System.Drawing.Point(12, 18)
-		Me._Label1_1_2.Name = "_Label1_1_2"
-		Me._Label1_1_2.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label1_1_2.Size = New System.Drawing.Size(47, 16)
-		Me._Label1_1_2.TabIndex = 0
-		Me._Label1_1_2.Text = "Light"
-		Me.Tab1_Lbl1Array(2) = _Label1_1_2
-		Me._Label1_2_2.BackColor = System.Drawing.SystemColors.Control
-		Me._Label1_2_2.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Label1_2_2.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Label1_2_2.Location = New System.Drawing.Point(166, 18)
-		Me._Label1_2_2.Name = "_Label1_2_2"
-		Me._Label1_2_2.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Label1_2_2.Size = New System.Drawing.Size(46, 16)
-		Me._Label1_2_2.TabIndex = 2
-		Me._Label1_2_2.Text = "Dark"
-		Me.Tab1_Lbl2Array(2) = _Label1_2_2
-		Me._Frame1_4.BackColor = System.Drawing.SystemColors.Control
-		Me._Frame1_4.Controls.Add(_Opt1_1_0)
-		Me._Frame1_4.Controls.Add(_Opt1_1_1)
-		Me._Frame1_4.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame1_4.Location = New System.Drawing.Point(8, 62)
-		Me._Frame1_4.Name = "_Frame1_4"
-		Me._Frame1_4.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Frame1_4.Size = New System.Drawing.Size(243, 41)
-		Me._Frame1_4.TabIndex = 1
-		Me._Frame1_4.TabStop = False
-		Me._Frame1_4.Text = "Resin K Ink Print Mode"
-		Me.Tab1_GrpArray(4) = _Frame1_4
-		Me._Opt1_1_0.BackColor = System.Drawing.SystemColors.Control
-		Me._Opt1_1_0.Checked = True
-		Me._Opt1_1_0.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Opt1_1_0.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Opt1_1_0.Location = New System.Drawing.Point(17, 17)
-		Me._Opt1_1_0.Name = "_Opt1_1_0"
-		Me._Opt1_1_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Opt1_1_0.Size = New System.Drawing.Size(80, 18)
-		Me._Opt1_1_0.TabIndex = 0
-		Me._Opt1_1_0.TabStop = True
-		Me._Opt1_1_0.Text = "Standard"
-		Me._Opt1_1_0.UseVisualStyleBackColor = False
-		Me.MainForm_RadioButtonListTab1_1(0) = _Opt1_1_0
-		Me._Opt1_1_1.BackColor = System.Drawing.SystemColors.Control
-		Me._Opt1_1_1.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Opt1_1_1.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Opt1_1_1.Location = New System.Drawing.Point(116, 17)
-		Me._Opt1_1_1.Name = "_Opt1_1_1"
-		Me._Opt1_1_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Opt1_1_1.Size = New System.Drawing.Size(83, 18)
-		Me._Opt1_1_1.TabIndex = 1
-		Me._Opt1_1_1.TabStop = True
-		Me._Opt1_1_1.Text = "Fine"
-		Me._Opt1_1_1.UseVisualStyleBackColor = False
-		Me.MainForm_RadioButtonListTab1_1(1) = _Opt1_1_1
-		Me._Frame1_16.BackColor = System.Drawing.SystemColors.Control
-		Me._Frame1_16.Controls.Add(_Opt1_6_0)
-		Me._Frame1_16.Controls.Add(_Opt1_6_1)
-		Me._Frame1_16.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame1_16.Location = New System.Drawing.Point(8, 107)
-		Me._Frame1_16.Name = "_Frame1_16"
-		Me._Frame1_16.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Frame1_16.Size = New System.Drawing.Size(243, 41)
-		Me._Frame1_16.TabIndex = 2
-		Me._Frame1_16.TabStop = False
-		Me._Frame1_16.Text = "MG Peel Mode"
-		Me.Tab1_GrpArray(16) = _Frame1_16
-		Me._Opt1_6_0.BackColor = System.Drawing.SystemColors.Control
-		Me._Opt1_6_0.Checked = True
-		Me._Opt1_6_0.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Opt1_6_0.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Opt1_6_0.Location = New System.Drawing.Point(17, 17)
-		Me._Opt1_6_0.Name = "_Opt1_6_0"
-		Me._Opt1_6_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Opt1_6_0.Size = New System.Drawing.Size(80, 18)
-		Me._Opt1_6_0.TabIndex = 0
-		Me._Opt1_6_0.TabStop = True
-		Me._Opt1_6_0.Text = "Standard"
-		Me._Opt1_6_0.UseVisualStyleBackColor = False
-		Me.MainForm_RadioButtonListTab1_6(0) = _Opt1_6_0
-		Me._Opt1_6_1.BackColor = System.Drawing.SystemColors.Control
-		Me._Opt1_6_1.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Opt1_6_1.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Opt1_6_1.Location = New System.Drawing.Point(116, 17)
-		Me._Opt1_6_1.Name = "_Opt1_6_1"
-		Me._Opt1_6_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Opt1_6_1.Size = New System.Drawing.Size(100, 18)
-		Me._Opt1_6_1.TabIndex = 1
-		Me._Opt1_6_1.TabStop = True
-		Me._Opt1_6_1.Text = "MG Stripe"
-		Me._Opt1_6_1.UseVisualStyleBackColor = False
-		Me.MainForm_RadioButtonListTab1_6(1) = _Opt1_6_1
-		Me._Frame1_15.BackColor = System.Drawing.SystemColors.Control
-		Me._Frame1_15.Controls.Add(_Opt1_7_0)
-		Me._Frame1_15.Controls.Add(_Opt1_7_1)
-		Me._Frame1_15.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame1_15.Location = New System.Drawing.Point(8, 152)
-		Me._Frame1_15.Name = "_Frame1_15"
-		Me._Frame1_15.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Frame1_15.Size = New System.Drawing.Size(243, 41)
-		Me._Frame1_15.TabIndex = 3
-		Me._Frame1_15.TabStop = False
-		Me._Frame1_15.Text = "Standby Mode"
-		Me.Tab1_GrpArray(15) = _Frame1_15
-		Me._Opt1_7_0.BackColor = System.Drawing.SystemColors.Control
-		Me._Opt1_7_0.Checked = True
-		Me._Opt1_7_0.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Opt1_7_0.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Opt1_7_0.Location = New System.Drawing.Point(17, 17)
-		Me._Opt1_7_0.Name = "_Opt1_7_0"
-		Me._Opt1_7_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Opt1_7_0.Size = New System.Drawing.Size(80, 18)
-		Me._Opt1_7_0.TabIndex = 0
-		Me._Opt1_7_0.TabStop = True
-		Me._Opt1_7_0.Text = "Front Wait"
-		Me._Opt1_7_0.UseVisualStyleBackColor = False
-		Me.MainForm_RadioButtonListTab1_7(0) = _Opt1_7_0
-		Me._Opt1_7_1.BackColor = System.Drawing.SystemColors.Control
-		Me._Opt1_7_1.Cursor = System.Windows.Forms.Cursors.Default
-		Me._Opt1_7_1.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Opt1_7_1.Location = New System.Drawing.Point(116, 17)
-		Me._Opt1_7_1.Name = "_Opt1_7_1"
-		Me._Opt1_7_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me._Opt1_7_1.Size = New System.Drawing.Size(80, 18)
-		Me._Opt1_7_1.TabIndex = 1
-		Me._Opt1_7_1.TabStop = True
-		Me._Opt1_7_1.Text = "Back Wait"
-		Me._Opt1_7_1.UseVisualStyleBackColor = False
-		Me.MainForm_RadioButtonListTab1_7(1) = _Opt1_7_1
-		Me._Frame1_21.BackColor = System.Drawing.SystemColors.Control
-		Me._Frame1_21.Controls.Add(_Opt1_9_0)
-		Me._Frame1_21.Controls.Add(_Opt1_9_1)
-		Me._Frame1_21.ForeColor = System.Drawing.SystemColors.ControlText
-		Me._Frame1_21.Location = New System.Drawing.Point(8, 196)
-		Me._Frame1_21.Name = "_Frame1_21"
-	End Sub
+	Public WithEvents _Cmd6_1 As System.Windows.Forms.Button
+	Public WithEvents _Frame6_6 As System.Windows.Forms.GroupBox
+	Public WithEvents _Frame6_10 As System.Windows.Forms.GroupBox
+	Public WithEvents _Opt6_3_0 As System.Windows.Forms.RadioButton
+	Public WithEvents _Opt6_3_1 As System.Windows.Forms.RadioButton
+	Public WithEvents _Frame6_7 As System.Windows.Forms.GroupBox
+	Public WithEvents _HScroll6_0 As System.Windows.Forms.HScrollBar
+	Public WithEvents _Label6_3_2 As System.Windows.Forms.Label
+	Public WithEvents _Label6_3_0 As System.Windows.Forms.Label
+	Public WithEvents Label3 As System.Windows.Forms.Label
+	Public WithEvents _Frame6_9 As System.Windows.Forms.GroupBox
+	Public WithEvents Combo6_2 As System.Windows.Forms.ComboBox
+	Public WithEvents _Frame1_22 As System.Windows.Forms.GroupBox
+	Public WithEvents _Opt1_10_0 As System.Windows.Forms.RadioButton
+	Public WithEvents _Opt1_10_1 As System.Windows.Forms.RadioButton
+	Public WithEvents _Frame1_23 As System.Windows.Forms.GroupBox
+	Public WithEvents _Frame1_25 As System.Windows.Forms.GroupBox
+	Public WithEvents _HScroll1_5 As System.Windows.Forms.HScrollBar
+	Public WithEvents _Label1_3_5 As System.Windows.Forms.Label
+	Public WithEvents _Label1_1_5 As System.Windows.Forms.Label
+	Public WithEvents _Label1_2_5 As System.Windows.Forms.Label
+	Public WithEvents _Frame1_24 As System.Windows.Forms.GroupBox
+	Public WithEvents _Frame4_9 As System.Windows.Forms.GroupBox
+	Public WithEvents _Frame4_10 As System.Windows.Forms.GroupBox
+	Public WithEvents _Label4_1_0 As System.Windows.Forms.Label
+	Public WithEvents _Frame4_11 As System.Windows.Forms.GroupBox
+	Public WithEvents _Label4_1_1 As System.Windows.Forms.Label
+	Public WithEvents _Frame4_12 As System.Windows.Forms.GroupBox
+	Public WithEvents _Label4_1_2 As System.Windows.Forms.Label
+	Public WithEvents _HScroll2_3 As System.Windows.Forms.HScrollBar
+	Public WithEvents _Label2_2_18 As System.Windows.Forms.Label
+	Public WithEvents _HScroll2_2 As System.Windows.Forms.HScrollBar
+	Public WithEvents _Label2_1_18 As System.Windows.Forms.Label
+	Public WithEvents _Frame6_11 As System.Windows.Forms.GroupBox
+	Public WithEvents _Cmd6_4 As System.Windows.Forms.Button
+	Public WithEvents _Cmd6_5 As System.Windows.Forms.Button
+	Public WithEvents _HScroll1_6 As System.Windows.Forms.HScrollBar
+	Public WithEvents _Label1_3_6 As System.Windows.Forms.Label
+	Public WithEvents _Label1_2_6 As System.Windows.Forms.Label
+	Public WithEvents _Label1_1_6 As System.Windows.Forms.Label
+	Public WithEvents _Frame6_12 As System.Windows.Forms.GroupBox
+	Public WithEvents _Opt6_4_0 As System.Windows.Forms.RadioButton
+	Public WithEvents _Opt6_4_1 As System.Windows.Forms.RadioButton
 #End Region 
+
+	Private Sub Form_Initialize_Renamed()
+		Main.MainForm_Initialize_Sub()
+	End Sub
+	
+	Private Sub MainForm_Load(ByVal Sender As System.Object, ByVal Events As System.EventArgs) Handles MyBase.Load
+		
+		' ReDim takes the upper bound, not the count: ReDim X(1) makes two slots (0 and 1), and
+		' ReDim X(6) makes seven. Each bound must match the assignments below, or the AddHandler
+		' loops hit an empty slot.
+		ReDim MainForm_LabelList(6)
+		ReDim MainForm_ButtonsListTab1(1)
+		ReDim MainForm_ButtonsListTab2(1)
+		ReDim MainForm_ButtonsListTab3(1)
+		ReDim Tab4_BtnArray(1)
+		ReDim MainForm_ButtonsListTab5(1)
+		ReDim MainForm_ButtonsListTab6(2)
+		ReDim MainForm_ButtonsListTab7(1)
+		ReDim MainForm_ButtonsListTab8(1)
+		ReDim MainForm_ButtonsListTab9(1)
+		ReDim MainForm_CombListTab0(1)
+		
+		Dim i As Integer
+		MainForm_ButtonsListTab1(0) = _Cmd1_0
+		MainForm_ButtonsListTab1(1) = _Cmd1_1
+		For i = 0 To MainForm_ButtonsListTab1.Length - 1
+			AddHandler MainForm_ButtonsListTab1(i).Click, AddressOf Cmd1_Click
+		Next 
+		
+		MainForm_CombListTab0(0) = _Combo2_0
+		MainForm_CombListTab0(1) = _Combo2_1
+		For i = 0 To MainForm_CombListTab0.Length - 1
+			AddHandler MainForm_CombListTab0(i).SelectedIndexChanged, AddressOf Combo2_SelectedIndexChanged
+		Next 
+		
+		For i = 0 To MainForm_CombListTab0.Length - 1
+			AddHandler MainForm_CombListTab0(i).DropDown, AddressOf Combo2_DropDown
+		Next 
+		
+		
+		For i = 0 To Tab1_HScrollArray.Length - 1
+			AddHandler Tab1_HScrollArray(i).Scroll, AddressOf HScroll1_Scroll
+		Next 
+		
+		MainForm_ButtonsListTab2(0) = _Cmd2_0
+		MainForm_ButtonsListTab2(1) = _Cmd2_1
+		For i = 0 To MainForm_ButtonsListTab2.Length - 1
+			AddHandler MainForm_ButtonsListTab2(i).Click, AddressOf Cmd2_Click
+		Next 
+		
+		For i = 0 To Tab2_Lbl3Array.Length - 1
+			AddHandler Tab2_Lbl3Array(i).Click, AddressOf Label2_3_Click
+		Next 
+		
+		For i = 0 To Tab2_Lbl4Array.Length - 1
+			AddHandler Tab2_Lbl4Array(i).Click, AddressOf Label2_4_Click
+		Next 
+		
+		MainForm_ButtonsListTab3(0) = _Cmd3_0
+		MainForm_ButtonsListTab3(1) = _Cmd3_1
+		For i = 0 To MainForm_ButtonsListTab3.Length - 1
+			AddHandler MainForm_ButtonsListTab3(i).Click, AddressOf Cmd3_Click
+		Next 
+		
+		For i = 0 To Tab3_Lbl1Array.Length - 1
+			AddHandler Tab3_Lbl1Array(i).Click, AddressOf Label3_1_Click
+		Next 
+		
+		Tab4_BtnArray(0) = _Cmd4_0
+		Tab4_BtnArray(1) = _Cmd4_1
+		For i = 0 To Tab4_BtnArray.Length - 1
+			AddHandler Tab4_BtnArray(i).Click, AddressOf Cmd4_Click
+		Next 
+		
+		
+		MainForm_ButtonsListTab5(0) = _Cmd5_0
+		MainForm_ButtonsListTab5(1) = _Cmd5_1
+		For i = 0 To MainForm_ButtonsListTab5.Length - 1
+			AddHandler MainForm_ButtonsListTab5(i).Click, AddressOf Cmd5_Click
+		Next 
+		
+		MainForm_ButtonsListTab7(0) = _Cmd7_0
+		MainForm_ButtonsListTab7(1) = _Cmd7_1
+		For i = 0 To MainForm_ButtonsListTab7.Length - 1
+			AddHandler MainForm_ButtonsListTab7(i).Click, AddressOf Cmd7_Click
+		Next 
+		
+		For i = 0 To MainForm_RadioButtonListTab7_2.Length - 1
+			' CheckedChanged fires on the button being cleared as well as the one being set.
+			' Switching options within one group therefore runs the handler twice.
+			AddHandler MainForm_RadioButtonListTab7_2(i).CheckedChanged, AddressOf Option7_2_CheckedChanged
+		Next 
+		
+		For i = 0 To MainForm_RadioButtonListTab7_3.Length - 1
+			AddHandler MainForm_RadioButtonListTab7_3(i).CheckedChanged, AddressOf Option7_3_CheckedChanged
+		Next 
+		
+		For i = 0 To MainForm_RadioButtonListTab7_4.Length - 1
+			AddHandler MainForm_RadioButtonListTab7_4(i).CheckedChanged, AddressOf Option7_4_CheckedChanged
+		Next 
+		
+		MainForm_ButtonsListTab8(0) = _Cmd8_0
+		MainForm_ButtonsListTab8(1) = _Cmd8_1
+		
+		For i = 0 To Tab8_HScrollArray.Length - 1
+			AddHandler Tab8_HScrollArray(i).Scroll, AddressOf HScroll8_Scroll
+		Next 
+		
+		For i = 0 To MainForm_ButtonsListTab8.Length - 1
+			AddHandler MainForm_ButtonsListTab8(i).Click, AddressOf Cmd8_Click
+		Next 
+		
+		MainForm_ButtonsListTab9(0) = _Cmd9_0
+		MainForm_ButtonsListTab9(1) = _Cmd9_1
+		For i = 0 To MainForm_ButtonsListTab9.Length - 1
+			AddHandler MainForm_ButtonsListTab9(i).Click, AddressOf Cmd9_Click
+		Next 
+		
+		For i = 0 To MainForm_RadioButtonListTab9.Length - 1
+			' Unlike the tab 7 groups, these use Click rather than CheckedChanged. Click fires on
+			' a user click or PerformClick but not when code sets Checked, so setting these
+			' options from code never runs Opt9_CheckedChanged.
+			AddHandler MainForm_RadioButtonListTab9(i).Click, AddressOf Opt9_CheckedChanged
+		Next 
+		
+		
+		'''''''''''''''''''''''''''''Tab6
+		
+		
+		MainForm_ButtonsListTab6(0) = _Cmd6_3
+		MainForm_ButtonsListTab6(1) = _Cmd6_2
+		MainForm_ButtonsListTab6(2) = _Cmd6_0
+		
+		Main.MainForm_Load_Sub()
+		
+		' Every handler that tests bInitializing ignores events until here. Selection changes
+		' raised while MainForm_Load_Sub fills the controls therefore reach neither MainTab_Click
+		' nor the combo syncing. Combo2_DropDown does not test the flag.
+		bInitializing = False
+	End Sub
+	
+	Private Sub MainForm_Activated(ByVal Sender As System.Object, ByVal Events As System.EventArgs) Handles MyBase.Activated
+		Main.MainForm_Activate_Sub()
+	End Sub
+	
+	Private Sub MainForm_FormClosing(ByVal Sender As Object, ByVal Events As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+		Dim Cancel As Boolean
+		Dim UnloadMode As Boolean
+		
+		' Cancel goes through a local and is copied back after the call, so a change
+		' MainForm_Closing_Sub makes to it decides whether the form closes.
+		Cancel = Events.Cancel
+		' UnloadMode is True only for a user close. Windows shutdown, Application.Exit and other
+		' reasons pass False.
+		If (Events.CloseReason = CloseReason.UserClosing) Then UnloadMode = True Else UnloadMode = False
+		
+		Main.MainForm_Closing_Sub(Cancel, UnloadMode)
+		
+		Events.Cancel = Cancel
+	End Sub
+	
+	Private Sub MainForm_FormClosed(ByVal Sender As Object, ByVal Events As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+		Main.MainForm_Closed_Sub()
+	End Sub
+	
+	Private Sub Timer1_Tick(ByVal Sender As System.Object, ByVal Events As System.EventArgs) Handles Timer1.Tick
+		Main.MainTimer1()
+	End Sub
+	
+	Private Sub Timer2_Tick(ByVal Sender As System.Object, ByVal Events As System.EventArgs) Handles Timer2.Tick
+		Main.MainTimer2()
+	End Sub
+	
+	Private Sub SSTab1_SelectedIndexChanged(ByVal Sender As System.Object, ByVal Events As System.EventArgs) Handles SSTab1.SelectedIndexChanged
+		If bInitializing Then Exit Sub
+		
+		Main.MainTab_Click()
+		
+		' Every tab change re-enables Timer1, whatever its earlier state.
+		Timer1.Enabled = True
+	End Sub
+	
+	Private Sub CmdMin_Click(ByVal Sender As System.Object, ByVal Events As System.EventArgs) Handles CmdMin.Click
+		Main.MainMini_Click()
+	End Sub
+	
+	Private Sub Combo2_SelectedIndexChanged(ByVal Sender As System.Object, ByVal Events As System.EventArgs)
+		Dim nIndex As Integer
+		Dim i As Integer
+		If bInitializing Then Exit Sub
+		' The source combo depends on the sender's TabIndex: TabIndex 1 reads from list entry 0,
+		' any other value reads from entry 1. Changing the designer tab order changes which combo
+		' drives the other.
+		nIndex = CType(Sender, ComboBox).TabIndex
+		
+		If nIndex = 1 Then
+			i = 0
+		Else
+			i = 1
+		End If
+		' Both combos are then set to the same index, so they always show the same selection.
+		nIndex = MainForm_CombListTab0(i).SelectedIndex
+		MainForm_CombListTab0(0).SelectedIndex = nIndex
+		MainForm_CombListTab0(1).SelectedIndex = nIndex
+	End Sub
+	
+	Private Sub Combo2_DropDown(ByVal Sender As System.Object, ByVal Events As System.EventArgs)
+		Dim nIndex As Integer
+		Dim i As Integer
+		nIndex = CType(Sender, ComboBox).TabIndex
+		If nIndex = 1 Then
+			i = 0
+		Else
+			i = 1
+		End If
+		nIndex = MainForm_CombListTab0(i).SelectedIndex
+		
+		If i = 1 Then
+			MainForm_CombListTab0(0).SelectedIndex = nIndex
+		Else
+			MainForm_CombListTab0(1).SelectedIndex = nIndex
+		End If
+		
+		
+	End Sub
+	
+	Private Sub Cmd0_1_Click(ByVal Sender As System.Object, ByVal Events As System.EventArgs) Handles Cmd0_1.Click
+		' A giPrtMax of 0 means no printer was found. The user is warned, and the tab 0 action is
+		' skipped.
+		If giPrtMax = 0 Then
+			MsgBox("Printer is not found.", VB.MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+			Exit Sub
+		End If
+		Status_Display.Tab0_Cmd0_1_Click()
+	End Sub
+	
+	Private Sub Cmd0_2_Click(ByVal Sender As System.Object, ByVal Events As System.EventArgs) Handles Cmd0_2.Click
+		' Timer1 is stopped so a tick cannot run MainTimer1 during the call. Afterwards it is
+		' always re-enabled, even if it was off before. If MainCmd0_2_Click throws, it stays off.
+		Timer1.Enabled = False
+		Main.MainCmd0_2_Click()
+		Timer1.Enabled = True
+	End Sub
+	
+	Private Sub Combo0_SelectedIndexChanged(ByVal Sender As System.Object, ByVal Events As System.EventArgs) Handles Combo0.SelectedIndexChanged
+		If bInitializing Then Exit Sub
+		
+		Main.MainCombo0_Click()
+	End Sub
+
+	Private Sub _Pic0_1_Paint(ByVal Sender As Object, ByVal Events As System.Windows.Forms.PaintEventArgs) Handles _Pic0_1.Paint
+        ' The second argument tells Tab0_Pic0_Paint which picture box is painting: 1 here, 2 for
+        ' _Pic0_2.
+        Status_Display.Tab0_Pic0_Paint(Events, 1)
+    End Sub
+
+    Private Sub _Pic0_2_Paint(ByVal Sender As Object, ByVal Events As System.Windows.Forms.PaintEventArgs) Handles _Pic0_2.Paint
+        Status_Display.Tab0_Pic0_Paint(Events, 2)
+
+    End Sub
+
+    Private Sub WebBrowser1_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
+        Status_Display.Tab0_WebBrowser1_ReDraw()
+    End Sub
 End Class
