@@ -106,8 +106,7 @@ Module Common
 
     Public Sub PutProfile_IPTable()
         For i As Integer = 0 To MAX_DIRECT_IP
-            Dim sAddr As String = DirectIPText(i)
-            PutProfileString("DirectIP", "IP" & i, sAddr)
+            PutProfileString("DirectIP", "IP" & i, DirectIPText(i))
         Next
     End Sub
 

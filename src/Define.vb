@@ -223,7 +223,7 @@ Module Define
     ''' <summary>
     ''' 113 entries, indices 0 to 112.
     ''' </summary>
-    Public gtErrMsgTable(112) As typERRMSG
+    Public gtErrMsgTable(MAX_ERRMSG) As typERRMSG
 
     Public giScanTmoFlg As Integer
     Public giScanRunning As Integer
@@ -374,11 +374,10 @@ Module Define
         Public iRTGuideB() As Integer
         Public iCFGuide() As Integer
         Public Sub Initialize()
-            ' 30 entries, indices 0 to 29, the same top value as MAX_RTGUIDE_F, MAX_RTGUIDE_B and
-            ' MAX_CFGUIDE.
-            ReDim Me.iRTGuideF(MAX_DEVICE - 1)
-            ReDim Me.iRTGuideB(MAX_DEVICE - 1)
-            ReDim Me.iCFGuide(MAX_DEVICE - 1)
+            ' 30 entries, indices 0 to 29.
+            ReDim Me.iRTGuideF(MAX_RTGUIDE_F)
+            ReDim Me.iRTGuideB(MAX_RTGUIDE_B)
+            ReDim Me.iCFGuide(MAX_CFGUIDE)
         End Sub
 
     End Structure

@@ -29,7 +29,7 @@ Module Main
         Define.gsSystemPath = System.Environment.SystemDirectory
         Define.gsAppPath = My.Application.Info.DirectoryPath
         Define.gsAppName = My.Application.Info.AssemblyName
-        Define.gsIniFileName = Define.gsAppPath + "\" + Define.gsAppName + ".ini"
+        Define.gsIniFileName = Define.gsAppPath + "\" + Define.gsAppName + Define.FILE_INI
 
         GetProfile_UserTab()
 
@@ -38,9 +38,9 @@ Module Main
         Dim sDrFile As String
         ' The system directory is checked first. The bare file name is then checked against the
         ' current working directory.
-        sDrFile = Define.gsSystemPath & "\" & "PDR45CX2.dll"
+        sDrFile = Define.gsSystemPath & "\" & CXCMD.FILE_USBDLL
         If Not My.Computer.FileSystem.FileExists(sDrFile) Then
-            sDrFile = "PDR45CX2.dll"
+            sDrFile = CXCMD.FILE_USBDLL
             If Not My.Computer.FileSystem.FileExists(sDrFile) Then
                 Define.gbUSBdll = False
             Else
@@ -50,9 +50,9 @@ Module Main
             Define.gbUSBdll = True
         End If
 
-        sDrFile = Define.gsSystemPath & "\" & "PDR46CX2.dll"
+        sDrFile = Define.gsSystemPath & "\" & CXCMD.FILE_NETDLL
         If Not My.Computer.FileSystem.FileExists(sDrFile) Then
-            sDrFile = "PDR46CX2.dll"
+            sDrFile = CXCMD.FILE_NETDLL
             If Not My.Computer.FileSystem.FileExists(sDrFile) Then
                 Define.gbNETdll = False
             Else
@@ -64,7 +64,7 @@ Module Main
 
         ' Either driver on its own is enough. The monitor exits only when both are missing.
         If Define.gbUSBdll = False And Define.gbNETdll = False Then
-            MsgBox("PDR45CX2.dll and PDR46CX2.dllis not found. Status Monitor ends.", vbOKOnly + vbCritical, "XID8600i Status Monitor")
+            MsgBox("PDR45CX2.dll and PDR46CX2.dllis not found. Status Monitor ends.", vbOKOnly + vbCritical, CXModel.STR_TITLE)
             End
         End If
 
@@ -103,20 +103,20 @@ Module Main
         'Administrators Group Check
         Define.gbAdmin = My.User.IsInRole(ApplicationServices.BuiltInRole.Administrator)
         If Not Define.gbAdmin Then
-            ' The prompts appear only when entry 12 is zero. If entries 0 to 12 are all zero, the
-            ' user is told the monitor is display-only.
-            If Define.giUserTab(12) = 0 Then
+            ' The prompts appear only when the USER_STARTUP entry is zero. If entries 0 to
+            ' MAX_USERTAB are all zero, the user is told the monitor is display-only.
+            If Define.giUserTab(Define.USER_STARTUP) = 0 Then
                 Dim iAuthPermit As Integer = 0
-                For i = 0 To 12
+                For i = 0 To Define.MAX_USERTAB
                     iAuthPermit = iAuthPermit + Define.giUserTab(i)
                 Next i
                 If (iAuthPermit = 0) Then
-                    iButton = MsgBox("There is no authority to update printer setting information. Is it all right although it is only displayed?", vbOKCancel + vbQuestion, "XID8600i Status Monitor")
+                    iButton = MsgBox("There is no authority to update printer setting information. Is it all right although it is only displayed?", vbOKCancel + vbQuestion, CXModel.STR_TITLE)
                     If (iButton = vbCancel) Then
                         End
                     End If
                 Else
-                    iButton = MsgBox("There is an authority limited to update printer setting information. Is it all right?", vbOKCancel + vbQuestion, "XID8600i Status Monitor")
+                    iButton = MsgBox("There is an authority limited to update printer setting information. Is it all right?", vbOKCancel + vbQuestion, CXModel.STR_TITLE)
                     If (iButton = vbCancel) Then
                         End
                     End If
@@ -134,20 +134,19 @@ Module Main
 
     Public Sub MainForm_Load_Sub()
         Dim i As Integer
-        Dim ScanRet As Boolean
 
         If (Define.gbUSBdll) Then
-            Dim iPrmType As Integer = 0
-            Dim iPrmOn As Integer = 0
+            Dim iSlot As Integer = 0
+            Dim iScsi As Integer = 0
             Try
                 ' The scan call only tests whether the library can be reached, and its result is
                 ' not used. An exception means the library could not be used.
-                Dim iRtn As Integer = CXCMD.CXCMD_ScanPrinter(iPrmType, iPrmOn)
+                CXCMD.CXCMD_ScanPrinter(iSlot, iScsi)
             Catch ex As Exception
                 ' The stop flag makes MainForm_Activate_Sub end the program once the form
                 ' activates.
                 jbEmgStop = True
-                MsgBox("CX Port Manager is not found. Status Monitor ends.", vbOKOnly + vbExclamation, "XID8600i Status Monitor")
+                MsgBox("CX Port Manager is not found. Status Monitor ends.", vbOKOnly + vbExclamation, CXModel.STR_TITLE)
                 Exit Sub
             End Try
         End If
@@ -157,8 +156,7 @@ Module Main
 
         Define.giScanIPv6 = GetProfile_SettingIPType()
 
-        ScanRet = Printer_Scan()
-        If (ScanRet = False) Then
+        If (Printer_Scan() = False) Then
             jbEmgStop = True
         Else
             If Define.giPrtMax <> 0 Then
@@ -182,12 +180,12 @@ Module Main
                         ' MainCombo0_Click and reselect the printer.
                         MainForm.Combo0.SelectedIndex = iComboPrtIndex
                         MainForm.Combo7_1.SelectedIndex = iComboPrtIndex
-                        If Define.gtScanPrinter(iComboPrtIndex).iType = 0 Then
-                            Define.giPrinterSelectIF = 0
+                        If Define.gtScanPrinter(iComboPrtIndex).iType = Define.LIST_USB Then
+                            Define.giPrinterSelectIF = Define.SEL_USB
                             Define.giSlot = Define.gtScanPrinter(iComboPrtIndex).iSlot
                             Define.giScsi = Define.gtScanPrinter(iComboPrtIndex).iSCSI
                         Else
-                            Define.giPrinterSelectIF = 1
+                            Define.giPrinterSelectIF = Define.SEL_NET
                             If (Define.gbIPv6) Then
                                 For j = 0 To 15
                                     ' giPrtIdx was just set to iComboPrtIndex, so this reads the
@@ -224,7 +222,7 @@ Module Main
             GetPrinterInquiry()
             GetPrinterStatus(Define.giResult, Define.giStatus)
 
-            MainForm.SSTab1.SelectedIndex = 0
+            MainForm.SSTab1.SelectedIndex = Define.TABS_STATUS
             GetPrinterInfomation()
             Status_Display.Tab0_Draw()
 
@@ -239,15 +237,15 @@ Module Main
             MainForm.Visible = True
 
             If (Define.giCmdLineArg = 1) Then
-                TaskbarIcon.iconMenu_Change(1)
+                TaskbarIcon.iconMenu_Change(Define.DISP_MINI)
             Else
                 If (Define.giCmdLineArg = 2) Then
-                    MainForm.SSTab1.SelectedIndex = 7
+                    MainForm.SSTab1.SelectedIndex = Define.TABS_SELECT
                     GetPrinterInfomation()
                     PrinterSelect.Tab7_Draw()
-                    Define.giMinForm = 0
+                    Define.giMinForm = Define.DISP_NORMAL
                 Else
-                    Define.giMinForm = 0
+                    Define.giMinForm = Define.DISP_NORMAL
                 End If
             End If
 
@@ -273,7 +271,7 @@ Module Main
         If (bUnloadMode = True) Then
             Dim iButton As Integer
             MainForm.Timer1.Enabled = False
-            iButton = MsgBox("Would you like to end Status Monitor?", vbYesNo + vbQuestion, "XID8600i Status Monitor")
+            iButton = MsgBox("Would you like to end Status Monitor?", vbYesNo + vbQuestion, CXModel.STR_TITLE)
             If (iButton = vbYes) Then
                 TaskbarIcon.Dispose()
                 Define.gbCmdWait = False
@@ -294,7 +292,7 @@ Module Main
     End Sub
 
     Public Sub MainTimer1()
-        Dim MainForm_ret As Integer
+        Dim iErrLevel As Integer
         ' Timer1 ticks every 200 ms and the counter rises by 2, so a poll runs on every tenth
         ' tick, about every 2 seconds. The ticks in between only handle show, hide and close
         ' requests.
@@ -329,10 +327,10 @@ Module Main
 
             If (Define.giPrtMax <> 0) Then
                 GetPrinterStatus(Define.giResult, Define.giStatus)
-                If ((MainForm.Visible = True) And (MainForm.SSTab1.SelectedIndex = 0)) Then
+                If ((MainForm.Visible = True) And (MainForm.SSTab1.SelectedIndex = Define.TABS_STATUS)) Then
                     GetPrinterInfomation()
                 End If
-                If ((GetPort = 1) And (MainForm.Visible = True) And (MainForm.SSTab1.SelectedIndex = 7)) Then
+                If ((GetPort = 1) And (MainForm.Visible = True) And (MainForm.SSTab1.SelectedIndex = Define.TABS_SELECT)) Then
                     GetPrinterInfomation()
                     PrinterSelect.Tab7_Draw()
                 End If
@@ -343,7 +341,7 @@ Module Main
             If (Define.giPrtMax = 0) Then
                 Define.giResult = 0
                 Define.giStatus = 0
-                If ((GetPort <> 0) And (MainForm.Visible = True) And (MainForm.SSTab1.SelectedIndex = 7)) Then
+                If ((GetPort <> 0) And (MainForm.Visible = True) And (MainForm.SSTab1.SelectedIndex = Define.TABS_SELECT)) Then
                     PrinterSelect.Tab7_Draw()
                 End If
             End If
@@ -358,17 +356,17 @@ Module Main
                 If (iErrCode = &H2010000) Or (iErrCode = &H2020000) Or (Define.giResult = -&H2000004) Or (Define.giResult = -&H9000002) Then
                     Define.giPrtMax = 0
                 End If
-                MainForm_ret = CXError.GetErrorLevel(Define.giResult)
+                iErrLevel = CXError.GetErrorLevel(Define.giResult)
             Else
-                MainForm_ret = 0
+                iErrLevel = 0
             End If
 
             If (MainForm.Visible = True) Then
-                If (MainForm.SSTab1.SelectedIndex = 0) Then
+                If (MainForm.SSTab1.SelectedIndex = Define.TABS_STATUS) Then
                     ' A full redraw happens only when a watched value has changed since the last
                     ' snapshot, or when the error level is 4 or more. Otherwise only the changing
                     ' fields are redrawn. Every full redraw must refresh the snapshot below.
-                    If ((jiErrorCode <> Define.giResult + Define.giLamiResult) Or (jiPrtStatus <> Define.giStatus) Or (jiLamStatus <> Define.giLamiStatus) Or (jiPrtMax <> Define.giPrtMax) Or (jiCleanIcon <> Define.gtInfo.iCleanIcon) Or (MainForm_ret >= 4)) Then
+                    If ((jiErrorCode <> Define.giResult + Define.giLamiResult) Or (jiPrtStatus <> Define.giStatus) Or (jiLamStatus <> Define.giLamiStatus) Or (jiPrtMax <> Define.giPrtMax) Or (jiCleanIcon <> Define.gtInfo.iCleanIcon) Or (iErrLevel >= 4)) Then
                         Status_Display.Tab0_Draw()
                         jiPrtMax = Define.giPrtMax
                         jiErrorCode = Define.giResult + Define.giLamiResult
@@ -382,10 +380,10 @@ Module Main
             Else
                 ' While hidden, an error level of 3 or more brings the window back on the status
                 ' tab.
-                If (MainForm_ret >= 3) Then
+                If (iErrLevel >= 3) Then
                     MainForm.Visible = True
-                    MainForm.SSTab1.SelectedIndex = 0
-                    Define.giMinForm = 0
+                    MainForm.SSTab1.SelectedIndex = Define.TABS_STATUS
+                    Define.giMinForm = Define.DISP_NORMAL
                     Status_Display.Tab0_Draw()
                     jiPrtMax = Define.giPrtMax
                     jiErrorCode = Define.giResult + Define.giLamiResult
@@ -395,7 +393,7 @@ Module Main
                 End If
             End If
 
-            If (MainForm_ret >= 4) Then
+            If (iErrLevel >= 4) Then
                 ' The timer is stopped while the modal box is open, because Windows Forms timers
                 ' still fire during it. Without this, polls and further message boxes would stack
                 ' up.
@@ -403,37 +401,37 @@ Module Main
                 Dim sErrMsg As String
                 sErrMsg = ""
                 CXError.GetErrorMsg(Define.giResult, sErrMsg)
-                MsgBox(sErrMsg, vbOKOnly + vbCritical, "XID8600i Status Monitor")
+                MsgBox(sErrMsg, vbOKOnly + vbCritical, CXModel.STR_TITLE)
                 MainForm.Timer1.Enabled = True
             End If
 
         Else
-            ' A value of -1 asks for an exit from the timer. It runs the same confirmation as a
-            ' user close. A cancel leaves the flag True and restores the minimised state of 0.
-            If (Define.giMinForm = -1) Then
-                Dim iEndFlag As Boolean
+            ' DISP_END asks for an exit from the timer. It runs the same confirmation as a user
+            ' close. A cancel leaves the flag True and restores giMinForm to DISP_NORMAL.
+            If (Define.giMinForm = Define.DISP_END) Then
+                Dim bCancel As Boolean
                 MainForm.Timer1.Enabled = False
-                MainForm_Closing_Sub(iEndFlag, True)
-                If (iEndFlag = False) Then
+                MainForm_Closing_Sub(bCancel, True)
+                If (bCancel = False) Then
                     MainForm_Closed_Sub()
                     Exit Sub
                 Else
-                    Define.giMinForm = 0
+                    Define.giMinForm = Define.DISP_NORMAL
                     MainForm.Timer1.Enabled = True
                 End If
             End If
 
-            ' A value of 0 means the window should be shown and 1 means hidden. This branch brings
-            ' the form's visibility in line with that.
+            ' DISP_NORMAL means the window should be shown and DISP_MINI means hidden. This branch
+            ' brings the form's visibility in line with that.
             If (MainForm.Visible = False) Then
-                If (Define.giMinForm = 0) Then
+                If (Define.giMinForm = Define.DISP_NORMAL) Then
                     MainForm.Visible = True
                     ' Setting the counter to 20 makes the very next tick run a poll at once, so a
                     ' window just shown gets fresh status.
                     jiTCount1 = 20
                 End If
             Else
-                If (Define.giMinForm = 1) Then
+                If (Define.giMinForm = Define.DISP_MINI) Then
                     MainForm.Visible = False
                 End If
             End If
@@ -452,7 +450,7 @@ Module Main
         ' Tab indexes do not match the module numbers. Index 9 draws Tab6, 6 draws Tab8 and 8
         ' draws Tab9.
         Select Case (MainForm.SSTab1.SelectedIndex)
-            Case 0
+            Case Define.TABS_STATUS
                 ' The combo is brought back to the current printer only when there is a choice of
                 ' printers and the combo already holds a selection.
                 If (Define.giPrtMax > 1) And (MainForm.Combo0.SelectedIndex <> Define.giPrtIdx) Then
@@ -468,25 +466,25 @@ Module Main
                 jiLamStatus = Define.giLamiStatus
                 jiCleanIcon = Define.gtInfo.iCleanIcon
 
-            Case 1
+            Case Define.TABS_SETTING
                 Condition_Set.Tab1_Draw()
 
-            Case 2
+            Case Define.TABS_RETRANSF
                 Card_Retransfer.Tab2_Draw()
 
-            Case 3
+            Case Define.TABS_CARDFIX
                 Card_Fix.Tab3_Draw()
 
-            Case 4
+            Case Define.TABS_MEDIA
                 Media_Detail.Tab4_Draw()
 
-            Case 5
+            Case Define.TABS_PROPERTY
                 Printer_Property.Tab5_Draw()
 
-            Case 9
+            Case Define.TABS_OTHER
                 Other.Tab6_Draw()
 
-            Case 7
+            Case Define.TABS_SELECT
                 If (Define.giPrtMax > 1) And (MainForm.Combo7_1.SelectedIndex <> Define.giPrtIdx) Then
                     If MainForm.Combo7_1.SelectedIndex >= 0 Then
                         MainForm.Combo7_1.SelectedIndex = Define.giPrtIdx
@@ -494,10 +492,10 @@ Module Main
                 End If
                 PrinterSelect.Tab7_Draw()
 
-            Case 6
+            Case Define.TABS_LAMINATE
                 Laminator_Set.Tab8_Draw()
 
-            Case 8
+            Case Define.TABS_SECLOCK
                 SecurityLock_Set.Tab9_Draw()
 
         End Select
@@ -505,19 +503,17 @@ Module Main
     End Sub
 
     Public Sub MainMini_Click()
-        TaskbarIcon.iconMenu_Change(1)
+        TaskbarIcon.iconMenu_Change(Define.DISP_MINI)
     End Sub
 
     '-------------------------------------------------------------------------------
     Public Function Printer_Scan() As Boolean
-        Dim iScan As Integer
-        iScan = GetScanPrinter()
-        If (iScan = -1) Then
+        If (GetScanPrinter() = -1) Then
             ' No poll may ask again while the box is open, and the stop flag is set before it, so
             ' the form's activation when the box closes ends the program.
             MainForm.Timer1.Enabled = False
             jbEmgStop = True
-            MsgBox("CX Port Manager is not found. Status Monitor ends.", vbOKOnly + vbExclamation, "XID8600i Status Monitor")
+            MsgBox("CX Port Manager is not found. Status Monitor ends.", vbOKOnly + vbExclamation, CXModel.STR_TITLE)
             ' Timer2 clears gbCmdWait and then turns itself off. Starting it here clears the flag
             ' about 10 ms later.
             MainForm.Timer2.Interval = 10
@@ -534,12 +530,12 @@ Module Main
         MainForm.Combo7_1.SelectedIndex = 0
 
         If Define.giPrtMax <> 0 Then
-            If Define.gtScanPrinter(Define.giPrtIdx).iType = 0 Then
-                Define.giPrinterSelectIF = 0
+            If Define.gtScanPrinter(Define.giPrtIdx).iType = Define.LIST_USB Then
+                Define.giPrinterSelectIF = Define.SEL_USB
                 Define.giSlot = Define.gtScanPrinter(Define.giPrtIdx).iSlot
                 Define.giScsi = Define.gtScanPrinter(Define.giPrtIdx).iSCSI
             Else
-                Define.giPrinterSelectIF = 1
+                Define.giPrinterSelectIF = Define.SEL_NET
                 If (Define.gbIPv6) Then
                     Dim j As Integer
                     For j = 0 To 15
@@ -554,8 +550,8 @@ Module Main
             End If
             Define.gsComboPrinterName = Define.gtScanPrinter(Define.giPrtIdx).sComboName
         Else
-            ' A value of -1 marks that no printer is selected, so no interface can be used.
-            Define.giPrinterSelectIF = -1
+            ' SEL_NOP marks that no printer is selected, so no interface can be used.
+            Define.giPrinterSelectIF = Define.SEL_NOP
         End If
         Define.gbComboFlg = False
 
@@ -565,10 +561,7 @@ Module Main
 
 
     Public Sub MainCmd0_2_Click()
-        Dim Refresh_Ret As Integer
-
-        Refresh_Ret = MsgBox("Would you like to refresh the status of Online Printers?", vbOKCancel + vbQuestion, "XID8600i Status Monitor")
-        If (Refresh_Ret = vbOK) Then
+        If (MsgBox("Would you like to refresh the status of Online Printers?", vbOKCancel + vbQuestion, CXModel.STR_TITLE) = vbOK) Then
             Printer_Scan()
             ' The status display is redrawn only when the scan changed the printer count.
             If (jiPrtMax <> Define.giPrtMax) Then
@@ -599,12 +592,12 @@ Module Main
 
             ' This handler runs only for user selections, and it copies the chosen printer's
             ' interface details before querying it.
-            If Define.gtScanPrinter(Define.giPrtIdx).iType = 0 Then
-                Define.giPrinterSelectIF = 0
+            If Define.gtScanPrinter(Define.giPrtIdx).iType = Define.LIST_USB Then
+                Define.giPrinterSelectIF = Define.SEL_USB
                 Define.giSlot = Define.gtScanPrinter(Define.giPrtIdx).iSlot
                 Define.giScsi = Define.gtScanPrinter(Define.giPrtIdx).iSCSI
             Else
-                Define.giPrinterSelectIF = 1
+                Define.giPrinterSelectIF = Define.SEL_NET
                 If (Define.gbIPv6) Then
                     Dim j As Integer
                     For j = 0 To 15

@@ -45,16 +45,16 @@ Public NotInheritable Class TaskbarIcon
 	End Sub
 
 	Private Sub notifyIcon1_DoubleClick(ByVal Sender As Object, ByVal Events As EventArgs) Handles notifyIcon1.DoubleClick
-		iconMenu_Change(0)
+		iconMenu_Change(DISP_NORMAL)
 	End Sub
 
 	Private Sub menuItem1_Click(ByVal Sender As Object, ByVal Events As EventArgs) Handles menuItem1.Click
 		' -1 in giMinForm is the exit request.
-		giMinForm = -1 'exit
+		giMinForm = DISP_END 'exit
 	End Sub
 
 	Private Sub menuItem2_Click(ByVal Sender As Object, ByVal Events As EventArgs) Handles menuItem2.Click
-		iconMenu_Change(0)
+		iconMenu_Change(DISP_NORMAL)
 	End Sub
 
 	''' <summary>
@@ -63,7 +63,7 @@ Public NotInheritable Class TaskbarIcon
 	''' </summary>
 	Public Sub iconMenu_Change(ByVal menuType As Integer)
 		giMinForm = menuType
-		If (menuType = 1) Then
+		If (menuType = DISP_MINI) Then
 			notifyIcon1.ContextMenu = contextMenu1
 		Else
 			notifyIcon1.ContextMenu = Nothing
