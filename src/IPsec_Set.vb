@@ -115,12 +115,12 @@ Module IPsec_Set
 
         Dim ResCode As Integer
 
-        Dim pd As Integer
+        Dim PasswordLen As Integer
 
         ResCode = 0
 
         If (sFilename = "") Then
-            Return -1
+            Return RET_ERROR
         End If
 
         bData = My.Computer.FileSystem.ReadAllBytes(sFilename)
@@ -134,26 +134,26 @@ Module IPsec_Set
                 bData(DataLen) = 0
                 DataLen = DataLen + 1
                 iRet = Common.DownLoadData(bData(0), 128, DataLen)
-                If iRet <> 0 Then
+                If iRet <> RET_NOERR Then
                     CXError.GetErrorMsg(iRet, sErr)
                     MsgBox("It fails to download preshared key." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
                     Return iRet
                 End If
                 ' Mode 1 is set only after the key has reached the printer.
                 iRet = Common.SetIPSecMode(1)
-                If iRet <> 0 Then
+                If iRet <> RET_NOERR Then
                     CXError.GetErrorMsg(iRet, sErr)
                     MsgBox("It fails to setting IP Sec mode." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
                     Return iRet
                 End If
                 iRet = Common.PutSyncTime()
-                If iRet <> 0 Then
+                If iRet <> RET_NOERR Then
                     CXError.GetErrorMsg(iRet, sErr)
                     MsgBox("It fails to setting Sync Time." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
                     Return iRet
                 End If
                 iRet = Common.GetIPSecMode()
-                If iRet <> 0 Then
+                If iRet <> RET_NOERR Then
                     CXError.GetErrorMsg(iRet, sErr)
                     MsgBox("It fails to get IP Sec mode." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
                     Return iRet
@@ -165,8 +165,8 @@ Module IPsec_Set
                 pbPrivateKey = New Byte(8193) {}
                 ' Spaces around the password are ignored.
                 psd = Trim(sPassword)
-                pd = Len(psd)
-                If pd = 0 Then
+                PasswordLen = Len(psd)
+                If PasswordLen = 0 Then
                     MsgBox("There is no password of certificate.", MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
                     Return -150994945 'Failed to IP Sec Setting
                 End If
@@ -174,18 +174,18 @@ Module IPsec_Set
                 For i = 0 To 255
                     pbCert(i) = 0
                 Next i
-                For i = 0 To pd - 1
+                For i = 0 To PasswordLen - 1
                     pbCert(i) = Asc(Mid(psd, i + 1, 1))
                 Next i
                 ' Counts that terminator: "abc" is sent as 4 bytes. At 256 characters no
                 ' terminator is counted.
-                If pd < 256 Then
-                    pd = pd + 1
+                If PasswordLen < 256 Then
+                    PasswordLen = PasswordLen + 1
                 End If
                 ' The DLL writes each key from offset 2, leaving bytes 0 and 1 for a length
                 ' prefix. Any DLL error is replaced by -150994945.
-                iRet = CXCMD.CXIKE_Pkcs12(bData(0), DataLen, pbCert(0), pd, pbPublicKey(2), PublicKeyLen, pbPrivateKey(2), PrivateKeyLen)
-                If iRet <> 0 Then
+                iRet = CXCMD.CXIKE_Pkcs12(bData(0), DataLen, pbCert(0), PasswordLen, pbPublicKey(2), PublicKeyLen, pbPrivateKey(2), PrivateKeyLen)
+                If iRet <> RET_NOERR Then
                     iRet = -150994945
                     CXError.GetErrorMsg(iRet, sErr)
                     MsgBox("It fails to convert(DLL) printer certificate key." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
@@ -197,7 +197,7 @@ Module IPsec_Set
                 pbPublicKey(1) = PublicKeyLen And 255
                 PublicKeyLen = PublicKeyLen + 2
                 iRet = Common.DownLoadData(pbPublicKey(0), 129, PublicKeyLen)
-                If iRet <> 0 Then
+                If iRet <> RET_NOERR Then
                     CXError.GetErrorMsg(iRet, sErr)
                     MsgBox("It fails to download public key." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
                     Return iRet
@@ -206,33 +206,33 @@ Module IPsec_Set
                 pbPrivateKey(1) = PrivateKeyLen And 255
                 PrivateKeyLen = PrivateKeyLen + 2
                 iRet = Common.DownLoadData(pbPrivateKey(0), 130, PrivateKeyLen)
-                If iRet <> 0 Then
+                If iRet <> RET_NOERR Then
                     CXError.GetErrorMsg(iRet, sErr)
                     MsgBox("It fails to download private key." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
                     Return iRet
                 End If
                 ' The password is sent after both keys. Mode 2 is set only once all three are on
                 ' the printer.
-                iRet = Common.DownLoadData(pbCert(0), 131, pd)
-                If iRet <> 0 Then
+                iRet = Common.DownLoadData(pbCert(0), 131, PasswordLen)
+                If iRet <> RET_NOERR Then
                     CXError.GetErrorMsg(iRet, sErr)
                     MsgBox("It fails to download password." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
                     Return iRet
                 End If
                 iRet = Common.SetIPSecMode(2)
-                If iRet <> 0 Then
+                If iRet <> RET_NOERR Then
                     CXError.GetErrorMsg(iRet, sErr)
                     MsgBox("It fails to setting IP Sec mode." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
                     Return iRet
                 End If
                 iRet = Common.PutSyncTime()
-                If iRet <> 0 Then
+                If iRet <> RET_NOERR Then
                     CXError.GetErrorMsg(iRet, sErr)
                     MsgBox("It fails to setting Sync Time." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
                     Return iRet
                 End If
                 iRet = Common.GetIPSecMode()
-                If iRet <> 0 Then
+                If iRet <> RET_NOERR Then
                     CXError.GetErrorMsg(iRet, sErr)
                     MsgBox("It fails to get IP Sec mode." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
                     Return iRet
@@ -244,7 +244,7 @@ Module IPsec_Set
                 pbCert = New Byte(8193) {}
                 ' Same offset-2 layout as the keys, with the length prefix filled in below.
                 iRet = CXCMD.CXIKE_DerToPem(bData(0), DataLen, pbCert(2), CertLen)
-                If iRet <> 0 Then
+                If iRet <> RET_NOERR Then
                     iRet = -150994945
                     CXError.GetErrorMsg(iRet, sErr)
                     MsgBox("It fails to convert(DLL) CA Certificate data." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
@@ -254,7 +254,7 @@ Module IPsec_Set
                 pbCert(1) = CertLen And 255
                 CertLen = CertLen + 2
                 iRet = Common.DownLoadData(pbCert(0), 132, CertLen)
-                If iRet <> 0 Then
+                If iRet <> RET_NOERR Then
                     CXError.GetErrorMsg(iRet, sErr)
                     MsgBox("It fails to download CA Certificate data." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
                     Return iRet

@@ -35,7 +35,7 @@ Module IPv6_SetGet
             '「設定する」ボタン
             IPv6Set_BtnLists(0).Enabled = True
             'Administrator権限なしはボタンを有効にしない
-            If (gbAdmin = False And giUserTab(7) = 0) Then
+            If (gbAdmin = False And giUserTab(USER_SELECT) = 0) Then
                 ' A nonzero giUserTab(7) keeps the button enabled even without administrator
                 ' rights.
                 IPv6Set_BtnLists(0).Enabled = False
@@ -84,7 +84,6 @@ Module IPv6_SetGet
     '
 
     Public Sub IPv6Set_Draw(ByVal IPv6Set_TxtLists() As System.Windows.Forms.TextBox)
-        Dim r As Integer
         Dim sDataStr As String
 
 
@@ -125,11 +124,11 @@ Module IPv6_SetGet
 
         'IPv6 Addressの表示
         sDataStr = ""
-        r = IPv6ToString(gtInfo.cIPv6Addr0, sDataStr)
+        IPv6ToString(gtInfo.cIPv6Addr0, sDataStr)
         IPv6Set_TxtLists(0).Text = sDataStr & ""
         'Default Gatewayの表示
         sDataStr = ""
-        r = IPv6ToString(gtInfo.cIPv6Gateway, sDataStr)
+        IPv6ToString(gtInfo.cIPv6Gateway, sDataStr)
         IPv6Set_TxtLists(1).Text = sDataStr & ""
         'Subnet Prefix Lengthの表示
         IPv6Set_TxtLists(2).Text = Str(gtInfo.iIPv6PrefixLen)
@@ -154,22 +153,21 @@ Module IPv6_SetGet
 
     Public Sub IPv6Get_Draw(ByVal IPv6Get_LblLists() As System.Windows.Forms.Label)
         Dim sDataStr As String
-        Dim r As Integer
 
         'IPv6 Stateful Address
         '   状態
         sDataStr = ""
-        r = IPv6ToString(gtInfo.cIPv6Addr1, sDataStr)
+        IPv6ToString(gtInfo.cIPv6Addr1, sDataStr)
         IPv6Get_LblLists(0).Text = sDataStr & ""
         'IPv6 Stateless Address
         '   状態
         sDataStr = ""
-        r = IPv6ToString(gtInfo.cIPv6Addr2, sDataStr)
+        IPv6ToString(gtInfo.cIPv6Addr2, sDataStr)
         IPv6Get_LblLists(1).Text = sDataStr & ""
         'IPv6 Link Local Address
         '   状態
         sDataStr = ""
-        r = IPv6ToString(gtInfo.cIPv6Addr3, sDataStr)
+        IPv6ToString(gtInfo.cIPv6Addr3, sDataStr)
         IPv6Get_LblLists(2).Text = sDataStr & ""
 
     End Sub
@@ -232,7 +230,7 @@ Module IPv6_SetGet
         ' PutPrinterStatus returns nonzero on failure. GetErrorMsg turns that code into the
         ' message shown.
         ret = PutPrinterStatus()
-        If ret <> 0 Then
+        If ret <> RET_NOERR Then
             GetErrorMsg(ret, stRetMsg)
             MsgBox(stRetMsg, MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "XID8600i Status Monitor")
             Exit Sub

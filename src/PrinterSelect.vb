@@ -23,7 +23,7 @@ Module PrinterSelect
         MainForm.Combo7_2.Items.Add("60min")
 
         'IP Address, DHCP, IPSec, Sync Time, IPv6 Config
-        If gbAdmin = False And giUserTab(7) = 0 Then
+        If gbAdmin = False And giUserTab(USER_SELECT) = 0 Then
             ' Users who are not admin and have no tab 7 rights cannot use these commands.
             MainForm.Command7_2.Enabled = False
             MainForm.Command7_3.Enabled = False
@@ -96,7 +96,7 @@ Module PrinterSelect
         End If
 
         '                                                          Printer Interface
-        If (giPrinterSelectIF = 1) Then
+        If (giPrinterSelectIF = SEL_NET) Then
             ' For giPrinterSelectIF 1, interface, DHCP, IPSec and IPv6 settings are view-only, and
             ' the current address labels are enabled instead.
             MainForm.MainForm_RadioButtonListTab7_1(0).Enabled = False '              Printre IF - SCSI
@@ -118,7 +118,7 @@ Module PrinterSelect
             MainForm.MainForm_RadioButtonListTab7_4(0).Enabled = False '              IPSec type - AH
             MainForm.MainForm_RadioButtonListTab7_4(1).Enabled = False '              IPSec type - ESP
             MainForm.Command7_2.Enabled = False
-            If gbAdmin = False And giUserTab(7) = 0 Then
+            If gbAdmin = False And giUserTab(USER_SELECT) = 0 Then
                 MainForm.Command7_3.Enabled = False
             Else
                 MainForm.Command7_3.Enabled = True
@@ -145,7 +145,7 @@ Module PrinterSelect
             MainForm.MainForm_RadioButtonListTab7_3(1).Enabled = True '               IPSec - On
             MainForm.MainForm_RadioButtonListTab7_4(0).Enabled = True '               IPSec type - AH
             MainForm.MainForm_RadioButtonListTab7_4(1).Enabled = True '               IPSec type - ESP
-            If gbAdmin = False And giUserTab(7) = 0 Then
+            If gbAdmin = False And giUserTab(USER_SELECT) = 0 Then
                 MainForm.Command7_3.Enabled = False
             Else
                 MainForm.Command7_3.Enabled = True
@@ -210,7 +210,7 @@ Module PrinterSelect
         End If
 
         '                                                          IPv6 Address
-        If giPrinterSelectIF = 1 Then '                        Printer Interface
+        If giPrinterSelectIF = SEL_NET Then '                  Printer Interface
             ' In IPv4 mode the current address is shown in the label. In IPv6 mode the IPv4 boxes
             ' are blanked.
             If gbIPv6 = False Then '                           IPv4 mode
@@ -302,7 +302,7 @@ Module PrinterSelect
         Next
 
         ' For any other interface value, only the host name changes before the status is sent.
-        If giPrinterSelectIF = 0 Then '              Ethernet
+        If giPrinterSelectIF = SEL_USB Then '        Ethernet
 
             '                                                      IP Address
             sBuff = Trim(MainForm.MainForm_TextBoxListTab7(1).Text)
@@ -461,12 +461,12 @@ Module PrinterSelect
         ' giDeviceList.
         If giPrtMax > 0 And iIndex < giPrtMax Then '               Select Scan Printer
             giPrtIdx = iIndex
-            If gtScanPrinter(giPrtIdx).iType = 0 Then
-                giPrinterSelectIF = 0
+            If gtScanPrinter(giPrtIdx).iType = LIST_USB Then
+                giPrinterSelectIF = SEL_USB
                 giSlot = gtScanPrinter(giPrtIdx).iSlot
                 giScsi = gtScanPrinter(giPrtIdx).iSCSI
             Else
-                giPrinterSelectIF = 1
+                giPrinterSelectIF = SEL_NET
                 If gbIPv6 = True Then
                     For ii = 0 To 15
                         gcIPAddr(ii) = gtScanPrinter(giPrtIdx).cIPv6Addr(ii)
@@ -500,23 +500,23 @@ Module PrinterSelect
             iPrinter = giDeviceList(iIndex)
             ' A giDeviceList value of 13 starts deletion of the direct-IP printer selected before,
             ' found through giSelectedPrinter rather than through the clicked entry.
-            If iPrinter = 13 Then
+            If iPrinter = LIST_DEL Then
                 iPrinter = giDeviceList(giSelectedPrinter) '            Direct IP Printer
                 ' Codes 100 to 109 and 200 to 209 map to gcDirectIP slots 0 to 9; for example, 203
                 ' gives slot 3. Any other value gives RET_ERROR and nothing is deleted.
-                If iPrinter >= 200 Then
-                    iPrinter = iPrinter - 200
-                ElseIf iPrinter >= 100 Then
-                    iPrinter = iPrinter - 100
+                If iPrinter >= LISTOF_REG Then
+                    iPrinter = iPrinter - LISTOF_REG
+                ElseIf iPrinter >= LISTOF_DIP Then
+                    iPrinter = iPrinter - LISTOF_DIP
                 Else
                     iPrinter = RET_ERROR
                 End If
 
-                If iPrinter >= 0 And iPrinter <= 9 Then
+                If iPrinter >= 0 And iPrinter <= MAX_DIRECT_IP Then
                     If gbIPv6 = True Then '                        Select Direct IP Printer (IPv6)
                         ' Column 16 holds the stored address length. An entry is offered for
                         ' deletion only when its length matches the current gbIPv6 mode.
-                        If gcDirectIP(iPrinter, 16) = AF_INET6_ADDR_LEN Then
+                        If gcDirectIP(iPrinter, AF_INET6_ADDR_LEN) = AF_INET6_ADDR_LEN Then
                             For ii = 0 To 15
                                 sIPv6Buf(ii) = gcDirectIP(iPrinter, ii)
                             Next
@@ -524,7 +524,7 @@ Module PrinterSelect
                             iDirectIP = iPrinter
                         End If
                     Else '                                            Select Direct IP Printer (IPv4)
-                        If gcDirectIP(iPrinter, 16) = 4 Then
+                        If gcDirectIP(iPrinter, AF_INET6_ADDR_LEN) = AF_INET_ADDR_LEN Then
                             For ii = 0 To 3
                                 sIPv6Buf(ii) = gcDirectIP(iPrinter, ii)
                             Next
@@ -541,11 +541,10 @@ Module PrinterSelect
                 ' never stays selected.
                 If iDirectIP >= 0 Then
                     iRet = MsgBox(sIPv6Addr & " This printer is deleted.", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "XID8600i Status Monitor")
-                    ' MsgBox returns 1 for OK.
-                    If iRet = 1 Then '                              Delete Direct IP Printer
+                    If iRet = MsgBoxResult.Ok Then '                Delete Direct IP Printer
                         ' A zero length marks the slot free. The address bytes remain, but only
                         ' the length is checked when slots are reused.
-                        gcDirectIP(iPrinter, 16) = 0
+                        gcDirectIP(iPrinter, AF_INET6_ADDR_LEN) = 0
                         giSelectedPrinter = 30
                         MainForm.Combo7_1.Text = "Scan Printer..."
                         giScanDirect = 0
@@ -558,7 +557,7 @@ Module PrinterSelect
                 Else
                     giSelectedPrinter = MainForm.Combo7_1.SelectedIndex
                 End If
-            ElseIf giDeviceList(iIndex) >= 100 Then
+            ElseIf giDeviceList(iIndex) >= LISTOF_DIP Then
                 giSelectedPrinter = MainForm.Combo7_1.SelectedIndex
             Else
                 giSelectedPrinter = MainForm.Combo7_1.SelectedIndex
@@ -577,7 +576,7 @@ Module PrinterSelect
     Sub PrinterSelect_Scan_Click() '                               Searching Direct IP printer
 
         Dim iRet As Integer
-        Dim iCurConnNo As Integer = 1
+        Dim iAddrLen As Integer = 1
         Dim iDirectIP As Integer = RET_ERROR
         Dim ii As Integer
         Dim jj As Integer
@@ -587,24 +586,24 @@ Module PrinterSelect
         ' Text that is empty, a placeholder or a device name is not parsed as an address and leads
         ' to a plain rescan.
         If sIpAddr = "" Then
-            iCurConnNo = 0
+            iAddrLen = 0
         End If
 
         If sIpAddr = "No Printer" Then
-            iCurConnNo = 0
+            iAddrLen = 0
         End If
 
         ' Option Compare Text makes these prefix tests case-insensitive, so "usb:" also counts as
         ' a device name rather than an address.
         If (Left(sIpAddr, 4) = "USB:") Then
-            iCurConnNo = 0
+            iAddrLen = 0
         End If
 
         If (Left(sIpAddr, 4) = "NET:") Then
-            iCurConnNo = 0
+            iAddrLen = 0
         End If
 
-        If iCurConnNo > 0 Then
+        If iAddrLen > 0 Then
 
             ' The whole 16-byte buffer is cleared so an IPv4 entry stores zeros in bytes 4 to 15.
             For ii = 0 To AF_INET6_ADDR_LEN - 1 '                  Address buffer initialize
@@ -616,33 +615,33 @@ Module PrinterSelect
                 ' converter produces, for use in the prompts.
                 iRet = StringToIPv4(sIpV6, sIpAddr, 255)
                 If iRet < 0 Then
-                    iCurConnNo = 0
+                    iAddrLen = 0
                 Else
-                    iCurConnNo = AF_INET_ADDR_LEN
+                    iAddrLen = AF_INET_ADDR_LEN
                     IPv4ToString(sIpV6, sIpAddr)
                 End If
             Else
                 iRet = StringToIPv6(sIpV6, sIpAddr)
                 If iRet < 0 Then
-                    iCurConnNo = 0
+                    iAddrLen = 0
                 Else
-                    iCurConnNo = AF_INET6_ADDR_LEN
+                    iAddrLen = AF_INET6_ADDR_LEN
                     IPv6ToString(sIpV6, sIpAddr)
                 End If
             End If
 
         End If
 
-        If iCurConnNo > 0 Then
+        If iAddrLen > 0 Then
 
             '  Check input direct IP address is contained  gcDirectIP
 
-            For ii = 0 To 9
+            For ii = 0 To MAX_DIRECT_IP
                 ' A match needs the same length and the same leading bytes. The first matching
                 ' slot wins.
-                If gcDirectIP(ii, AF_INET6_ADDR_LEN) = iCurConnNo Then
+                If gcDirectIP(ii, AF_INET6_ADDR_LEN) = iAddrLen Then
                     iDirectIP = ii
-                    For jj = 0 To iCurConnNo - 1
+                    For jj = 0 To iAddrLen - 1
                         If sIpV6(jj) <> gcDirectIP(ii, jj) Then
                             iDirectIP = -1
                             Exit For
@@ -655,57 +654,57 @@ Module PrinterSelect
             Next
 
             If iDirectIP >= 0 Then '                               Already Direct IP Printer
-                giScanDirect = iCurConnNo
+                giScanDirect = iAddrLen
                 ' A negative value means the address is already in the list and leads to the
                 ' "searched" prompt.
-                iCurConnNo = -iCurConnNo
+                iAddrLen = -iAddrLen
                 For jj = 0 To 15
                     gcIPAddr(jj) = sIpV6(jj)
                 Next
             Else '                                                 New Direct IP Printer
                 iRet = MsgBox(sIpAddr & " This printer is added.", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "XID8600i Status Monitor")
                 ' Cancel leaves the list unchanged and skips the scan.
-                If iRet <> 1 Then
+                If iRet <> MsgBoxResult.Ok Then
                     Exit Sub
                 End If
                 iDirectIP = -1
-                For ii = 0 To 9
+                For ii = 0 To MAX_DIRECT_IP
                     ' The new address goes into the first slot whose length is 0.
                     If gcDirectIP(ii, AF_INET6_ADDR_LEN) = 0 Then
                         For jj = 0 To 15
                             gcDirectIP(ii, jj) = sIpV6(jj)
                             gcIPAddr(jj) = sIpV6(jj)
                         Next
-                        gcDirectIP(ii, 16) = iCurConnNo
+                        gcDirectIP(ii, AF_INET6_ADDR_LEN) = iAddrLen
                         iDirectIP = ii
                         Exit For
                     End If
                 Next
                 If iDirectIP >= 0 Then
-                    giScanDirect = iCurConnNo
+                    giScanDirect = iAddrLen
                 Else
                     ' When all 10 slots are in use, the address is not stored and the code falls
                     ' back to a full rescan prompt.
                     giScanDirect = 0
-                    iCurConnNo = 0
+                    iAddrLen = 0
                 End If
             End If
         Else
             giScanDirect = 0
         End If
 
-        ' iRet is reused. After a new address is added, iCurConnNo stays positive and no prompt is
+        ' iRet is reused. After a new address is added, iAddrLen stays positive and no prompt is
         ' shown here, so the OK (1) from the add prompt lets the scan go ahead without a second
         ' question.
-        If iCurConnNo = 0 Then
+        If iAddrLen = 0 Then
             iRet = MsgBox("Would you like to refresh the status of Online Printers?", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "XID8600i Status Monitor")
         End If
-        If iCurConnNo < 0 Then
+        If iAddrLen < 0 Then
             iRet = MsgBox(sIpAddr & " This printer is searched.", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "XID8600i Status Monitor")
         End If
 
         ' Any answer other than OK (1) ends here without scanning.
-        If iRet <> 1 Then
+        If iRet <> MsgBoxResult.Ok Then
             Exit Sub
         End If
 
@@ -725,12 +724,12 @@ Module PrinterSelect
             MainForm.Combo7_1.SelectedIndex = 0
             giPrtIdx = 0
         End If
-        If gtScanPrinter(giPrtIdx).iType = 0 Then
-            giPrinterSelectIF = 0
+        If gtScanPrinter(giPrtIdx).iType = LIST_USB Then
+            giPrinterSelectIF = SEL_USB
             giSlot = gtScanPrinter(giPrtIdx).iSlot
             giScsi = gtScanPrinter(giPrtIdx).iSCSI
         Else
-            giPrinterSelectIF = 1
+            giPrinterSelectIF = SEL_NET
             If gbIPv6 = True Then
                 For ii = 0 To 15
                     gcIPAddr(ii) = gtScanPrinter(giPrtIdx).cIPv6Addr(ii)
@@ -806,7 +805,7 @@ Module PrinterSelect
             MainForm.MainForm_RadioButtonListTab7_3(0).Checked = False
             ' The Command7_2 button is enabled only when IPSec is on, the user is admin or has tab
             ' 7 rights, and giPrinterSelectIF is not 1.
-            If (gbAdmin = False And giUserTab(7) = 0) Or giPrinterSelectIF = 1 Then ' user
+            If (gbAdmin = False And giUserTab(USER_SELECT) = 0) Or giPrinterSelectIF = SEL_NET Then ' user
                 MainForm.Command7_2.Enabled = False
             Else '                                                 service/admin
                 MainForm.Command7_2.Enabled = True

@@ -9,7 +9,7 @@ Module SecurityLock_Set
 	''' The send button stays disabled unless the user is an admin or has been granted tab 9.
 	''' </summary>
 	Sub Tab9_Init_Draw() 				'ADD START 2014.02.10
-		If gbAdmin = False And giUserTab(9) = 0 Then
+		If gbAdmin = False And giUserTab(USER_SECLOCK) = 0 Then
 			MainForm.MainForm_ButtonsListTab9(0).Enabled = False
 		End If
 	End Sub
@@ -38,7 +38,7 @@ Module SecurityLock_Set
 
 			'MOD START 2014.02.10
 			If giPrtMax = 0 Then
-				If gbAdmin = False And giUserTab(9) = 0 Then
+				If gbAdmin = False And giUserTab(USER_SECLOCK) = 0 Then
 					MainForm.MainForm_ButtonsListTab9(0).Enabled = False
 				Else
 					MainForm.MainForm_ButtonsListTab9(0).Enabled = True
@@ -87,7 +87,7 @@ Module SecurityLock_Set
 			End If
 
 			'MOD START 2014.02.10
-			If gbAdmin = False And giUserTab(9) = 0 Then
+			If gbAdmin = False And giUserTab(USER_SECLOCK) = 0 Then
 				MainForm.MainForm_ButtonsListTab9(0).Enabled = False
 			Else
 				MainForm.MainForm_ButtonsListTab9(0).Enabled = True
@@ -95,10 +95,9 @@ Module SecurityLock_Set
 			'MOD END 2014.02.10
 		End If
 	End Sub
-'UPGRADE_WARNING: Event Tab9_Cmd9_Click may need to be verified for proper behavior when converted using Visual Studio upgrade assistant, otherwise it will have no corresponding object reference variable and may be be called in other ways. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="A9E4979A-37FA-4718-9994-97DD76ED70A7"'
 	Sub Tab9_Cmd9_Click()
 		Dim iRet As Integer
-		Dim tmp As String = ""
+		Dim sErr As String = ""
 		Dim strOld As String
 		Dim OldLen, n, nCommand As Integer
 
@@ -136,7 +135,7 @@ Module SecurityLock_Set
 			' Fills 8 slots with one character code each and pads them with zeros. For example,
 			' "abc" gives 97,98,99,0,0,0,0,0 with OldLen 3. Characters past the eighth are
 			' dropped, but OldLen keeps the full length.
-			For n = 0 To (8 - 1)
+			For n = 0 To MAX_PASSWORD
 				If n < OldLen Then
 					gcSecurityPwd(n) = Asc(Mid(strOld, n + 1, 1))
 				Else
@@ -149,14 +148,14 @@ Module SecurityLock_Set
 
 		' Interface 0 addresses the printer by slot and SCSI ID, and 1 by IP address. Any other
 		' value leaves iRet at 0, so no error is shown.
-		If giPrinterSelectIF = 0 Then
+		If giPrinterSelectIF = SEL_USB Then
 			iRet = CXCMD.CXCMD_SecurityLock(giSlot, giScsi, nCommand, gcSecurityPwd(0), OldLen)
-		ElseIf giPrinterSelectIF = 1 Then
+		ElseIf giPrinterSelectIF = SEL_NET Then
 			iRet = CXCMD.Px_SecurityLock(CInt(gbIPv6), gcIPAddr(0), nCommand, gcSecurityPwd(0), OldLen)
 		End If
-		If (iRet <> 0) Then
-			CXError.GetErrorMsg(iRet, tmp)
-			MsgBox(tmp, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+		If (iRet <> RET_NOERR) Then
+			CXError.GetErrorMsg(iRet, sErr)
+			MsgBox(sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
 		End If
 	End Sub
 	''' <summary>
