@@ -15,13 +15,13 @@ Public Sub Tab3_Init_Draw()
 
   For i = 0 To MAX_CFTEMP * MAX_CFSPEED - 1
     MainForm.Tab3_Lbl1Array(i).BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-    MainForm.Tab3_Lbl1Array(i).BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0C0)
-    MainForm.Tab3_Lbl1Array(i).Text = ( "" )
+    MainForm.Tab3_Lbl1Array(i).BackColor = System.Drawing.ColorTranslator.FromOle(COLOR_INIT)
+    MainForm.Tab3_Lbl1Array(i).Text = ""
   Next i
 
   MainForm.Opt3_1.Checked = False
 
-  If Not gbAdmin And giUserTab(3) = 0 Then ' If No authority then disable command buttons
+  If Not gbAdmin And giUserTab(USER_CARDFIX) = 0 Then ' If No authority then disable command buttons
     MainForm.MainForm_ButtonsListTab3(0).Enabled = False ' Disable Command1_3
   End If
 
@@ -38,16 +38,16 @@ If giPrtMax = 0 Or gtInq.iOptBRHeater = 0 Then
     ' If No printer then Init disable
     For i = 0 To MAX_CFTEMP * MAX_CFSPEED - 1
         MainForm.Tab3_Lbl1Array(i).BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        MainForm.Tab3_Lbl1Array(i).BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0C0)
-        MainForm.Tab3_Lbl1Array(i).Text = ( "" )
+        MainForm.Tab3_Lbl1Array(i).BackColor = System.Drawing.ColorTranslator.FromOle(COLOR_INIT)
+        MainForm.Tab3_Lbl1Array(i).Text = ""
     Next i
         MainForm.Opt3_1.Enabled = False ' Disable Option1(30) at Tab3
     MainForm.Opt3_1.Checked = False ' Reset Option1
-    MainForm.Tab3_Lbl2Array(0).Text = ( "" )
+    MainForm.Tab3_Lbl2Array(0).Text = ""
 Else
     ' Back to normal
     If gtInfo.iCFTemp >= MAX_CFTEMP Then ' 2000/9/15
-        gtInfo.iCFTemp = 10
+        gtInfo.iCFTemp = DEF_CFOFF
     End If
     If gtInfo.iCFSpeed >= MAX_CFSPEED Then ' 2000/9/15
         gtInfo.iCFSpeed = 4
@@ -64,18 +64,18 @@ Else
         ' With MAX_CFSPEED 5, temperature 3 and speed 2 give 3*5 + 2 = 17.
         i = gtInfo.iCFTemp * MAX_CFSPEED + gtInfo.iCFSpeed
   Else ' 2000/03/02
-        i = (MAX_CFTEMP) * MAX_CFSPEED
+        i = MAX_CFTEMP * MAX_CFSPEED
   End If
   Call Tab3_Label3_1_Click(i)
     Select Case gtInfo.iCardMatl
         Case 0
-            MainForm.Tab3_Lbl2Array(0).Text = ("PVC")
+            MainForm.Tab3_Lbl2Array(0).Text = "PVC"
         Case 1
-            MainForm.Tab3_Lbl2Array(0).Text = ("PET-G")
+            MainForm.Tab3_Lbl2Array(0).Text = "PET-G"
         Case 2
-            MainForm.Tab3_Lbl2Array(0).Text = ("HR-PET-G")
+            MainForm.Tab3_Lbl2Array(0).Text = "HR-PET-G"
         Case Else
-            MainForm.Tab3_Lbl2Array(0).Text = ("")
+            MainForm.Tab3_Lbl2Array(0).Text = ""
     End Select
   End If ' giPrtMax
 
@@ -97,7 +97,7 @@ Public Sub Tab3_Label3_1_Click(Index As Integer)
       lBackColor = System.Drawing.ColorTranslator.ToOle(MainForm.Tab3_Lbl1Array(gtInfo.iCFIdx).BackColor)
       MainForm.Tab3_Lbl1Array(gtInfo.iCFIdx).BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
       MainForm.Tab3_Lbl1Array(gtInfo.iCFIdx).BackColor = System.Drawing.ColorTranslator.FromOle(lBackColor)
-      MainForm.Tab3_Lbl1Array(gtInfo.iCFIdx).Text = ( "" )
+      MainForm.Tab3_Lbl1Array(gtInfo.iCFIdx).Text = ""
       gtInfo.iCFIdx = Index
       MainForm.Opt3_1.Checked = True
     End If
@@ -109,18 +109,18 @@ Public Sub Tab3_Label3_1_Click(Index As Integer)
       lBackColor = System.Drawing.ColorTranslator.ToOle(MainForm.Tab3_Lbl1Array(Index).BackColor)
       MainForm.Tab3_Lbl1Array(Index).BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
       MainForm.Tab3_Lbl1Array(Index).BackColor = System.Drawing.ColorTranslator.FromOle(lBackColor)
-      MainForm.Tab3_Lbl1Array(Index).Text = ( "*" )
+      MainForm.Tab3_Lbl1Array(Index).Text = "*"
     Else
       MainForm.Opt3_1.Checked = False
       lBackColor = System.Drawing.ColorTranslator.ToOle(MainForm.Tab3_Lbl1Array(gtInfo.iCFIdx).BackColor)
       MainForm.Tab3_Lbl1Array(gtInfo.iCFIdx).BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
       MainForm.Tab3_Lbl1Array(gtInfo.iCFIdx).BackColor = System.Drawing.ColorTranslator.FromOle(lBackColor)
-      MainForm.Tab3_Lbl1Array(gtInfo.iCFIdx).Text = ( "" )
+      MainForm.Tab3_Lbl1Array(gtInfo.iCFIdx).Text = ""
       gtInfo.iCFIdx = Index
       lBackColor = System.Drawing.ColorTranslator.ToOle(MainForm.Tab3_Lbl1Array(Index).BackColor)
       MainForm.Tab3_Lbl1Array(Index).BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
       MainForm.Tab3_Lbl1Array(Index).BackColor = System.Drawing.ColorTranslator.FromOle(lBackColor)
-      MainForm.Tab3_Lbl1Array(Index).Text = ( "*" )
+      MainForm.Tab3_Lbl1Array(Index).Text = "*"
     End If
 
   End If
@@ -132,12 +132,12 @@ End Sub
 
 Public Sub Tab3_Cmd3_Click()
   Dim iSts As Integer
-  Dim s As String = ( "" )
+  Dim s As String = ""
 
   ' Opt3_1 sends temperature 10 and speed 4, the same pair Tab3_Draw writes for out-of-range
   ' values.
   If gtInfo.iCFIdx = MAX_CFTEMP * MAX_CFSPEED Then
-    gtInfo.iCFTemp = 10 ' 2000/9/15
+    gtInfo.iCFTemp = DEF_CFOFF ' 2000/9/15
     gtInfo.iCFSpeed = 4 ' 2000/9/15
   Else
     gtInfo.iCFTemp = (gtInfo.iCFIdx \ MAX_CFSPEED)
@@ -146,9 +146,9 @@ Public Sub Tab3_Cmd3_Click()
 
   ' gtInfo already holds the new values when sending fails. Only a message is shown.
   iSts = PutPrinterStatus()
-  If iSts <> 0 Then
+  If iSts <> RET_NOERR Then
     CXError.GetErrorMsg(iSts, s)
-    MsgBox(s, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+    MsgBox(s, MsgBoxStyle.Exclamation, STR_TITLE)
     Exit Sub
   End If
 
@@ -163,7 +163,7 @@ Public Sub Tab3_Set_CardFixGuideline()
   Dim i As Integer
 
   ' Only cells 0 to 29 take guideline colours.
-  For i = 0 To 29
+  For i = 0 To MAX_CFGUIDE
     MainForm.Tab3_Lbl1Array(i).BackColor = System.Drawing.ColorTranslator.FromOle(gtGuide.iCFGuide(i))
   Next i
 

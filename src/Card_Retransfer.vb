@@ -15,19 +15,19 @@ Public Sub Tab2_Init_Draw()
   ' later.
   For i = 0 To MAX_RTTEMP * MAX_RTSPEED - 1
     MainForm.Tab2_Lbl3Array(i).BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-    MainForm.Tab2_Lbl3Array(i).BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0C0)
-    MainForm.Tab2_Lbl3Array(i).Text = ( "" )
+    MainForm.Tab2_Lbl3Array(i).BackColor = System.Drawing.ColorTranslator.FromOle(COLOR_INIT)
+    MainForm.Tab2_Lbl3Array(i).Text = ""
   Next i
 
   For i = 0 To MAX_RTTEMP * MAX_RTSPEED - 1
     MainForm.Tab2_Lbl4Array(i).BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-    MainForm.Tab2_Lbl4Array(i).BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0C0)
-    MainForm.Tab2_Lbl4Array(i).Text = ( "" )
+    MainForm.Tab2_Lbl4Array(i).BackColor = System.Drawing.ColorTranslator.FromOle(COLOR_INIT)
+    MainForm.Tab2_Lbl4Array(i).Text = ""
   Next i
 
     ' Without admin rights or tab 2 permission the send button is disabled. Nothing in this module
     ' enables it again.
-    If Not gbAdmin And giUserTab(2) = 0 Then ' If No authority then disable command buttons
+    If Not gbAdmin And giUserTab(USER_RETRANSF) = 0 Then ' If No authority then disable command buttons
         MainForm.MainForm_ButtonsListTab2(0).Enabled = False ' Disable Command1_2
     End If
 
@@ -45,17 +45,17 @@ Public Sub Tab2_Draw()
 
     For i = 0 To MAX_RTTEMP * MAX_RTSPEED - 1
       MainForm.Tab2_Lbl3Array(i).BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-      MainForm.Tab2_Lbl3Array(i).BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0C0)
-      MainForm.Tab2_Lbl3Array(i).Text = ( "" )
+      MainForm.Tab2_Lbl3Array(i).BackColor = System.Drawing.ColorTranslator.FromOle(COLOR_INIT)
+      MainForm.Tab2_Lbl3Array(i).Text = ""
     Next i
 
     For i = 0 To MAX_RTTEMP * MAX_RTSPEED - 1
       MainForm.Tab2_Lbl4Array(i).BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-      MainForm.Tab2_Lbl4Array(i).BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0C0)
-      MainForm.Tab2_Lbl4Array(i).Text = ( "" )
+      MainForm.Tab2_Lbl4Array(i).BackColor = System.Drawing.ColorTranslator.FromOle(COLOR_INIT)
+      MainForm.Tab2_Lbl4Array(i).Text = ""
     Next i
 
-    MainForm.Tab2_Lbl5Array(0).Text = ( "" )
+    MainForm.Tab2_Lbl5Array(0).Text = ""
 
     MainForm.Tab2_HScrollArray(0).Enabled = False
     MainForm.Tab2_HScrollArray(1).Enabled = False
@@ -96,13 +96,13 @@ Public Sub Tab2_Draw()
 
   Select Case gtInfo.iCardMatl
     Case 0
-      MainForm.Tab2_Lbl5Array(0).Text = ("PVC")
+      MainForm.Tab2_Lbl5Array(0).Text = "PVC"
     Case 1
-      MainForm.Tab2_Lbl5Array(0).Text = ("PET-G")
+      MainForm.Tab2_Lbl5Array(0).Text = "PET-G"
     Case 2
-      MainForm.Tab2_Lbl5Array(0).Text = ("HR-PET-G")
+      MainForm.Tab2_Lbl5Array(0).Text = "HR-PET-G"
     Case Else
-      MainForm.Tab2_Lbl5Array(0).Text = ("")
+      MainForm.Tab2_Lbl5Array(0).Text = ""
   End Select
 
   ' 255 means the printer does not offer this UV speed. Its scroll bar stays disabled and
@@ -166,18 +166,18 @@ Public Sub Tab2_Label2_3_Click(Index As Integer)
   lBackColor = System.Drawing.ColorTranslator.ToOle(MainForm.Tab2_Lbl3Array(gtInfo.iRTIdxF).BackColor)
   MainForm.Tab2_Lbl3Array(gtInfo.iRTIdxF).BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
   MainForm.Tab2_Lbl3Array(gtInfo.iRTIdxF).BackColor = System.Drawing.ColorTranslator.FromOle(lBackColor)
-  MainForm.Tab2_Lbl3Array(gtInfo.iRTIdxF).Text = ( "" )
+  MainForm.Tab2_Lbl3Array(gtInfo.iRTIdxF).Text = ""
 
   lBackColor = System.Drawing.ColorTranslator.ToOle(MainForm.Tab2_Lbl4Array(gtInfo.iRTIdxB).BackColor)
   MainForm.Tab2_Lbl4Array(gtInfo.iRTIdxB).BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
   MainForm.Tab2_Lbl4Array(gtInfo.iRTIdxB).BackColor = System.Drawing.ColorTranslator.FromOle(lBackColor)
-  MainForm.Tab2_Lbl4Array(gtInfo.iRTIdxB).Text = ( "" )
+  MainForm.Tab2_Lbl4Array(gtInfo.iRTIdxB).Text = ""
 
   gtInfo.iRTIdxF = Index
   lBackColor = System.Drawing.ColorTranslator.ToOle(MainForm.Tab2_Lbl3Array(gtInfo.iRTIdxF).BackColor)
   MainForm.Tab2_Lbl3Array(gtInfo.iRTIdxF).BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
   MainForm.Tab2_Lbl3Array(gtInfo.iRTIdxF).BackColor = System.Drawing.ColorTranslator.FromOle(lBackColor)
-  MainForm.Tab2_Lbl3Array(gtInfo.iRTIdxF).Text = ( "*" )
+  MainForm.Tab2_Lbl3Array(gtInfo.iRTIdxF).Text = "*"
 
   Dim temp As Integer
   ' With MAX_RTSPEED 6, front 14 (row 2) and back 8 (column 2) move the back mark to 2*6 + 2 = 14.
@@ -187,7 +187,7 @@ Public Sub Tab2_Label2_3_Click(Index As Integer)
   lBackColor = System.Drawing.ColorTranslator.ToOle(MainForm.Tab2_Lbl4Array(gtInfo.iRTIdxB).BackColor)
   MainForm.Tab2_Lbl4Array(gtInfo.iRTIdxB).BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
   MainForm.Tab2_Lbl4Array(gtInfo.iRTIdxB).BackColor = System.Drawing.ColorTranslator.FromOle(lBackColor)
-  MainForm.Tab2_Lbl4Array(gtInfo.iRTIdxB).Text = ( "*" )
+  MainForm.Tab2_Lbl4Array(gtInfo.iRTIdxB).Text = "*"
 
 'Set Guide line by click in retransfer
 
@@ -209,22 +209,19 @@ Public Sub Tab2_Label2_4_Click(Index As Integer)
   lBackColor = System.Drawing.ColorTranslator.ToOle(MainForm.Tab2_Lbl4Array(gtInfo.iRTIdxB).BackColor)
   MainForm.Tab2_Lbl4Array(gtInfo.iRTIdxB).BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
   MainForm.Tab2_Lbl4Array(gtInfo.iRTIdxB).BackColor = System.Drawing.ColorTranslator.FromOle(lBackColor)
-  MainForm.Tab2_Lbl4Array(gtInfo.iRTIdxB).Text = ("")
+  MainForm.Tab2_Lbl4Array(gtInfo.iRTIdxB).Text = ""
 
   lBackColor = System.Drawing.ColorTranslator.ToOle(MainForm.Tab2_Lbl3Array(gtInfo.iRTIdxF).BackColor)
   MainForm.Tab2_Lbl3Array(gtInfo.iRTIdxF).BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
   MainForm.Tab2_Lbl3Array(gtInfo.iRTIdxF).BackColor = System.Drawing.ColorTranslator.FromOle(lBackColor)
-  MainForm.Tab2_Lbl3Array(gtInfo.iRTIdxF).Text = ( "" )
-
-  gtInfo.iRTIdxB = Index
-
+  MainForm.Tab2_Lbl3Array(gtInfo.iRTIdxF).Text = ""
 
   gtInfo.iRTIdxB = Index
 
   lBackColor = System.Drawing.ColorTranslator.ToOle(MainForm.Tab2_Lbl4Array(gtInfo.iRTIdxB).BackColor)
   MainForm.Tab2_Lbl4Array(gtInfo.iRTIdxB).BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
   MainForm.Tab2_Lbl4Array(gtInfo.iRTIdxB).BackColor = System.Drawing.ColorTranslator.FromOle(lBackColor)
-  MainForm.Tab2_Lbl4Array(gtInfo.iRTIdxB).Text = ( "*" )
+  MainForm.Tab2_Lbl4Array(gtInfo.iRTIdxB).Text = "*"
 
   Dim temp As Integer
   temp = (gtInfo.iRTIdxB \ MAX_RTSPEED)
@@ -233,7 +230,7 @@ Public Sub Tab2_Label2_4_Click(Index As Integer)
   lBackColor = System.Drawing.ColorTranslator.ToOle(MainForm.Tab2_Lbl3Array(gtInfo.iRTIdxF).BackColor)
   MainForm.Tab2_Lbl3Array(gtInfo.iRTIdxF).BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
   MainForm.Tab2_Lbl3Array(gtInfo.iRTIdxF).BackColor = System.Drawing.ColorTranslator.FromOle(lBackColor)
-  MainForm.Tab2_Lbl3Array(gtInfo.iRTIdxF).Text = ( "*" )
+  MainForm.Tab2_Lbl3Array(gtInfo.iRTIdxF).Text = "*"
 
 'Set Guide line by click in retransfer
 
@@ -262,7 +259,7 @@ End Sub
 
 Public Sub Tab2_Cmd2_Click()
   Dim iSts As Integer
-  Dim s As String = ( "" )
+  Dim s As String = ""
 
   ' The temperature is taken from the front index only, which works because both indices are kept
   ' in one row. The speeds undo the reversal used in Tab2_Draw.
@@ -296,9 +293,9 @@ Public Sub Tab2_Cmd2_Click()
 
   ' gtInfo already holds the new values when sending fails. Only a message is shown.
   iSts = PutPrinterStatus()
-  If iSts <> 0 Then
+  If iSts <> RET_NOERR Then
     CXError.GetErrorMsg(iSts, s)
-    MsgBox(s, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+    MsgBox(s, MsgBoxStyle.Exclamation, STR_TITLE)
     Exit Sub
   End If
 
@@ -313,11 +310,11 @@ Public Sub Tab2_Set_RetransferGuideline()
   Dim i As Integer
 
   ' Only cells 0 to 29 take guideline colours.
-  For i = 0 To 29
+  For i = 0 To MAX_RTGUIDE_F
     MainForm.Tab2_Lbl3Array(i).BackColor = System.Drawing.ColorTranslator.FromOle(gtGuide.iRTGuideF(i))
   Next i
 
-  For i = 0 To 29
+  For i = 0 To MAX_RTGUIDE_B
     MainForm.Tab2_Lbl4Array(i).BackColor = System.Drawing.ColorTranslator.FromOle(gtGuide.iRTGuideB(i))
   Next i
 End Sub

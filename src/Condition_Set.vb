@@ -18,7 +18,7 @@ Module Condition_Set
 		MainForm.Combo1_1.Items.Add("60min")
 		MainForm.Combo1_1.Items.Add("Off")
 		' A user who is not an administrator and has no right to this tab cannot use button 0.
-		If Not (gbAdmin) And (giUserTab(1) = 0) Then
+		If Not (gbAdmin) And (giUserTab(USER_SETTING) = 0) Then
 			MainForm.MainForm_ButtonsListTab1(0).Enabled = False
 		End If
 	End Sub
@@ -302,9 +302,9 @@ Module Condition_Set
 		' A nonzero return is an error code. GetErrorMsg turns it into the text that is shown to
 		' the user.
 		iRtn = PutPrinterStatus()
-		If iRtn <> 0 Then
+		If iRtn <> RET_NOERR Then
 			Call GetErrorMsg(iRtn, sErr)
-			MsgBox(sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+			MsgBox(sErr, MsgBoxStyle.Exclamation, STR_TITLE)
 		End If
 	End Sub
 	

@@ -91,7 +91,7 @@ Module Laminator_Set
 			.Items.Add("30sec")
 		End With
 		'Control
-		If gbAdmin = False And giUserTab(8) = False Then
+		If gbAdmin = False And giUserTab(USER_LAMINATE) = 0 Then
 			MainForm.MainForm_ButtonsListTab8(0).Enabled = False
 		End If
 	End Sub
@@ -142,7 +142,7 @@ Module Laminator_Set
 			' laminator, it is always disabled.
 			If giPrtMax = 0 Then
 				'Control
-				If gbAdmin = False And giUserTab(8) = False Then
+				If gbAdmin = False And giUserTab(USER_LAMINATE) = 0 Then
 					MainForm.MainForm_ButtonsListTab8(0).Enabled = False
 				Else
 					MainForm.MainForm_ButtonsListTab8(0).Enabled = True
@@ -325,7 +325,7 @@ Module Laminator_Set
 				End If
 			End If
 			'Control
-			If gbAdmin = False And giUserTab(8) = False Then
+			If gbAdmin = False And giUserTab(USER_LAMINATE) = 0 Then
 				MainForm.MainForm_ButtonsListTab8(0).Enabled = False
 			Else
 				MainForm.MainForm_ButtonsListTab8(0).Enabled = True
@@ -396,9 +396,9 @@ Module Laminator_Set
         ' gtInfo already holds the new values even if this send fails. Any nonzero result is
         ' treated as an error code.
         lRet = PutPrinterStatus()
-        If (lRet <> 0) Then
+        If (lRet <> RET_NOERR) Then
             GetErrorMsg(lRet, strMsg)
-            MsgBox(strMsg, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+            MsgBox(strMsg, MsgBoxStyle.Exclamation, STR_TITLE)
         End If
 
     End Sub

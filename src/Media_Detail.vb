@@ -29,7 +29,7 @@ Module Media_Detail
 
         ' The send button is disabled only for a user who is neither admin nor granted tab 4;
         ' nothing here enables it again.
-        If gbAdmin = False And giUserTab(4) = 0 Then
+        If gbAdmin = False And giUserTab(USER_MEDIA) = 0 Then
             MainForm.Tab4_BtnArray(0).Enabled = False
         End If
     End Sub
@@ -213,7 +213,7 @@ Module Media_Detail
         iComCode = PutPrinterStatus()
         If iComCode Then
             Call CXError.GetErrorMsg(iComCode, sErrMsg)
-            MsgBox(sErrMsg, vbOKOnly + vbExclamation, "XID8600i Status Monitor")
+            MsgBox(sErrMsg, vbOKOnly + vbExclamation, STR_TITLE)
         End If
     End Sub
 End Module

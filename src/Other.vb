@@ -33,8 +33,8 @@ Module Other
             .Combo6_2.Items.Add("Cleaning Counter")
             .Combo6_2.Items.Add("Error Counter")
 
-            ' Cmd6_4 is disabled for non-admin users without the giUserTab(6) right.
-            If ((gbAdmin = False) And (giUserTab(6) = 0)) Then
+            ' Cmd6_4 is disabled for non-admin users without the giUserTab(USER_OTHERS) right.
+            If ((gbAdmin = False) And (giUserTab(USER_OTHERS) = 0)) Then
                 ._Cmd6_4.Enabled = False
             End If
         End With
@@ -56,9 +56,9 @@ Module Other
             .MainForm_RadioButtonListTab6(1).Checked = False
 
 
-            ' When giPrinterSelectIF is 1, both the test-print and the file/download controls are
-            ' hidden regardless of rights.
-            If (giPrinterSelectIF = 1) Then
+            ' When giPrinterSelectIF is SEL_NET, both the test-print and the file/download controls
+            ' are hidden regardless of rights.
+            If (giPrinterSelectIF = SEL_NET) Then
                 .Tab6_GrpArray(0).Visible = False
                 .MainForm_RadioButtonListTab6(0).Visible = False
                 .MainForm_RadioButtonListTab6(1).Visible = False
@@ -67,9 +67,9 @@ Module Other
                 .Text6.Visible = False
                 .MainForm_ButtonsListTab6(1).Visible = False
             Else
-                ' giUserTab(10) governs group 0, its two radio buttons and button 2 for non-admin
-                ' users.
-                If (((gbAdmin = False) And (giUserTab(10) = 0))) Then
+                ' giUserTab(USER_TESTPRINT) governs group 0, its two radio buttons and button 2 for
+                ' non-admin users.
+                If (((gbAdmin = False) And (giUserTab(USER_TESTPRINT) = 0))) Then
                     .Tab6_GrpArray(0).Visible = False
                     .MainForm_RadioButtonListTab6(0).Visible = False
                     .MainForm_RadioButtonListTab6(1).Visible = False
@@ -80,8 +80,8 @@ Module Other
                     .MainForm_RadioButtonListTab6(1).Visible = True
                     .MainForm_ButtonsListTab6(2).Visible = True
                 End If
-                ' giUserTab(11) governs group 2, Text6 and button 1 for non-admin users.
-                If (((gbAdmin = False) And (giUserTab(11) = 0))) Then
+                ' giUserTab(USER_FIRMWARE) governs group 2, Text6 and button 1 for non-admin users.
+                If (((gbAdmin = False) And (giUserTab(USER_FIRMWARE) = 0))) Then
                     .Tab6_GrpArray(2).Visible = False
                     .Text6.Visible = False
                     .MainForm_ButtonsListTab6(1).Visible = False
@@ -193,22 +193,22 @@ Module Other
             Select Case .Combo6_1.SelectedIndex
                 Case 0
                     If (.MainForm_RadioButtonListTab6(0).Checked = True) Then
-                        iPrintNo = 7
+                        iPrintNo = VAL_TEST_PAT_0
                     ElseIf (.MainForm_RadioButtonListTab6(1).Checked = True) Then
                         iPrintNo = 23
                     End If
                 Case 1
-                    iPrintNo = 9
+                    iPrintNo = VAL_TEST_PAT_1
                 Case 2
-                    iPrintNo = 10
+                    iPrintNo = VAL_TEST_PAT_2
                 Case 3
-                    iPrintNo = 11
+                    iPrintNo = VAL_TEST_PAT_3
                 Case 4
-                    iPrintNo = 32
+                    iPrintNo = VAL_TEST_PAT_4
                 Case 5
-                    iPrintNo = 33
+                    iPrintNo = VAL_TEST_PAT_5
                 Case 6
-                    iPrintNo = 44
+                    iPrintNo = VAL_TEST_PAT_6
                 Case Else
                     ' SelectedIndex -1, as set when giPrtMax is 0, exits here without sending
                     ' anything.
@@ -217,16 +217,16 @@ Module Other
 
             ' Same retry rule as the firmware update: at most three sends, and a positive result
             ' means wait and resend.
-            For i = 1 To 3 Step 1
+            For i = 1 To RETRY_CXCMD Step 1
                 iRet = CXCMD.CXCMD_SendDiagnostic(giSlot, giScsi, 1, iPrintNo, 1)
                 If (iRet <= 0) Then Exit For
                 Wait_PrinterBusy()
             Next i
 
-            If (iRet <> 0) Then
+            If (iRet <> RET_NOERR) Then
                 Call CXError.GetErrorMsg(iRet, pszErr)
                 MsgBox("It fails to start Test Print." & vbCr & "Details:" & pszErr, _
-                        vbExclamation, "XID8600i Status Monitor")
+                        vbExclamation, STR_TITLE)
             End If
         End With
     End Sub
@@ -239,7 +239,7 @@ Module Other
         '-------------------------------------------------------------------------------
         Dim dlg As New OpenFileDialog
 
-        dlg.Filter = "Printer|*.prf|Configuration|*.cfg|Table|*.tbl|Laminator|*.lmf"
+        dlg.Filter = FILE_FIRMWARE
         dlg.FilterIndex = 0
 
         If (dlg.ShowDialog() = Windows.Forms.DialogResult.OK) Then
@@ -263,7 +263,7 @@ Module Other
         'Returns    : None
         '-------------------------------------------------------------------------------
         Dim iRet As Integer, i As Integer
-        Dim label As String = ""
+        Dim pszErr As String = ""
         Dim szFilePath As String
         Dim OpFlag As Boolean = False
 
@@ -272,7 +272,7 @@ Module Other
             szFilePath = .Text6.Text
             If (szFilePath = "") Then
                 MsgBox("File is not specified.", vbExclamation + vbOKOnly, _
-                        "XID8600i Status Monitor")
+                        STR_TITLE)
                 Exit Sub
             End If
 
@@ -285,10 +285,10 @@ Module Other
             ' diagnostic 22 afterwards.
             If (iRet <> &HFEFD2300) Then
                 iRet = CXCMD.CXCMD_SendDiagnostic(giSlot, giScsi, 16, &H1000, 0)
-                If (iRet <> 0) Then
-                    Call CXError.GetErrorMsg(iRet, label)
-                    MsgBox("It fails to update Printer Firmware." & vbCr & "Details:" & label, _
-                            vbExclamation, "XID8600i Status Monitor")
+                If (iRet <> RET_NOERR) Then
+                    Call CXError.GetErrorMsg(iRet, pszErr)
+                    MsgBox("It fails to update Printer Firmware." & vbCr & "Details:" & pszErr, _
+                            vbExclamation, STR_TITLE)
                     Exit Sub
                 End If
                 OpFlag = True
@@ -299,17 +299,17 @@ Module Other
             ' Up to three attempts. Zero or a negative result ends the loop at once, and a
             ' positive result waits for the printer and retries. If all three attempts return a
             ' positive value, iRet stays nonzero and is reported as a failure below.
-            For i = 1 To 3 Step 1
+            For i = 1 To RETRY_CXCMD Step 1
                 iRet = CXCMD.CXCMD_UpdateFirmware(giSlot, giScsi, szFilePath, 0)
                 If (iRet <= 0) Then Exit For
                 Wait_PrinterBusy()
             Next i
 
             Cursor.Current = Cursors.Default
-            If (iRet <> 0) Then
-                Call CXError.GetErrorMsg(iRet, label)
-                MsgBox("It fails to update Printer Firmware." & vbCr & "Details:" & label, _
-                        vbExclamation, "XID8600i Status Monitor")
+            If (iRet <> RET_NOERR) Then
+                Call CXError.GetErrorMsg(iRet, pszErr)
+                MsgBox("It fails to update Printer Firmware." & vbCr & "Details:" & pszErr, _
+                        vbExclamation, STR_TITLE)
                 ' The result of diagnostic 22 is ignored here, because the update failure has
                 ' already been reported.
                 If (OpFlag = True) Then
@@ -318,25 +318,25 @@ Module Other
             Else
                 If (OpFlag = True) Then
                     iRet = CXCMD.CXCMD_SendDiagnostic(giSlot, giScsi, 22, &HFFFF8000, 0)
-                    If (iRet <> 0) Then
-                        Call CXError.GetErrorMsg(iRet, label)
-                        MsgBox("It fails to reboot your Printer." & vbCr & "Details:" & label, _
-                            vbExclamation, "XID8600i Status Monitor")
+                    If (iRet <> RET_NOERR) Then
+                        Call CXError.GetErrorMsg(iRet, pszErr)
+                        MsgBox("It fails to reboot your Printer." & vbCr & "Details:" & pszErr, _
+                            vbExclamation, STR_TITLE)
                         ' If diagnostic 22 fails, the reboot question is never asked.
                         Exit Sub
                     Else
                         iInhibit = MsgBox("Firmware was updated correctly." & vbCr & _
                                 "You need to reboot your printer to run new firmware." & vbCr & _
                                 "Would you like to reboot your printer?", _
-                                vbInformation + vbYesNo, "XID8600i Status Monitor")
+                                vbInformation + vbYesNo, STR_TITLE)
                         If (iInhibit = System.Windows.Forms.DialogResult.Yes) Then
                             ' Only reached after the update and diagnostic 22 both returned 0 and
                             ' the user chose Yes.
                             iRet = CXCMD.CXCMD_RezeroUnit(giSlot, giScsi, &H1F)
-                            If (iRet <> 0) Then
-                                Call CXError.GetErrorMsg(iRet, label)
-                                MsgBox("It fails to reboot your Printer." & vbCr & "Details:" & label, _
-                                    vbExclamation, "XID8600i Status Monitor")
+                            If (iRet <> RET_NOERR) Then
+                                Call CXError.GetErrorMsg(iRet, pszErr)
+                                MsgBox("It fails to reboot your Printer." & vbCr & "Details:" & pszErr, _
+                                    vbExclamation, STR_TITLE)
                             Else
                             End If
                         Else
@@ -347,7 +347,7 @@ Module Other
                     ' the printer instead of being offered a reboot.
                     MsgBox("Firmware was updated correctly." & vbCr & _
                         "Turn off and on the printer power to run new firmware.", _
-                        vbInformation, "XID8600i Status Monitor")
+                        vbInformation, STR_TITLE)
                 End If
             End If
         End With
@@ -363,7 +363,7 @@ Module Other
         'Returns    : None
         '-------------------------------------------------------------------------------
         Dim iRet As Integer
-        Dim label As String = ""
+        Dim pszErr As String = ""
 
         With MainForm
             If (._Opt6_3_0.Checked = True) Then
@@ -390,9 +390,9 @@ Module Other
 
             ' gtInfo has already been changed at this point and is not restored if sending fails.
             iRet = PutPrinterStatus()
-            If (iRet <> 0) Then
-                Call CXError.GetErrorMsg(iRet, label)
-                MsgBox(label, vbExclamation, "XID8600i Status Monitor")
+            If (iRet <> RET_NOERR) Then
+                Call CXError.GetErrorMsg(iRet, pszErr)
+                MsgBox(pszErr, vbExclamation, STR_TITLE)
             End If
 
         End With

@@ -45,8 +45,8 @@ Module Status_Display
         MainForm.MainForm_CombListTab0(0).Items.Clear()
         MainForm.MainForm_CombListTab0(1).Items.Clear()
 
-        ' The reset button is disabled here only for non-admin users without access to tab 0.
-        If gbAdmin = False And giUserTab(0) = 0 Then
+        ' The reset button is disabled here only for non-admin users without the USER_NUMINIT right.
+        If gbAdmin = False And giUserTab(USER_NUMINIT) = 0 Then
             MainForm.Cmd0_1.Enabled = False
         End If
 
@@ -74,7 +74,7 @@ Module Status_Display
             ip = 3
             MainForm.Label0_1.ForeColor = System.Drawing.Color.Red
             MainForm.Label0_1.Text = "Printer is not found"
-            sFname = gsAppPath & "\P_ERROR.gif"
+            sFname = gsAppPath & GIF_P_NONE
             MainForm.Label0_1.Top = 40
             MainForm.Label0_1.Height = 22
             MainForm.Label0_1.Font = objLabel1_Font
@@ -90,7 +90,7 @@ Module Status_Display
                 If ii = 2 Or giStatus <> 0 Then    'Busy == 2
                     ip = 1
                     MainForm.Label0_1.ForeColor = System.Drawing.Color.Red
-                    sFname = gsAppPath & "\P_RUN.gif"
+                    sFname = gsAppPath & GIF_P_RUN
                     Select Case giStatus
                         Case 1
                             sEStr2 = "Initializing"
@@ -127,7 +127,7 @@ Module Status_Display
                 Else
                     ip = 0
                     MainForm.Label0_1.ForeColor = System.Drawing.Color.Blue
-                    sFname = gsAppPath & "\P_READY.gif"
+                    sFname = gsAppPath & GIF_P_READY
                     MainForm.Label0_1.Text = "Ready"
                 End If
 
@@ -150,7 +150,7 @@ Module Status_Display
                     sEStr2 = "Printer Error(" & Right$("0000" & Hex(-giResult), 8) & ") :" & vbCrLf & sEStr1
                 End If
                 MainForm.Label0_1.Text = sEStr2
-                sFname = gsAppPath & "\P_ERROR.gif"
+                sFname = gsAppPath & GIF_P_ERR
 
                 ' Error text spans two lines, so the label is moved up, made taller and given the
                 ' smaller font.
@@ -170,7 +170,7 @@ Module Status_Display
             ' or no laminator) hides the laminator picture.
             il = 3
             MainForm.Label0_6.Text = ""
-            sFname = gsAppPath & "\L_NONE.gif"
+            sFname = gsAppPath & GIF_L_NONE
         Else
 
             ii = 0
@@ -182,7 +182,7 @@ Module Status_Display
                 If ii = 2 Or giLamiStatus <> 0 Then    'Busy == 2
                     il = 1
                     MainForm.Label0_6.ForeColor = System.Drawing.Color.Red
-                    sFname = gsAppPath & "\L_RUN.gif"
+                    sFname = gsAppPath & GIF_L_RUN
                     ' An unlisted status leaves sEMsg at "", so the label is blanked.
                     Select Case giLamiStatus
                         Case 1
@@ -210,7 +210,7 @@ Module Status_Display
                 Else
                     il = 0
                     MainForm.Label0_6.ForeColor = System.Drawing.Color.Blue
-                    sFname = gsAppPath & "\L_READY.gif"
+                    sFname = gsAppPath & GIF_L_READY
                     MainForm.Label0_6.Text = "Ready"
                 End If
 
@@ -224,7 +224,7 @@ Module Status_Display
                 Call GetErrorMsg(giLamiResult, sEStr1)
                 sEStr2 = "Laminator Error(" & Right$("0000" & Hex(-giLamiResult), 8) & ") :" & vbCrLf & sEStr1
                 MainForm.Label0_6.Text = sEStr2
-                sFname = gsAppPath & "\L_ERROR.gif"
+                sFname = gsAppPath & GIF_L_ERR
 
                 MainForm.Label0_6.Top = 132
                 MainForm.Label0_6.Height = 55
@@ -242,14 +242,14 @@ Module Status_Display
 
         'Clean at Iar-Value
         If giPrtMax = 0 Then
-            sFname = gsAppPath & "\LOGO.gif"
+            sFname = gsAppPath & GIF_LOGO
         Else
             ' The cleaning image appears once iCleanCount reaches iCleanIcon × 100. For example,
             ' iCleanIcon = 5 switches at 500. An iCleanIcon of 0 never shows it.
             If gtInfo.iCleanIcon <> 0 And gtInfo.iCleanCount >= gtInfo.iCleanIcon * 100 Then
-                sFname = gsAppPath & "\CLEANING.gif"
+                sFname = gsAppPath & GIF_CLEAN
             Else
-                sFname = gsAppPath & "\LOGO.gif"
+                sFname = gsAppPath & GIF_LOGO
             End If
         End If
 
@@ -303,29 +303,29 @@ Module Status_Display
         'Ink Type
         If giPrtMax = 0 Then
             MainForm.MainForm_PictureBoxListTab0(3).Visible = True
-            MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile((gsAppPath & "\INK_NONE.gif").Replace("\", IO.Path.DirectorySeparatorChar))
+            MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile((gsAppPath & GIF_INKNON).Replace("\", IO.Path.DirectorySeparatorChar))
         Else
             MainForm.MainForm_PictureBoxListTab0(3).Visible = True
             Select Case gtInfo.iInkCode
                 Case 0
-                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile((gsAppPath & "\YMCK.gif").Replace("\", IO.Path.DirectorySeparatorChar))
+                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile((gsAppPath & GIF_YMCK).Replace("\", IO.Path.DirectorySeparatorChar))
                 Case 2
-                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile((gsAppPath & "\YMCKPO.gif").Replace("\", IO.Path.DirectorySeparatorChar))
+                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile((gsAppPath & GIF_YMCKPO).Replace("\", IO.Path.DirectorySeparatorChar))
                 Case 3
-                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile((gsAppPath & "\K.gif").Replace("\", IO.Path.DirectorySeparatorChar))
+                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile((gsAppPath & GIF_K).Replace("\", IO.Path.DirectorySeparatorChar))
                 Case 4
-                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile((gsAppPath & "\YMCKK.gif").Replace("\", IO.Path.DirectorySeparatorChar))
+                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile((gsAppPath & GIF_YMCKK).Replace("\", IO.Path.DirectorySeparatorChar))
                 Case 5
-                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile((gsAppPath & "\YMCKUV.gif").Replace("\", IO.Path.DirectorySeparatorChar))
+                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile((gsAppPath & GIF_YMCKUV).Replace("\", IO.Path.DirectorySeparatorChar))
                 Case 6
-                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile((gsAppPath & "\KUVK.gif").Replace("\", IO.Path.DirectorySeparatorChar))
+                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile((gsAppPath & GIF_KUVK).Replace("\", IO.Path.DirectorySeparatorChar))
                 Case Else
-                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile((gsAppPath & "\INKUNK.gif").Replace("\", IO.Path.DirectorySeparatorChar))
+                    MainForm.MainForm_PictureBoxListTab0(3).Image = System.Drawing.Bitmap.FromFile((gsAppPath & GIF_INKUNK).Replace("\", IO.Path.DirectorySeparatorChar))
             End Select
         End If
 
         MainForm.MainForm_PictureBoxListTab0(0).Visible = True
-        MainForm.MainForm_PictureBoxListTab0(0).Image = System.Drawing.Bitmap.FromFile((gsAppPath & "\600DPI.gif").Replace("\", IO.Path.DirectorySeparatorChar))
+        MainForm.MainForm_PictureBoxListTab0(0).Image = System.Drawing.Bitmap.FromFile((gsAppPath & GIF_600DPI).Replace("\", IO.Path.DirectorySeparatorChar))
 
         Call Tab0_Variable_Draw()
 
@@ -469,15 +469,15 @@ Module Status_Display
         Dim sEStr As String = ""
 
         js_Error = MsgBox("Would you like to clear Print Counter?", _
-          MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, "XID8600i Status Monitor")
+          MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, STR_TITLE)
         If js_Error = MsgBoxResult.Ok Then
             ' A return of 0 means success, and then the counter is read again. Any other value is
             ' shown as an error message.
             js_Error = ClearFreeCounter()
-            If js_Error <> 0 Then
+            If js_Error <> RET_NOERR Then
                 Call GetErrorMsg(js_Error, sEStr)
                 MsgBox("It fails to clear Print Counter." & Chr(13) & _
-                         "Details:" & sEStr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+                         "Details:" & sEStr, MsgBoxStyle.Exclamation, STR_TITLE)
             Else
                 js_Error = GetFreeCounter()
             End If
