@@ -410,21 +410,21 @@ Module CXError
             Return iErrLevel
         End If
 
-        Dim iFound As Boolean = False
+        Dim bFound As Boolean = False
         ' The bounds are inclusive, so the scan reads indexes 0 through MAX_ERRMSG. Exit For
         ' stops at the first match, so when codes repeat, the lowest index decides.
         For loopidx = 0 To MAX_ERRMSG ' ANY ERROR FIND OR NOT ?
             ' EXACT ERROR MESSAGE MATCH ? 
             If (iErrorCode = Define.gtErrMsgTable(loopidx).iErrCode) Then
                 iErrLevel = Define.gtErrMsgTable(loopidx).iErrLevel
-                iFound = True
+                bFound = True
                 Exit For
             End If
         Next
         Dim iCatErr As Integer
         ' The category pass runs only when no exact entry exists, so an exact entry always
         ' overrides its category entry.
-        If (iFound = False) Then
+        If (bFound = False) Then
             ' &HFFFF0000 is the Integer -65536, so the And clears the low 16 bits and rounds a
             ' negative code down to a multiple of 65536. For -33600000 the result is
             ' -33619968, which has an entry, so the level is 3. Codes from -2 to -16 all mask
@@ -462,7 +462,7 @@ Module CXError
 
         Dim loopidx As Integer
         Dim iCatErr As Integer
-        Dim iFound As Boolean = False
+        Dim bFound As Boolean = False
 
         ' Cleared first, so a code with no exact or category match returns an empty string
         ' rather than whatever text the caller passed in.
@@ -494,12 +494,12 @@ Module CXError
                 ' EXACT ERROR MESSAGE MATCH ? 
                 If (iErrorCode = Define.gtErrMsgTable(loopidx).iErrCode) Then
                     sMsg = Define.gtErrMsgTable(loopidx).sErrMsg
-                    iFound = True
+                    bFound = True
                     Exit For
                 End If
             Next
 
-            If (Not iFound) Then
+            If (Not bFound) Then
                 ' Same category step as in GetErrorLevel. -33600000 has no exact entry, masks
                 ' to -33619968 and gets "Error happens in CX Port Manager. SRB status is
                 ' invalid." A code such as -17000000 masks to -17039360, which has no entry,

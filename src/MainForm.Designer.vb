@@ -10,7 +10,7 @@ Partial Class MainForm
         bInitializing = True
         'This call is required by the Windows Form Designer.
         InitializeComponent()
-        Form_Initialize_Renamed()
+        MainForm_Initialize()
     End Sub
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -299,7 +299,7 @@ Partial Friend Class MainForm
     Private Sub Cmd5_Click(ByVal Sender As System.Object, _
                            ByVal Events As System.EventArgs)
         Dim Index As Integer = 0
-        Dim iRtn As Short = 0
+        Dim iRtn As Integer = 0
 
         If (giPrtMax = 0) Then
             MsgBox("Printer is not found.", _
@@ -442,7 +442,6 @@ Partial Friend Class MainForm
 #End Region
 
 #Region "Tab7.Command definition"
-#Region "Tab7.Command definition"
     Private Sub Cmd7_Click(ByVal Sender As System.Object, _
                            ByVal Events As System.EventArgs)
         Dim Index As Integer = 0
@@ -536,7 +535,7 @@ Partial Friend Class MainForm
 
         ' Only the newly checked button acts, as in Option7_2.
         If (Sender.Checked) Then
-            For Index = 0 To UBound(MainForm_RadioButtonListTab7_2)
+            For Index = 0 To UBound(MainForm_RadioButtonListTab7_3)
                 If MainForm_RadioButtonListTab7_3(Index).Name = CType(Sender, RadioButton).Name Then
                     Call PrinterSelect_IPSec0_Click(Index)
                 End If
@@ -610,7 +609,6 @@ Partial Friend Class MainForm
         End If
     End Sub
 #End Region
-#End Region
 
 #Region "Tab8.H-Scroll definition (0 to 1)"
     Private Sub HScroll8_Scroll(ByVal Sender As System.Object, _
@@ -676,7 +674,7 @@ Partial Friend Class MainForm
 #End Region
 
 #Region "Tab9.Option definition"
-    Private Sub Opt9_CheckedChanged(ByVal Sender As System.Object, _
+    Private Sub Opt9_Click(ByVal Sender As System.Object, _
                                     ByVal Events As System.EventArgs)
         Dim Index As Integer = 0
 

@@ -52,7 +52,7 @@ Partial Friend Class MainForm
 	Public WithEvents _Opt6_4_1 As System.Windows.Forms.RadioButton
 #End Region 
 
-	Private Sub Form_Initialize_Renamed()
+	Private Sub MainForm_Initialize()
 		Main.MainForm_Initialize_Sub()
 	End Sub
 	
@@ -172,8 +172,8 @@ Partial Friend Class MainForm
 		For i = 0 To MainForm_RadioButtonListTab9.Length - 1
 			' Unlike the tab 7 groups, these use Click rather than CheckedChanged. Click fires on
 			' a user click or PerformClick but not when code sets Checked, so setting these
-			' options from code never runs Opt9_CheckedChanged.
-			AddHandler MainForm_RadioButtonListTab9(i).Click, AddressOf Opt9_CheckedChanged
+			' options from code never runs Opt9_Click.
+			AddHandler MainForm_RadioButtonListTab9(i).Click, AddressOf Opt9_Click
 		Next 
 		
 		

@@ -25,14 +25,14 @@ Namespace MyUserControl
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
 
-            Dim fontSize As Size = TextRenderer.MeasureText(Me.Text, Me.Font)
+            Dim textSize As Size = TextRenderer.MeasureText(Me.Text, Me.Font)
 
             'Draw the frame
             Dim frameRect As Rectangle = Me.ClientRectangle
             ' The border starts half a text height down, so the caption sits across the top edge.
             ' With a text height of 16, the frame starts at y = 8 and is 8 shorter.
-            frameRect.Y += CInt(fontSize.Height / 2)
-            frameRect.Height -= CInt(fontSize.Height / 2)
+            frameRect.Y += CInt(textSize.Height / 2)
+            frameRect.Height -= CInt(textSize.Height / 2)
             ControlPaint.DrawBorder(e.Graphics, frameRect, _
                 Me._borderColor, ButtonBorderStyle.Solid)
 
@@ -41,8 +41,8 @@ Namespace MyUserControl
             ' The caption sits 6 pixels in. Filling its background hides the border line behind
             ' the text.
             textRect.X += 6
-            textRect.Width = fontSize.Width
-            textRect.Height = fontSize.Height
+            textRect.Width = textSize.Width
+            textRect.Height = textSize.Height
             'Fill the background behind the text
             Using backBrush As New SolidBrush(Me.BackColor)
                 e.Graphics.FillRectangle(backBrush, textRect)
