@@ -28,7 +28,7 @@ Friend Class IPSecForm
 
         ' A giPrtMax of 0 means no printer was found, and file selection is refused.
         If giPrtMax = 0 Then
-            MsgBox("Printer is not found.", MsgBoxStyle.OkOnly Or MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+            MsgBox("Printer is not found.", MsgBoxStyle.OkOnly Or MsgBoxStyle.Exclamation, STR_TITLE)
             Exit Sub
         End If
 

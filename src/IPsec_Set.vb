@@ -136,29 +136,29 @@ Module IPsec_Set
                 iRet = Common.DownLoadData(bData(0), 128, DataLen)
                 If iRet <> RET_NOERR Then
                     CXError.GetErrorMsg(iRet, sErr)
-                    MsgBox("It fails to download preshared key." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+                    MsgBox("It fails to download preshared key." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, STR_TITLE)
                     Return iRet
                 End If
                 ' Mode 1 is set only after the key has reached the printer.
                 iRet = Common.SetIPSecMode(1)
                 If iRet <> RET_NOERR Then
                     CXError.GetErrorMsg(iRet, sErr)
-                    MsgBox("It fails to setting IP Sec mode." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+                    MsgBox("It fails to setting IP Sec mode." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, STR_TITLE)
                     Return iRet
                 End If
                 iRet = Common.PutSyncTime()
                 If iRet <> RET_NOERR Then
                     CXError.GetErrorMsg(iRet, sErr)
-                    MsgBox("It fails to setting Sync Time." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+                    MsgBox("It fails to setting Sync Time." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, STR_TITLE)
                     Return iRet
                 End If
                 iRet = Common.GetIPSecMode()
                 If iRet <> RET_NOERR Then
                     CXError.GetErrorMsg(iRet, sErr)
-                    MsgBox("It fails to get IP Sec mode." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+                    MsgBox("It fails to get IP Sec mode." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, STR_TITLE)
                     Return iRet
                 End If
-                MsgBox("The IPSec settings have been successfully configured.", MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+                MsgBox("The IPSec settings have been successfully configured.", MsgBoxStyle.Exclamation, STR_TITLE)
             Case 1 'Printer Certificate
                 pbCert = New Byte(255) {}
                 pbPublicKey = New Byte(8193) {}
@@ -167,7 +167,7 @@ Module IPsec_Set
                 psd = Trim(sPassword)
                 PasswordLen = Len(psd)
                 If PasswordLen = 0 Then
-                    MsgBox("There is no password of certificate.", MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+                    MsgBox("There is no password of certificate.", MsgBoxStyle.Exclamation, STR_TITLE)
                     Return -150994945 'Failed to IP Sec Setting
                 End If
                 ' Zeroed first so the byte after the password acts as its terminator.
@@ -188,7 +188,7 @@ Module IPsec_Set
                 If iRet <> RET_NOERR Then
                     iRet = -150994945
                     CXError.GetErrorMsg(iRet, sErr)
-                    MsgBox("It fails to convert(DLL) printer certificate key." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+                    MsgBox("It fails to convert(DLL) printer certificate key." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, STR_TITLE)
                     Return iRet
                 End If
                 ' Big-endian 16-bit length. For example, a 1000-byte key gives &H03, &HE8, and
@@ -199,7 +199,7 @@ Module IPsec_Set
                 iRet = Common.DownLoadData(pbPublicKey(0), 129, PublicKeyLen)
                 If iRet <> RET_NOERR Then
                     CXError.GetErrorMsg(iRet, sErr)
-                    MsgBox("It fails to download public key." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+                    MsgBox("It fails to download public key." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, STR_TITLE)
                     Return iRet
                 End If
                 pbPrivateKey(0) = (PrivateKeyLen \ 256) And 255
@@ -208,7 +208,7 @@ Module IPsec_Set
                 iRet = Common.DownLoadData(pbPrivateKey(0), 130, PrivateKeyLen)
                 If iRet <> RET_NOERR Then
                     CXError.GetErrorMsg(iRet, sErr)
-                    MsgBox("It fails to download private key." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+                    MsgBox("It fails to download private key." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, STR_TITLE)
                     Return iRet
                 End If
                 ' The password is sent after both keys. Mode 2 is set only once all three are on
@@ -216,28 +216,28 @@ Module IPsec_Set
                 iRet = Common.DownLoadData(pbCert(0), 131, PasswordLen)
                 If iRet <> RET_NOERR Then
                     CXError.GetErrorMsg(iRet, sErr)
-                    MsgBox("It fails to download password." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+                    MsgBox("It fails to download password." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, STR_TITLE)
                     Return iRet
                 End If
                 iRet = Common.SetIPSecMode(2)
                 If iRet <> RET_NOERR Then
                     CXError.GetErrorMsg(iRet, sErr)
-                    MsgBox("It fails to setting IP Sec mode." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+                    MsgBox("It fails to setting IP Sec mode." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, STR_TITLE)
                     Return iRet
                 End If
                 iRet = Common.PutSyncTime()
                 If iRet <> RET_NOERR Then
                     CXError.GetErrorMsg(iRet, sErr)
-                    MsgBox("It fails to setting Sync Time." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+                    MsgBox("It fails to setting Sync Time." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, STR_TITLE)
                     Return iRet
                 End If
                 iRet = Common.GetIPSecMode()
                 If iRet <> RET_NOERR Then
                     CXError.GetErrorMsg(iRet, sErr)
-                    MsgBox("It fails to get IP Sec mode." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+                    MsgBox("It fails to get IP Sec mode." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, STR_TITLE)
                     Return iRet
                 End If
-                MsgBox("The IPSec settings have been successfully configured.", MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+                MsgBox("The IPSec settings have been successfully configured.", MsgBoxStyle.Exclamation, STR_TITLE)
             ' Every iType other than 0 and 1 lands here. This path leaves the IPsec mode unchanged
             ' and sends no time sync.
             Case Else 'CA Certificate
@@ -247,7 +247,7 @@ Module IPsec_Set
                 If iRet <> RET_NOERR Then
                     iRet = -150994945
                     CXError.GetErrorMsg(iRet, sErr)
-                    MsgBox("It fails to convert(DLL) CA Certificate data." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+                    MsgBox("It fails to convert(DLL) CA Certificate data." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, STR_TITLE)
                     Return iRet
                 End If
                 pbCert(0) = (CertLen \ 256) And 255
@@ -256,10 +256,10 @@ Module IPsec_Set
                 iRet = Common.DownLoadData(pbCert(0), 132, CertLen)
                 If iRet <> RET_NOERR Then
                     CXError.GetErrorMsg(iRet, sErr)
-                    MsgBox("It fails to download CA Certificate data." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+                    MsgBox("It fails to download CA Certificate data." & Chr(13) & "Details:" & sErr, MsgBoxStyle.Exclamation, STR_TITLE)
                     Return iRet
                 End If
-                MsgBox("The IPSec settings have been successfully configured.", MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+                MsgBox("The IPSec settings have been successfully configured.", MsgBoxStyle.Exclamation, STR_TITLE)
         End Select
         Return (ResCode)
     End Function

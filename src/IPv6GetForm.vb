@@ -57,7 +57,7 @@ Friend Class IPv6GetForm
     Private Sub Cmd1_Click(ByVal Sender As System.Object, ByVal Events As System.EventArgs)
         ' With no printer found, every button but Close only shows the warning.
         If giPrtMax = 0 And Sender IsNot _Cmd1_2 Then
-            MsgBox("Printer is not found.", MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+            MsgBox("Printer is not found.", MsgBoxStyle.Exclamation, STR_TITLE)
             Exit Sub
         End If
 
@@ -80,7 +80,7 @@ Friend Class IPv6GetForm
             '   プリンタ情報を再取得し、数値を反映
             Dim intAns As Integer = MsgBox("Would you like to refresh Printer Setting?", _
                                            MsgBoxStyle.Question Or MsgBoxStyle.OkCancel, _
-                                           "XID8600i Status Monitor")
+                                           STR_TITLE)
 
             ' Cancel leaves the shown addresses unchanged.
             If intAns = MsgBoxResult.Ok Then

@@ -58,7 +58,7 @@ Friend Class IPv6SetForm
 
         ' With giPrtMax at 0, every button but Close only shows the message.
         If giPrtMax = 0 And Sender IsNot _Cmd1_2 Then
-            MsgBox("Printer is not found.", vbExclamation, "XID8600i Status Monitor")
+            MsgBox("Printer is not found.", vbExclamation, STR_TITLE)
             Exit Sub
         End If
 
@@ -75,7 +75,7 @@ Friend Class IPv6SetForm
 
         If btnIndex = 0 Then
             'Updateの場合
-            Resp = MsgBox("Would you like to change Printer Setting?", vbQuestion + vbOKCancel, "XID8600i Status Monitor")
+            Resp = MsgBox("Would you like to change Printer Setting?", vbQuestion + vbOKCancel, STR_TITLE)
             If Resp = vbOK Then
 
                 '値が入力されているかチェックする
@@ -84,7 +84,7 @@ Friend Class IPv6SetForm
             End If
         ElseIf btnIndex = 1 Then
             'Refreshの場合
-            Resp = MsgBox("Would you like to refresh Printer Setting?", vbQuestion + vbOKCancel, "XID8600i Status Monitor")
+            Resp = MsgBox("Would you like to refresh Printer Setting?", vbQuestion + vbOKCancel, STR_TITLE)
             If Resp = vbOK Then
                 '現在のプリンタ情報を取得する
                 GetPrinterInfomation()

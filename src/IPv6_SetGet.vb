@@ -203,7 +203,7 @@ Module IPv6_SetGet
         ' fields pass.
         ret = StringToIPv6(gtInfo.cIPv6Addr0, sDataStr)
         If ret < 0 Then
-            MsgBox("Invalid input paramter. Please confirm input paramter." & Chr(13) & "Details:<IPv6 Address>", MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "XID8600i Status Monitor")
+            MsgBox("Invalid input paramter. Please confirm input paramter." & Chr(13) & "Details:<IPv6 Address>", MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, STR_TITLE)
             Exit Sub
         End If
 
@@ -211,7 +211,7 @@ Module IPv6_SetGet
         sDataStr = IPv6Set_TxtLists(1).Text
         ret = StringToIPv6(gtInfo.cIPv6Gateway, sDataStr)
         If ret < 0 Then
-            MsgBox("Invalid input paramter. Please confirm input paramter." & Chr(13) & "Details:<Default Gateway>", MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "XID8600i Status Monitor")
+            MsgBox("Invalid input paramter. Please confirm input paramter." & Chr(13) & "Details:<Default Gateway>", MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, STR_TITLE)
             Exit Sub
         End If
 
@@ -221,7 +221,7 @@ Module IPv6_SetGet
         ' it is converted to Integer. "64" gives 64, "64abc" gives 64, and both "" and "abc" give
         ' 0, which is in range and accepted. "200" is rejected.
         If dPrefixLen < 0 Or 128 < dPrefixLen Then
-            MsgBox("Invalid input paramter. Please confirm input paramter." & Chr(13) & "Details:<Subnet Prefix Length>", MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "XID8600i Status Monitor")
+            MsgBox("Invalid input paramter. Please confirm input paramter." & Chr(13) & "Details:<Subnet Prefix Length>", MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, STR_TITLE)
             Exit Sub
         End If
         ' The prefix is stored only after the range check passes.
@@ -232,7 +232,7 @@ Module IPv6_SetGet
         ret = PutPrinterStatus()
         If ret <> RET_NOERR Then
             GetErrorMsg(ret, stRetMsg)
-            MsgBox(stRetMsg, MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "XID8600i Status Monitor")
+            MsgBox(stRetMsg, MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, STR_TITLE)
             Exit Sub
         End If
 

@@ -98,7 +98,7 @@ Partial Friend Class MainForm
         If (giPrtMax = 0) Then
             MsgBox("Printer is not found.", _
                     vbOKOnly Or vbExclamation, _
-                    "XID8600i Status Monitor")
+                    STR_TITLE)
         Else
             ' The button's TabIndex picks the action: 0 means change settings and any other value
             ' means refresh. Reordering tab stops on this tab changes what the buttons do.
@@ -106,7 +106,7 @@ Partial Friend Class MainForm
             If (Index = 0) Then
                 iRtn = MsgBox("Would you like to change Printer Setting?", _
                                vbOKCancel Or vbQuestion, _
-                               "XID8600i Status Monitor")
+                               STR_TITLE)
                 ' Nothing is sent to the printer unless the user confirms with OK. Cancel leaves
                 ' the settings untouched.
                 If (iRtn = vbOK) Then
@@ -115,7 +115,7 @@ Partial Friend Class MainForm
             Else
                 iRtn = MsgBox("Would you like to refresh Printer Setting?", _
                                vbOKCancel Or vbQuestion, _
-                               "XID8600i Status Monitor")
+                               STR_TITLE)
                 If (iRtn = vbOK) Then
                     ' The three queries run before Tab1_Draw so the tab shows values just read
                     ' from the printer.
@@ -179,20 +179,20 @@ Partial Friend Class MainForm
         If (giPrtMax = 0) Then
             MsgBox("Printer is not found.", _
                     vbOKOnly Or vbExclamation, _
-                    "XID8600i Status Monitor")
+                    STR_TITLE)
         Else
             Index = CType(Sender, Button).TabIndex
             If (Index = 0) Then
                 iRtn = MsgBox("Would you like to change Printer Setting?", _
                                vbOKCancel Or vbQuestion, _
-                               "XID8600i Status Monitor")
+                               STR_TITLE)
                 If (iRtn = vbOK) Then
                     Call Tab2_Cmd2_Click()
                 End If
             Else
                 iRtn = MsgBox("Would you like to refresh Printer Setting?", _
                                vbOKCancel Or vbQuestion, _
-                               "XID8600i Status Monitor")
+                               STR_TITLE)
                 If (iRtn = vbOK) Then
                     Call GetPrinterInquiry()
                     Call GetPrinterStatus(giResult, giStatus)
@@ -236,20 +236,20 @@ Partial Friend Class MainForm
         If (giPrtMax = 0) Then
             MsgBox("Printer is not found.", _
                     vbOKOnly Or vbExclamation, _
-                    "XID8600i Status Monitor")
+                    STR_TITLE)
         Else
             Index = CType(Sender, Button).TabIndex
             If (Index = 0) Then
                 iRtn = MsgBox("Would you like to change Printer Setting?", _
                                vbOKCancel Or vbQuestion, _
-                               "XID8600i Status Monitor")
+                               STR_TITLE)
                 If (iRtn = vbOK) Then
                     Call Tab3_Cmd3_Click()
                 End If
             Else
                 iRtn = MsgBox("Would you like to refresh Printer Setting?", _
                                vbOKCancel Or vbQuestion, _
-                               "XID8600i Status Monitor")
+                               STR_TITLE)
                 If (iRtn = vbOK) Then
                     Call GetPrinterInquiry()
                     Call GetPrinterStatus(giResult, giStatus)
@@ -270,20 +270,20 @@ Partial Friend Class MainForm
         If (giPrtMax = 0) Then
             MsgBox("Printer is not found.", _
                     vbOKOnly Or vbExclamation, _
-                    "XID8600i Status Monitor")
+                    STR_TITLE)
         Else
             Index = CType(Sender, Button).TabIndex
             If (Index = 0) Then
                 iRtn = MsgBox("Would you like to change Printer Setting?", _
                                vbOKCancel Or vbQuestion, _
-                               "XID8600i Status Monitor")
+                               STR_TITLE)
                 If (iRtn = vbOK) Then
                     Call Tab4_Cmd4_Click()
                 End If
             Else
                 iRtn = MsgBox("Would you like to refresh Printer Setting?", _
                                vbOKCancel Or vbQuestion, _
-                               "XID8600i Status Monitor")
+                               STR_TITLE)
                 If (iRtn = vbOK) Then
                     Call GetPrinterInquiry()
                     Call GetPrinterStatus(giResult, giStatus)
@@ -304,20 +304,20 @@ Partial Friend Class MainForm
         If (giPrtMax = 0) Then
             MsgBox("Printer is not found.", _
                     vbOKOnly Or vbExclamation, _
-                    "XID8600i Status Monitor")
+                    STR_TITLE)
         Else
             Index = CType(Sender, Button).TabIndex
             If (Index = 0) Then
                 iRtn = MsgBox("Would you like to change Printer Setting?", _
                                vbOKCancel Or vbQuestion, _
-                               "XID8600i Status Monitor")
+                               STR_TITLE)
                 If (iRtn = vbOK) Then
                     Call Tab5_Cmd5_Click()
                 End If
             Else
                 iRtn = MsgBox("Would you like to refresh Printer Setting?", _
                                vbOKCancel Or vbQuestion, _
-                               "XID8600i Status Monitor")
+                               STR_TITLE)
                 If (iRtn = vbOK) Then
                     ' Unlike the other tabs, refresh here only redraws and makes no printer query
                     ' first.
@@ -337,11 +337,11 @@ Partial Friend Class MainForm
         If (giPrtMax = 0) Then
             MsgBox("Printer is not found.", _
                     vbOKOnly Or vbExclamation, _
-                    "XID8600i Status Monitor")
+                    STR_TITLE)
         Else
             iRtn = MsgBox("Would you like to change Printer Setting?", _
                            vbOKCancel Or vbQuestion, _
-                           "XID8600i Status Monitor")
+                           STR_TITLE)
             If (iRtn = vbOK) Then
                 Call Tab6_Cmd6_4_Click()
             End If
@@ -356,11 +356,11 @@ Partial Friend Class MainForm
         If (giPrtMax = 0) Then
             MsgBox("Printer is not found.", _
                     vbOKOnly Or vbExclamation, _
-                    "XID8600i Status Monitor")
+                    STR_TITLE)
         Else
             iRtn = MsgBox("Would you like to refresh Printer Setting?", _
                            vbOKCancel Or vbQuestion, _
-                           "XID8600i Status Monitor")
+                           STR_TITLE)
             If (iRtn = vbOK) Then
                 ' This refresh reads printer information only, without the inquiry or status calls
                 ' the other tabs make.
@@ -377,11 +377,11 @@ Partial Friend Class MainForm
         If (giPrtMax = 0) Then
             MsgBox("Printer is not found.", _
                     vbOKOnly Or vbExclamation, _
-                    "XID8600i Status Monitor")
+                    STR_TITLE)
         Else
             iRtn = MsgBox("Would you like to start Test Print?", _
                            vbOKCancel Or vbQuestion, _
-                           "XID8600i Status Monitor")
+                           STR_TITLE)
             ' The test print starts only after OK.
             If (iRtn = vbOK) Then
                 Call Tab6_Cmd6_TestPrint_Click()
@@ -404,11 +404,11 @@ Partial Friend Class MainForm
         If (giPrtMax = 0) Then
             MsgBox("Printer is not found.", _
                     vbOKOnly Or vbExclamation, _
-                    "XID8600i Status Monitor")
+                    STR_TITLE)
         Else
             iRtn = MsgBox("Would you like to update Printer Firmware?", _
                            vbOKCancel Or vbQuestion, _
-                           "XID8600i Status Monitor")
+                           STR_TITLE)
             ' The firmware update starts only after OK. Cancel leaves the printer as it is.
             If (iRtn = vbOK) Then
                 Call Tab6_Cmd6_Download_Click()
@@ -450,20 +450,20 @@ Partial Friend Class MainForm
         If (giPrtMax = 0) Then
             MsgBox("Printer is not found.", _
                     vbOKOnly Or vbExclamation, _
-                    "XID8600i Status Monitor")
+                    STR_TITLE)
         Else
             Index = CType(Sender, Button).TabIndex
             If (Index = 0) Then
                 iRtn = MsgBox("Would you like to change Printer Setting?", _
                                vbOKCancel Or vbQuestion, _
-                               "XID8600i Status Monitor")
+                               STR_TITLE)
                 If (iRtn = vbOK) Then
                     Call Tab7_Cmd7_Click()
                 End If
             Else
                 iRtn = MsgBox("Would you like to refresh Printer Setting?", _
                                vbOKCancel Or vbQuestion, _
-                               "XID8600i Status Monitor")
+                               STR_TITLE)
                 If (iRtn = vbOK) Then
                     Call GetPrinterInquiry()
                     Call GetPrinterStatus(giResult, giStatus)
@@ -559,7 +559,7 @@ Partial Friend Class MainForm
             If (giPrtMax = 0) Then
                 MsgBox("Printer is not found.", _
                         vbOKOnly Or vbExclamation, _
-                        "XID8600i Status Monitor")
+                        STR_TITLE)
             Else
                 Dim Dlg As New IPSecForm
 
@@ -586,7 +586,7 @@ Partial Friend Class MainForm
         If (giPrtMax = 0) Then
             MsgBox("Printer is not found.", _
                     vbOKOnly Or vbExclamation, _
-                    "XID8600i Status Monitor")
+                    STR_TITLE)
             Exit Sub
         End If
 
@@ -648,20 +648,20 @@ Partial Friend Class MainForm
         If (giPrtMax = 0) Then
             MsgBox("Printer is not found.", _
                     vbOKOnly Or vbExclamation, _
-                    "XID8600i Status Monitor")
+                    STR_TITLE)
         Else
             Index = CType(Sender, Button).TabIndex
             If (Index = 0) Then
                 iRtn = MsgBox("Would you like to change Printer Setting?", _
                                vbOKCancel Or vbQuestion, _
-                               "XID8600i Status Monitor")
+                               STR_TITLE)
                 If (iRtn = vbOK) Then
                     Call Tab8_Cmd8_Click()
                 End If
             Else
                 iRtn = MsgBox("Would you like to refresh Printer Setting?", _
                                vbOKCancel Or vbQuestion, _
-                               "XID8600i Status Monitor")
+                               STR_TITLE)
                 If (iRtn = vbOK) Then
                     Call GetPrinterInquiry()
                     Call GetPrinterStatus(giResult, giStatus)
@@ -699,13 +699,13 @@ Partial Friend Class MainForm
         If (giPrtMax = 0) Then
             MsgBox("Printer is not found.", _
                     vbOKOnly Or vbExclamation, _
-                    "XID8600i Status Monitor")
+                    STR_TITLE)
         Else
             Index = CType(Sender, Button).TabIndex
             If (Index = 0) Then
                 iRtn = MsgBox("Would you like to change Printer Setting?", _
                                vbOKCancel Or vbQuestion, _
-                               "XID8600i Status Monitor")
+                               STR_TITLE)
                 If (iRtn = vbOK) Then
                     ' After a change, the information is read back and redrawn so the tab shows
                     ' what the printer now holds.
@@ -716,7 +716,7 @@ Partial Friend Class MainForm
             Else
                 iRtn = MsgBox("Would you like to refresh Printer Setting?", _
                                vbOKCancel Or vbQuestion, _
-                               "XID8600i Status Monitor")
+                               STR_TITLE)
                 If (iRtn = vbOK) Then
                     Call GetPrinterInquiry()
                     Call GetPrinterStatus(giResult, giStatus)

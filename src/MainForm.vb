@@ -281,7 +281,7 @@ Partial Friend Class MainForm
 		' A giPrtMax of 0 means no printer was found. The user is warned, and the tab 0 action is
 		' skipped.
 		If giPrtMax = 0 Then
-			MsgBox("Printer is not found.", VB.MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+			MsgBox("Printer is not found.", VB.MsgBoxStyle.Exclamation, STR_TITLE)
 			Exit Sub
 		End If
 		Status_Display.Tab0_Cmd0_1_Click()

@@ -311,7 +311,7 @@ Module PrinterSelect
             ' which the address boxes are editable. Otherwise the failure is ignored and whatever
             ' the buffer holds after the parse is stored.
             If MainForm.MainForm_RadioButtonListTab7_2(1).Checked = True And iRet < 0 Then
-                MsgBox("Invalid input paramter. Please confirm input paramter." & Chr(13) & "Details:" & "<IP Address>" & MainForm.MainForm_TextBoxListTab7(1).Text, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "XID8600i Status Monitor")
+                MsgBox("Invalid input paramter. Please confirm input paramter." & Chr(13) & "Details:" & "<IP Address>" & MainForm.MainForm_TextBoxListTab7(1).Text, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, STR_TITLE)
                 ' Leaving here sends nothing and keeps the gtInfo addresses unchanged, but the
                 ' host name has already been written into gtInfo.
                 Exit Sub
@@ -321,7 +321,7 @@ Module PrinterSelect
             sBuff = Trim(MainForm.MainForm_TextBoxListTab7(2).Text)
             iRet = StringToIPv4(sSbuff, sBuff, 255)
             If MainForm.MainForm_RadioButtonListTab7_2(1).Checked = True And iRet < 0 Then
-                MsgBox("Invalid input paramter. Please confirm input paramter." & Chr(13) & "Details:" & "<Sub Net Mask>" & MainForm.MainForm_TextBoxListTab7(2).Text, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "XID8600i Status Monitor")
+                MsgBox("Invalid input paramter. Please confirm input paramter." & Chr(13) & "Details:" & "<Sub Net Mask>" & MainForm.MainForm_TextBoxListTab7(2).Text, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, STR_TITLE)
                 Exit Sub
             End If
 
@@ -329,7 +329,7 @@ Module PrinterSelect
             sBuff = Trim(MainForm.MainForm_TextBoxListTab7(3).Text)
             iRet = StringToIPv4(sGbuff, sBuff, 255)
             If MainForm.MainForm_RadioButtonListTab7_2(1).Checked = True And iRet < 0 Then
-                MsgBox("Invalid input paramter. Please confirm input paramter." & Chr(13) & "Details:" & "<Default Gateway>" & MainForm.MainForm_TextBoxListTab7(3).Text, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "XID8600i Status Monitor")
+                MsgBox("Invalid input paramter. Please confirm input paramter." & Chr(13) & "Details:" & "<Default Gateway>" & MainForm.MainForm_TextBoxListTab7(3).Text, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, STR_TITLE)
                 Exit Sub
             End If
 
@@ -395,7 +395,7 @@ Module PrinterSelect
                     iRet = SetIPSecMode(0)
                     If iRet <> RET_NOERR Then
                         Call GetErrorMsg(iRet, stData)
-                        MsgBox("It fails to setting IP Sec mode." & vbCr & "Details:" & stData, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "XID8600i Status Monitor")
+                        MsgBox("It fails to setting IP Sec mode." & vbCr & "Details:" & stData, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, STR_TITLE)
                     End If
                     giPrevIPSecMode = 0
                 End If
@@ -431,7 +431,7 @@ Module PrinterSelect
         iRet = PutPrinterStatus()
         If (iRet <> RET_NOERR) Then
             GetErrorMsg(iRet, stData)
-            MsgBox(stData, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "XID8600i Status Monitor")
+            MsgBox(stData, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, STR_TITLE)
         End If
 
     End Sub
@@ -540,7 +540,7 @@ Module PrinterSelect
                 ' The selection has already been reverted before the prompt, so the action entry
                 ' never stays selected.
                 If iDirectIP >= 0 Then
-                    iRet = MsgBox(sIPv6Addr & " This printer is deleted.", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "XID8600i Status Monitor")
+                    iRet = MsgBox(sIPv6Addr & " This printer is deleted.", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, STR_TITLE)
                     If iRet = MsgBoxResult.Ok Then '                Delete Direct IP Printer
                         ' A zero length marks the slot free. The address bytes remain, but only
                         ' the length is checked when slots are reused.
@@ -662,7 +662,7 @@ Module PrinterSelect
                     gcIPAddr(jj) = sIpV6(jj)
                 Next
             Else '                                                 New Direct IP Printer
-                iRet = MsgBox(sIpAddr & " This printer is added.", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "XID8600i Status Monitor")
+                iRet = MsgBox(sIpAddr & " This printer is added.", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, STR_TITLE)
                 ' Cancel leaves the list unchanged and skips the scan.
                 If iRet <> MsgBoxResult.Ok Then
                     Exit Sub
@@ -697,10 +697,10 @@ Module PrinterSelect
         ' shown here, so the OK (1) from the add prompt lets the scan go ahead without a second
         ' question.
         If iAddrLen = 0 Then
-            iRet = MsgBox("Would you like to refresh the status of Online Printers?", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "XID8600i Status Monitor")
+            iRet = MsgBox("Would you like to refresh the status of Online Printers?", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, STR_TITLE)
         End If
         If iAddrLen < 0 Then
-            iRet = MsgBox(sIpAddr & " This printer is searched.", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "XID8600i Status Monitor")
+            iRet = MsgBox(sIpAddr & " This printer is searched.", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, STR_TITLE)
         End If
 
         ' Any answer other than OK (1) ends here without scanning.
@@ -855,7 +855,7 @@ Module PrinterSelect
         iRet = PutSyncTime()
         If iRet <> RET_NOERR Then
             Call GetErrorMsg(iRet, stData)
-            MsgBox("It fails to setting Sync Time." & vbCr & "Details:" & stData, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "XID8600i Status Monitor")
+            MsgBox("It fails to setting Sync Time." & vbCr & "Details:" & stData, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, STR_TITLE)
         End If
 
     End Sub

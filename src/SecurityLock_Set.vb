@@ -126,7 +126,7 @@ Module SecurityLock_Set
 				' even under Option Compare Text.
 				If Not String.Equals(MainForm.MainForm_TextBoxListTab9_2(0).Text, MainForm.MainForm_TextBoxListTab9_2(1).Text) Then
 					' Error
-					MsgBox("The passwords you typed do not match.", MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+					MsgBox("The passwords you typed do not match.", MsgBoxStyle.Exclamation, STR_TITLE)
 					Exit Sub
 				End If
 			End If
@@ -155,7 +155,7 @@ Module SecurityLock_Set
 		End If
 		If (iRet <> RET_NOERR) Then
 			CXError.GetErrorMsg(iRet, sErr)
-			MsgBox(sErr, MsgBoxStyle.Exclamation, "XID8600i Status Monitor")
+			MsgBox(sErr, MsgBoxStyle.Exclamation, STR_TITLE)
 		End If
 	End Sub
 	''' <summary>

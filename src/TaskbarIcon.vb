@@ -40,7 +40,7 @@ Public NotInheritable Class TaskbarIcon
 		notifyIcon1.Icon = New System.Drawing.Icon("StatusMonitor.ico")
 		' The menu starts detached; only iconMenu_Change(1) attaches it.
 		notifyIcon1.ContextMenu = Nothing
-		notifyIcon1.Text = "XID8600i Status Monitor"
+		notifyIcon1.Text = STR_TITLE
 		notifyIcon1.Visible = True
 	End Sub
 
