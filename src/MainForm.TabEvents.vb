@@ -516,7 +516,7 @@ Partial Friend Class MainForm
         If (Sender.Checked) Then
             ' When giPrinterSelectIF is 0, the chosen button's array position is passed on.
             ' Otherwise index 0 is always passed, whichever button fired.
-            If (giPrinterSelectIF = 0) Then
+            If (giPrinterSelectIF = SEL_USB) Then
                 For Index = 0 To UBound(MainForm_RadioButtonListTab7_2)
                     If MainForm_RadioButtonListTab7_2(Index).Name = CType(Sender, RadioButton).Name Then
                         Call PrinterSelect_DHCPv4_Click(Index)
@@ -555,7 +555,7 @@ Partial Friend Class MainForm
 
         ' The IPSec dialog opens only when giPrinterSelectIF is 0. For any other value the button
         ' does nothing and shows no message.
-        If (giPrinterSelectIF = 0) Then
+        If (giPrinterSelectIF = SEL_USB) Then
             If (giPrtMax = 0) Then
                 MsgBox("Printer is not found.", _
                         vbOKOnly Or vbExclamation, _
@@ -592,7 +592,7 @@ Partial Friend Class MainForm
 
         ' giPrinterSelectIF 0 opens the settings form (IPv6SetForm). Any other value opens
         ' IPv6GetForm.
-        If (giPrinterSelectIF = 0) Then
+        If (giPrinterSelectIF = SEL_USB) Then
             Dlg = New IPv6SetForm
 
             ' Disposed after return because a form shown with ShowDialog stays alive after

@@ -38,7 +38,7 @@ Public NotInheritable Class TaskbarIcon
 
 		notifyIcon1 = New System.Windows.Forms.NotifyIcon(components)
 		notifyIcon1.Icon = New System.Drawing.Icon("StatusMonitor.ico")
-		' The menu starts detached; only iconMenu_Change(1) attaches it.
+		' The menu starts detached; only iconMenu_Change(DISP_MINI) attaches it.
 		notifyIcon1.ContextMenu = Nothing
 		notifyIcon1.Text = STR_TITLE
 		notifyIcon1.Visible = True
